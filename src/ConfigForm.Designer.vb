@@ -1,0 +1,63 @@
+Partial Class ConfigForm
+    Inherits System.Windows.Forms.Form
+#Region "Metodos"
+    Friend WithEvents panel3 As System.Windows.Forms.Panel
+    Friend WithEvents desmarcaELog As System.Windows.Forms.Button
+    Public WithEvents marcaELog As System.Windows.Forms.Button
+    Public WithEvents Button1 As System.Windows.Forms.Button
+    Public WithEvents CHKeventlog As System.Windows.Forms.CheckBox
+    Public WithEvents GBeventlog As System.Windows.Forms.GroupBox
+    Public WithEvents CHKhardware As System.Windows.Forms.CheckBox
+    Public WithEvents CHKhierrofxp As System.Windows.Forms.CheckBox
+    Public WithEvents CHKespaciolibre As System.Windows.Forms.CheckBox
+    Public WithEvents CHKcpumxp As System.Windows.Forms.CheckBox
+    Public WithEvents CHKmemoriafisicaxp As System.Windows.Forms.CheckBox
+    Public WithEvents CHKprocessadorxp As System.Windows.Forms.CheckBox
+    Public WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Public WithEvents GBHierrofisicoxp As System.Windows.Forms.GroupBox
+    Public WithEvents CHKantivirus As System.Windows.Forms.CheckBox
+    Public WithEvents CHKtuning As System.Windows.Forms.CheckBox
+    Public WithEvents CHKbackup As System.Windows.Forms.CheckBox
+    Public WithEvents CHKantispyware As System.Windows.Forms.CheckBox
+    Public WithEvents CHKwindowsupdate As System.Windows.Forms.CheckBox
+    Public WithEvents CHKprocessos As System.Windows.Forms.CheckBox
+    Public WithEvents CHKperformance As System.Windows.Forms.CheckBox
+    Public WithEvents CHKwhoisconnect As System.Windows.Forms.CheckBox
+    Public WithEvents CHKredOK As System.Windows.Forms.CheckBox
+    Public WithEvents CHKredOFF As System.Windows.Forms.CheckBox
+    Public WithEvents CHKexportar As System.Windows.Forms.CheckBox
+    Public WithEvents CHKanalisisdefallos As System.Windows.Forms.CheckBox
+    Public WithEvents GBSeguridadXP As System.Windows.Forms.GroupBox
+    Public WithEvents CHKhardwareservidores As System.Windows.Forms.CheckBox
+    Public WithEvents CHKgestorglobal As System.Windows.Forms.CheckBox
+    Public WithEvents CHKpack As System.Windows.Forms.CheckBox
+    Public WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Public WithEvents GBGestorGlobal As System.Windows.Forms.GroupBox
+    Public WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Public WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Public WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Public WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Public WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Public WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Public WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Public WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Public WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Public WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Public WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Public WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Public WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Public WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Public WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Public WithEvents ComboBox4 As System.Windows.Forms.ComboBox
+    Public WithEvents ComboBox5 As System.Windows.Forms.ComboBox
+    Public WithEvents Button2 As System.Windows.Forms.Button
+    Public WithEvents Button3 As System.Windows.Forms.Button
+#End Region
+End Class

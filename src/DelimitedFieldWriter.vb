@@ -1,0 +1,361 @@
+Option Strict Off
+Option Explicit On
+Friend NotInheritable Class DelimitedFieldWriter
+	'
+	' Used to do flat file parsing of data strings.
+	'
+	' MEMBER VARIABLES						   DESCRIPTIONS
+	' ===================================================================
+	Private numFields_Renamed As Short 'Small int value from 0 to 32,767
+	Private fields() As String 'Array to hold data
+	Private parseChar_Renamed As String 'Data is parsed at this character
+	Private text_Renamed As String 'String to be parsed
+	Private paramDB_Renamed As SourceDocument
+	Private paramRS_Renamed As DocumentVariables
+
+	' PROPERTY GET/LET/SET FUNCTIONS
+	' ===================================================================
+	' Input:	The string to be parsed (read from the entry form)
+	' Returns:	Nothing
+	' Does:		This routine sets up a data string to be parsed.  It
+	'			searches for the parse character and stores the delimited
+	'			sub strings into the fields array and into the database.
+	Public Property Text() As String
+		Get
+			Text = text_Renamed
+		End Get
+		Set(ByVal Value As String)
+			Dim c, c1, c2, c3, c4, c5, c6, c7, c8, c9, c10, c11, c12 As String
+			Dim bookmark_Renamed, nextBookmark As Short
+			Dim fieldText As String
+
+			Try
+				My.Forms.DataEntryForm.ErrorLabel.Text = ""
+
+				'  PUT FIELDS INTO DB AND PARSE THE RAW STRING
+
+				Me.paramDB_Renamed = CType(ApplicationLocator.Engine, WordApplication).OpenDatabase(My.Application.Info.DirectoryPath & "\UserData.mdb")
+				Me.paramRS_Renamed = Me.paramDB_Renamed.OpenRecordset("SELECT Rawdata,field01,field02,field03,field04,field05,field06,field07,field08,field09,field10,field11,field12 FROM RawdataFields")
+
+				Value = My.Forms.DataEntryForm.Text_Input
+				Me.text_Renamed = Value
+
+				Me.numFields_Renamed = 0
+				ReDim Preserve Me.fields(Me.numFields_Renamed)
+				Me.fields(0) = Me.text_Renamed
+
+				' Existence check for the raw data string...
+				If Me.text_Renamed <> "" Then
+					' Step through the string looking for parse characters
+					Me.numFields_Renamed = 0
+					ReDim Preserve Me.fields(Me.numFields_Renamed)
+					Me.fields(0) = Me.text_Renamed
+					If Me.parseChar_Renamed <> "" Then
+						bookmark_Renamed = 0
+						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						If nextBookmark > 0 Then
+							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							c = fieldText
+							If fieldText = "" Then
+								fieldText = "RECORD WITH NO FIELDS"
+							End If
+							If fieldText <> "" Then
+								Me.numFields_Renamed = Me.numFields_Renamed + 1
+								ReDim Preserve Me.fields(Me.numFields_Renamed)
+								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							End If
+						End If
+						bookmark_Renamed = nextBookmark
+						If nextBookmark = 0 Then
+							GoTo Exit_Renamed
+						End If
+						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						If nextBookmark > 0 Then
+							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							c1 = fieldText
+							If fieldText = "" Then
+								fieldText = "RECORD WITH NO FIELDS"
+							End If
+							If fieldText <> "" Then
+								Me.numFields_Renamed = Me.numFields_Renamed + 1
+								ReDim Preserve Me.fields(Me.numFields_Renamed)
+								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							End If
+						End If
+						bookmark_Renamed = nextBookmark
+						If nextBookmark = 0 Then
+							GoTo Exit_Renamed
+						End If
+						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						If nextBookmark > 0 Then
+							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							c2 = fieldText
+							If fieldText = "" Then
+								fieldText = "RECORD WITH NO FIELDS"
+							End If
+							If fieldText <> "" Then
+								Me.numFields_Renamed = Me.numFields_Renamed + 1
+								ReDim Preserve Me.fields(Me.numFields_Renamed)
+								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							End If
+						End If
+						bookmark_Renamed = nextBookmark
+						If nextBookmark = 0 Then
+							GoTo Exit_Renamed
+						End If
+						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						If nextBookmark > 0 Then
+							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							c6 = fieldText
+							If fieldText = "" Then
+								fieldText = "RECORD WITH NO FIELDS"
+							End If
+							If fieldText <> "" Then
+								Me.numFields_Renamed = Me.numFields_Renamed + 1
+								ReDim Preserve Me.fields(Me.numFields_Renamed)
+								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							End If
+						End If
+						bookmark_Renamed = nextBookmark
+						If nextBookmark = 0 Then
+							GoTo Exit_Renamed
+						End If
+						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						If nextBookmark > 0 Then
+							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							c3 = fieldText
+							If fieldText = "" Then
+								fieldText = "RECORD WITH NO FIELDS"
+							End If
+							If fieldText <> "" Then
+								Me.numFields_Renamed = Me.numFields_Renamed + 1
+								ReDim Preserve Me.fields(Me.numFields_Renamed)
+								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							End If
+						End If
+						bookmark_Renamed = nextBookmark
+						If nextBookmark = 0 Then
+							GoTo Exit_Renamed
+						End If
+						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						If nextBookmark > 0 Then
+							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							c4 = fieldText
+							If fieldText = "" Then
+								fieldText = "RECORD WITH NO FIELDS"
+							End If
+							If fieldText <> "" Then
+								Me.numFields_Renamed = Me.numFields_Renamed + 1
+								ReDim Preserve Me.fields(Me.numFields_Renamed)
+								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							End If
+						End If
+						bookmark_Renamed = nextBookmark
+						If nextBookmark = 0 Then
+							GoTo Exit_Renamed
+						End If
+						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						If nextBookmark > 0 Then
+							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							c5 = fieldText
+							If fieldText = "" Then
+								fieldText = "RECORD WITH NO FIELDS"
+							End If
+							If fieldText <> "" Then
+								Me.numFields_Renamed = Me.numFields_Renamed + 1
+								ReDim Preserve Me.fields(Me.numFields_Renamed)
+								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							End If
+						End If
+						bookmark_Renamed = nextBookmark
+						If nextBookmark = 0 Then
+							GoTo Exit_Renamed
+						End If
+						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						If nextBookmark > 0 Then
+							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							c7 = fieldText
+							If fieldText = "" Then
+								fieldText = "RECORD WITH NO FIELDS"
+							End If
+							If fieldText <> "" Then
+								Me.numFields_Renamed = Me.numFields_Renamed + 1
+								ReDim Preserve Me.fields(Me.numFields_Renamed)
+								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							End If
+						End If
+						bookmark_Renamed = nextBookmark
+						If nextBookmark = 0 Then
+							GoTo Exit_Renamed
+						End If
+						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						If nextBookmark > 0 Then
+							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							c8 = fieldText
+							If fieldText = "" Then
+								fieldText = "RECORD WITH NO FIELDS"
+							End If
+							If fieldText <> "" Then
+								Me.numFields_Renamed = Me.numFields_Renamed + 1
+								ReDim Preserve Me.fields(Me.numFields_Renamed)
+								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							End If
+						End If
+						bookmark_Renamed = nextBookmark
+						If nextBookmark = 0 Then
+							GoTo Exit_Renamed
+						End If
+						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						If nextBookmark > 0 Then
+							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							c9 = fieldText
+							If fieldText = "" Then
+								fieldText = "RECORD WITH NO FIELDS"
+							End If
+							If fieldText <> "" Then
+								Me.numFields_Renamed = Me.numFields_Renamed + 1
+								ReDim Preserve Me.fields(Me.numFields_Renamed)
+								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							End If
+						End If
+						bookmark_Renamed = nextBookmark
+						If nextBookmark = 0 Then
+							GoTo Exit_Renamed
+						End If
+						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						If nextBookmark > 0 Then
+							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							c10 = fieldText
+							If fieldText = "" Then
+								fieldText = "RECORD WITH NO FIELDS"
+							End If
+							If fieldText <> "" Then
+								Me.numFields_Renamed = Me.numFields_Renamed + 1
+								ReDim Preserve Me.fields(Me.numFields_Renamed)
+								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							End If
+						End If
+						bookmark_Renamed = nextBookmark
+						If nextBookmark = 0 Then
+							GoTo Exit_Renamed
+						End If
+						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						If nextBookmark > 0 Then
+							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							c11 = fieldText
+							If fieldText = "" Then
+								fieldText = "RECORD WITH NO FIELDS"
+							End If
+							If fieldText <> "" Then
+								Me.numFields_Renamed = Me.numFields_Renamed + 1
+								ReDim Preserve Me.fields(Me.numFields_Renamed)
+								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							End If
+						End If
+						bookmark_Renamed = nextBookmark
+						If nextBookmark = 0 Then
+							GoTo Exit_Renamed
+						End If
+						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						If nextBookmark > 0 Then
+							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							c12 = fieldText
+							If fieldText = "" Then
+								fieldText = "RECORD WITH NO FIELDS"
+							End If
+							If fieldText <> "" Then
+								Me.numFields_Renamed = Me.numFields_Renamed + 1
+								ReDim Preserve Me.fields(Me.numFields_Renamed)
+								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							End If
+						End If
+						bookmark_Renamed = nextBookmark
+					Else
+						Me.numFields_Renamed = 1
+						ReDim Preserve Me.fields(Me.numFields_Renamed)
+						Me.fields(1) = Me.text_Renamed
+					End If
+				Else
+					Me.numFields_Renamed = 0
+					ReDim Preserve Me.fields(Me.numFields_Renamed)
+					Me.fields(0) = ""
+				End If
+				' Store in DB
+				With Me.paramRS_Renamed
+					.AddNew()
+					.Fields("field01").Value = c
+					.Fields("field02").Value = c1
+					.Fields("field03").Value = c2
+					.Fields("field04").Value = c3
+					.Fields("field05").Value = c4
+					.Fields("field06").Value = c5
+					.Fields("field07").Value = c6
+					.Fields("field08").Value = c7
+					.Fields("field09").Value = c8
+					.Fields("field10").Value = c9
+					.Fields("field11").Value = c10
+					.Fields("field12").Value = c11
+					.Fields("field13").Value = c12
+					.Update(1, False)
+				End With
+Exit_Renamed:
+			Catch eDupeInDB As System.Runtime.InteropServices.COMException
+				My.Forms.DataEntryForm.ErrorLabel.Text = "Duplicate record to be stored in database table."
+			Finally
+				If Not Me.paramRS_Renamed Is Nothing Then
+					Me.paramRS_Renamed.Close()
+				End If
+				If Not Me.paramDB_Renamed Is Nothing Then
+					Me.paramDB_Renamed.Close()
+				End If
+				If Not Me.paramRS_Renamed Is Nothing Then
+					System.Runtime.InteropServices.Marshal.ReleaseComObject(Me.paramRS_Renamed)
+				End If
+				If Not Me.paramDB_Renamed Is Nothing Then
+					System.Runtime.InteropServices.Marshal.ReleaseComObject(Me.paramDB_Renamed)
+				End If
+			End Try
+		End Set
+	End Property
+	' Input:	The parse character
+	' Returns:	Parse character, i.e. TextString.Parse
+	' Does:		Gets or sets the current parse character.
+	Public Property Parse() As String
+		Get
+			Parse = parseChar_Renamed
+		End Get
+		Set(ByVal Value As String)
+			parseChar_Renamed = Left(Value, 1)
+		End Set
+	End Property
+	' Input:	Index of the field
+	' Returns:	Array slot, i.e. TextString.GetField(n)
+	' Does:		Gets the value at the particular array slot
+	Public Function GetField(ByVal n As Short) As String
+		GetField = fields(n)
+	End Function
+	' Input:	Nothing
+	' Returns:	Number of fields parsed
+	' Does:		Gets the number of fields parsed
+	Public ReadOnly Property NumberOfFields() As Short
+		Get
+			NumberOfFields = numFields_Renamed
+		End Get
+	End Property
+	' Permit definition of the data source
+	' TOBE OBSOLETE
+	Public Function GetDataSource() As MSDATASRC.DataSource
+		Return Nothing
+	End Function
+	' TOBE OBSOLETE
+	Public Sub SetDataSource(ByVal source As MSDATASRC.DataSource)
+	End Sub
+	' Permit reading of the caption
+	' TOBE OBSOLETE
+	Public Function GetCaption() As String
+		Return Nothing
+	End Function
+	' TOBE OBSOLETE
+	Public Sub SetCaption(ByVal caption As String)
+	End Sub
+End Class

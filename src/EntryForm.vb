@@ -1,0 +1,257 @@
+Partial Friend NotInheritable Class EntryForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents headerPanel As System.Windows.Forms.Panel
+    Public WithEvents firstButton As System.Windows.Forms.Button
+    Public WithEvents secondButton As System.Windows.Forms.Button
+    Public WithEvents thirdButton As System.Windows.Forms.Button
+    Public WithEvents fourthButton As System.Windows.Forms.Button
+    Public WithEvents fifthButton As System.Windows.Forms.Button
+    Public WithEvents sixthButton As System.Windows.Forms.Button
+    Public WithEvents seventhButton As System.Windows.Forms.Button
+    Public WithEvents eighthButton As System.Windows.Forms.Button
+    Public WithEvents ninthButton As System.Windows.Forms.Button
+    Public WithEvents tenthButton As System.Windows.Forms.Button
+    Public WithEvents eleventhButton As System.Windows.Forms.Button
+    Public WithEvents twelfthButton As System.Windows.Forms.Button
+    Public WithEvents thirteenthButton As System.Windows.Forms.Button
+    Public WithEvents fourteenthButton As System.Windows.Forms.Button
+    Public WithEvents fifteenthButton As System.Windows.Forms.Button
+    Friend WithEvents titleLabel As System.Windows.Forms.Label
+    Public WithEvents messageLabel As System.Windows.Forms.Label
+    Public WithEvents sixteenthButton As System.Windows.Forms.Button
+    Public WithEvents seventeenthButton As System.Windows.Forms.Button
+    Public WithEvents searchTextBox As System.Windows.Forms.TextBox
+    Public WithEvents searchLabel As System.Windows.Forms.Label
+    Public WithEvents keyTextBox As System.Windows.Forms.TextBox
+    Public WithEvents keyLabel As System.Windows.Forms.Label
+    Public WithEvents countLabel As System.Windows.Forms.Label
+    Public WithEvents countTextBox As System.Windows.Forms.TextBox
+    Public WithEvents nameTextBox As System.Windows.Forms.TextBox
+    Public WithEvents valueTextBox As System.Windows.Forms.TextBox
+    Public WithEvents valueLabel As System.Windows.Forms.Label
+    Public WithEvents detailLabel As System.Windows.Forms.Label
+    Friend WithEvents detailCaptionLabel As System.Windows.Forms.Label
+    Public WithEvents footerLabel As System.Windows.Forms.Label
+    Public WithEvents notesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents footerPanel As System.Windows.Forms.Panel
+    Public WithEvents dbConnection As ADODB.Connection
+    Public WithEvents recordset2 As ADODB.Recordset
+    Public WithEvents secondRecordset As ADODB.Recordset
+
+    Private Sub MoveToFirstRecord(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Closing first is required because ADO will not reopen a recordset that is still open.
+        ' This handler therefore assumes a load has already opened it.
+        recordset2.Close()
+
+        MsgBox("Se ha Posicionado el puntero de Liquidaciones en " + Slot24.Text, MsgBoxStyle.Information)
+
+        ClearFields()
+
+        ' Slot24 supplies the period and Label3 the employee number, in the same order as the two
+        ' markers.
+        OpenLiquidaciones("Select * from Prod_Liquid Where LSPeriodo=" + "?" + " and LSNumEmp= " + "?" + " Order By LFechaInsert ", Slot24.Text, Label3.Text)
+
+        Dim W1 = recordset2.EOF
+        Dim W2 = recordset2.BOF
+
+        NavigateNext()
+
+        ' Skips MoveFirst when BOF is set, which covers the empty result where BOF and EOF are
+        ' both true.
+        If Not recordset2.BOF Then
+            recordset2.MoveFirst()
+        Else
+            If recordset2.BOF And recordset2.EOF Then
+            End If
+        End If
+
+        LoadRecord()
+
+    End Sub
+    Private Sub LookupRecordByKey(ByVal sender As Object, ByVal e As System.EventArgs)
+        My.Forms.Hor.StatusLabel.Text = "Tomo Label3 [  " + Slot29.Text
+
+
+        recordset2.Close()
+
+        MsgBox("Se ha Posicionado el puntero de Liquidaciones en " + Slot29.Text, MsgBoxStyle.Information)
+
+        ClearFields()
+
+        OpenLiquidaciones(ResourceStrings.GetString(136282920) + "?" + " and LSNumEmp= " + "?" + " Order By LFechaInsert ", Slot29.Text, Label3.Text)
+
+        Dim W1 = recordset2.EOF
+        Dim W2 = recordset2.BOF
+
+        NavigateNext()
+
+        If Not recordset2.BOF Then
+            ' El primer registro es lo primero que quiero visualizar en el
+            ' Sub se Carga la bsq ya posicionada en el Primer Criterio
+            My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
+            ' The position text above is read before this move, so it shows where NavigateNext
+            ' left the cursor.
+            recordset2.MoveFirst()
+        Else
+            ' Both flags true means the query returned no rows.
+            If recordset2.BOF And recordset2.EOF Then
+                My.Forms.Hor.Label36.Text = "No Items Recordset"
+            End If
+        End If
+
+        LoadRecord()
+
+    End Sub
+    ''' <summary>
+    ''' Jet's OLE DB provider binds "?" markers by position, not by name, so the period must be
+    ''' appended before the employee number to match the SQL text.
+    ''' </summary>
+    Private Sub OpenLiquidaciones(ByVal sql As String, ByVal periodo As String, ByVal numEmp As String)
+        Dim cmd As New ADODB.Command
+        ' Borrows the connection from recordset2, so the recordset must already have been opened
+        ' on a connection before this runs.
+        cmd.ActiveConnection = recordset2.ActiveConnection
+        cmd.CommandText = sql
+        cmd.CommandType = ADODB.CommandTypeEnum.adCmdText
+        ' ADO rejects a variable-length parameter with size 0, so an empty string is still
+        ' declared with size 1.
+        cmd.Parameters.Append(cmd.CreateParameter("LSPeriodo", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(periodo)), periodo))
+        cmd.Parameters.Append(cmd.CreateParameter("LSNumEmp", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(numEmp)), numEmp))
+        recordset2.Open(cmd)
+    End Sub
+    Private Sub LoadDefaultRecords()
+        My.Forms.Hor.Label36.Text = String.Empty
+        ' Until the user edits them, these texts are what the lookup handlers send as the period
+        ' parameter.
+        Slot29.Text = " Nombre "
+        Slot24.Text = " A.Nombre "
+        Try
+            My.Forms.Hor.StatusLabel.Text = "Start Conexion MDB" + " accionar "
+            ' A State of 0 means closed. Close is only called on an open recordset, because
+            ' closing a closed one raises an error.
+            If recordset2.State = 0 Then
+            Else
+                recordset2.Close() : ClearFields()
+            End If
+
+            ' When this flag is false, nothing is opened and recordset2 stays closed.
+            If My.Forms.Hor.esta_dbf = True Then
+                ' Set before Open so recordsets opened on this connection use a client-side
+                ' cursor.
+                dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+                ' The database file is expected next to the executable. The Jet 4.0 provider
+                ' exists only as 32-bit, so the process must run as x86.
+                dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
+                recordset2.Open("Select * from Prod_Liquid Where LFechaInsert = Cast(GetDate() As Date) Order By LCodLiq ")
+                ' An empty day is flagged here. The branch below then also clears the position
+                ' label.
+                If recordset2.EOF And recordset2.BOF Then
+                    My.Forms.Hor.Label36.Text = "No Hay Items"
+                End If
+                If Not recordset2.BOF Then
+                    ' El primer registro es lo primero que quiero visualizar en el
+                    ' Sub se Carga la bsq ya posicionada en el Primer Criterio
+                    My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
+                    recordset2.MoveFirst()
+                Else
+                    If recordset2.BOF And recordset2.EOF Then
+                        My.Forms.Hor.Label37.Text = String.Empty : My.Forms.Hor.Label36.Text = "No Items Recordset"
+                    End If
+                End If
+                LoadRecord()
+            End If
+
+
+        Catch ex As Exception
+            ' Any failure in the block, such as a missing file, a missing provider or a bad query,
+            ' ends in this one message, and the exception is dropped.
+            messageLabel.Text = "No Hay Data para Hoy"
+        Finally
+        End Try
+    End Sub
+
+
+    ''' <summary>
+    ''' Runs on the form's Load event, so this query is what fills the form when it opens.
+    ''' </summary>
+    Private Sub LoadRecordsByTypeB() Handles MyBase.Load
+        My.Forms.Hor.Label36.Text = String.Empty
+        Slot29.Text = " Nombre "
+        Slot24.Text = " A.Nombre "
+        Try
+            My.Forms.Hor.StatusLabel.Text = "Start Conexion MDB" + " accionar_Click "
+            If recordset2.State = 0 Then
+            Else
+                recordset2.Close() : ClearFields()
+            End If
+
+            If My.Forms.Hor.esta_dbf = True Then
+                dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+                dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
+                recordset2.Open(ResourceStrings.GetString(136285602))
+                If recordset2.EOF And recordset2.BOF Then
+                    My.Forms.Hor.Label36.Text = "No Hay Items"
+                End If
+                If Not recordset2.BOF Then
+                    ' El primer registro es lo primero que quiero visualizar en el
+                    ' Sub se Carga la bsq ya posicionada en el Primer Criterio
+                    My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
+                    recordset2.MoveFirst()
+                Else
+                    If recordset2.BOF And recordset2.EOF Then
+                        My.Forms.Hor.Label37.Text = String.Empty : My.Forms.Hor.Label36.Text = "No Hay Items"
+                    End If
+                End If
+                LoadRecord()
+            End If
+
+
+        Catch ex As Exception
+            messageLabel.Text = "No Hay Data para Hoy"
+        Finally
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Same sequence as the load above, with the status text and the statement taken from
+    ''' ResourceStrings.
+    ''' </summary>
+    Private Sub LoadRecordsByTypeC()
+        My.Forms.Hor.Label36.Text = String.Empty
+        Slot29.Text = " Nombre "
+        Slot24.Text = " A.Nombre "
+        Try
+            My.Forms.Hor.StatusLabel.Text = ResourceStrings.GetString(136285666)
+            If recordset2.State = 0 Then
+            Else
+                recordset2.Close() : ClearFields()
+            End If
+
+            If My.Forms.Hor.esta_dbf = True Then
+                dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+                dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
+                recordset2.Open(ResourceStrings.GetString(136285444))
+                If recordset2.EOF And recordset2.BOF Then
+                    My.Forms.Hor.Label36.Text = "No Hay Items"
+                End If
+                If Not recordset2.BOF Then
+                    ' El primer registro es lo primero que quiero visualizar en el
+                    ' Sub se Carga la bsq ya posicionada en el Primer Criterio
+                    My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
+                    recordset2.MoveFirst()
+                Else
+                    If recordset2.BOF And recordset2.EOF Then
+                        My.Forms.Hor.Label37.Text = String.Empty : My.Forms.Hor.Label36.Text = "No Items Recordset"
+                    End If
+                End If
+                LoadRecord()
+            End If
+
+
+        Catch ex As Exception
+            messageLabel.Text = "No Hay Data para Hoy"
+        Finally
+        End Try
+    End Sub
+
+End Class
