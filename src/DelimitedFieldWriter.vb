@@ -35,7 +35,7 @@ Friend NotInheritable Class DelimitedFieldWriter
 				'  PUT FIELDS INTO DB AND PARSE THE RAW STRING
 
 				Me.paramDB_Renamed = CType(ApplicationLocator.Engine, WordApplication).OpenDatabase(My.Application.Info.DirectoryPath & "\UserData.mdb")
-				Me.paramRS_Renamed = Me.paramDB_Renamed.OpenRecordset("SELECT Rawdata,field01,field02,field03,field04,field05,field06,field07,field08,field09,field10,field11,field12 FROM RawdataFields")
+				Me.paramRS_Renamed = Me.paramDB_Renamed.OpenRecordset("SELECT Rawdata,field01,field02,field03,field04,field05,field06,field07,field08,field09,field10,field11,field12,field13 FROM RawdataFields")
 
 				Value = My.Forms.DataEntryForm.Text_Input
 				Me.text_Renamed = Value
@@ -106,23 +106,6 @@ Friend NotInheritable Class DelimitedFieldWriter
 						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
 						If nextBookmark > 0 Then
 							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
-							c6 = fieldText
-							If fieldText = "" Then
-								fieldText = "RECORD WITH NO FIELDS"
-							End If
-							If fieldText <> "" Then
-								Me.numFields_Renamed = Me.numFields_Renamed + 1
-								ReDim Preserve Me.fields(Me.numFields_Renamed)
-								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
-							End If
-						End If
-						bookmark_Renamed = nextBookmark
-						If nextBookmark = 0 Then
-							GoTo Exit_Renamed
-						End If
-						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
-						If nextBookmark > 0 Then
-							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
 							c3 = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
@@ -158,6 +141,23 @@ Friend NotInheritable Class DelimitedFieldWriter
 						If nextBookmark > 0 Then
 							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
 							c5 = fieldText
+							If fieldText = "" Then
+								fieldText = "RECORD WITH NO FIELDS"
+							End If
+							If fieldText <> "" Then
+								Me.numFields_Renamed = Me.numFields_Renamed + 1
+								ReDim Preserve Me.fields(Me.numFields_Renamed)
+								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							End If
+						End If
+						bookmark_Renamed = nextBookmark
+						If nextBookmark = 0 Then
+							GoTo Exit_Renamed
+						End If
+						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						If nextBookmark > 0 Then
+							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							c6 = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
 							End If
@@ -281,6 +281,7 @@ Friend NotInheritable Class DelimitedFieldWriter
 					Me.fields(0) = ""
 				End If
 				' Store in DB
+Exit_Renamed:
 				With Me.paramRS_Renamed
 					.AddNew()
 					.Fields("field01").Value = c
@@ -298,7 +299,6 @@ Friend NotInheritable Class DelimitedFieldWriter
 					.Fields("field13").Value = c12
 					.Update(1, False)
 				End With
-Exit_Renamed:
 			Catch eDupeInDB As System.Runtime.InteropServices.COMException
 				My.Forms.DataEntryForm.ErrorLabel.Text = "Duplicate record to be stored in database table."
 			Finally

@@ -188,7 +188,7 @@ ErrHandler:
     ''' This is the same logic as NavigateNext, but any error is ignored. It does nothing while the
     ''' main form is not ready.
     ''' </summary>
-    Private Sub MoveNextRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub MoveNextRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles firstButton.Click
 
         If AppContext.Forms.GetMainForm().IsReady = False Then Exit Sub
 
@@ -235,7 +235,7 @@ ErrHandler:
 
     End Sub
 
-    Private Sub MoveFirstRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub MoveFirstRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fourthButton.Click
 
         If AppContext.Forms.GetMainForm().IsReady = False Then Exit Sub
 
@@ -273,7 +273,7 @@ ErrHandler:
     ''' <summary>
     ''' Moving before the first record wraps to the last one.
     ''' </summary>
-    Private Sub MovePreviousRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub MovePreviousRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles secondButton.Click
         If AppContext.Forms.GetMainForm().IsReady = False Then Exit Sub
 
         Try
@@ -317,7 +317,7 @@ ErrHandler:
 
     End Sub
 
-    Private Sub MoveLastRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub MoveLastRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fifthButton.Click
         If AppContext.Forms.GetMainForm().IsReady = False Then Exit Sub
 
         Try
@@ -348,7 +348,7 @@ ErrHandler:
     ''' The Finally block clears the main window even when closing the recordset or connection
     ''' fails.
     ''' </summary>
-    Private Sub OnCloseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnCloseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles thirdButton.Click
 
         Try
 
@@ -375,78 +375,78 @@ ErrHandler:
 
     End Sub
 
-    Private Sub OnNextClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnNextClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles seventhButton.Click
 
         LoadRecordsByTypeC()
 
     End Sub
 
-    Private Sub OnReloadData(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnReloadData(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ninthButton.Click
 
         LoadRecordsByTypeB()
 
     End Sub
 
-    Private Sub OnFirstClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnFirstClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tenthButton.Click
 
         LoadRecordsByTypeD()
 
     End Sub
 
-    Private Sub OnFirstButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnFirstButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles eleventhButton.Click
 
         LoadRecordsByTypeJ()
 
     End Sub
 
-    Private Sub OnRefreshClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnRefreshClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles twelfthButton.Click
 
         LoadRecordsByTypeI()
 
     End Sub
 
-    Private Sub OnUpdateClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnUpdateClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles eighthButton.Click
 
         LoadDefaultRecords()
 
     End Sub
 
-    Private Sub OnDeleteClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnDeleteClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles thirteenthButton.Click
 
         LoadRecordsByTypeE()
 
     End Sub
 
-    Private Sub OnNextButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnNextButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fourteenthButton.Click
 
         LoadRecordsByTypeH()
 
     End Sub
 
-    Private Sub OnFileOpenClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnFileOpenClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fifteenthButton.Click
 
         LoadRecordsByTypeK()
 
     End Sub
 
-    Private Sub OnDeleteButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnDeleteButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles sixthButton.Click
 
         DeleteCurrentRecord()
 
     End Sub
 
-    Private Sub OnLastClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnLastClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles sixteenthButton.Click
         LoadRecordsByTypeF()
     End Sub
 
-    Private Sub OnFormClosedClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnFormClosedClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles seventeenthButton.Click
         LoadRecordsByTypeG()
     End Sub
 
-    Private Sub OnBlankEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnBlankEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles headerPanel.Click
 
     End Sub
-    Private Sub OnEmptyAction(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnEmptyAction(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles footerPanel.Click
 
     End Sub
 End Class

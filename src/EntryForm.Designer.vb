@@ -5,61 +5,61 @@ Partial Friend NotInheritable Class EntryForm
     'Exigido pelo Windows Form Designer
     Private _components As System.ComponentModel.IContainer
     Public HintTip As ToolTip
-    Public WithEvents textBox01 As TextBox
-    Public WithEvents textBox02 As TextBox
-    Public WithEvents textBox03 As TextBox
-    Public WithEvents textBox04 As TextBox
-    Public WithEvents textBox05 As TextBox
-    Public WithEvents textBox06 As TextBox
-    Public WithEvents textBox07 As TextBox
-    Public WithEvents textBox08 As TextBox
-    Public WithEvents textBox09 As TextBox
-    Public WithEvents textBox10 As TextBox
-    Public WithEvents textBox11 As TextBox
-    Public WithEvents textBox12 As TextBox
-    Public WithEvents textBox13 As TextBox
-    Public WithEvents textBox14 As TextBox
-    Public WithEvents textBox15 As TextBox
-    Public WithEvents textBox16 As TextBox
-    Public WithEvents textBox17 As TextBox
-    Public WithEvents textBox18 As TextBox
-    Public WithEvents textBox19 As TextBox
-    Public WithEvents textBox20 As TextBox
-    Public WithEvents textBox21 As TextBox
-    Public WithEvents textBox22 As TextBox
-    Public WithEvents textBox23 As TextBox
-    Public WithEvents comboBox01 As ComboBox
-    Public WithEvents textBox24 As TextBox
-    Public WithEvents textBox25 As TextBox
-    Public WithEvents textBox26 As TextBox
-    Public WithEvents textBox27 As TextBox
-    Public WithEvents comboBox02 As ComboBox
-    Public WithEvents label01 As Label
-    Public WithEvents label02 As Label
-    Public WithEvents label03 As Label
-    Public WithEvents label04 As Label
-    Public WithEvents label05 As Label
-    Public WithEvents label06 As Label
-    Public WithEvents label07 As Label
-    Public WithEvents label08 As Label
-    Public WithEvents label09 As Label
-    Public WithEvents label10 As Label
-    Public WithEvents label11 As Label
-    Public WithEvents label12 As Label
-    Friend WithEvents label13 As Label
-    Friend WithEvents label14 As Label
-    Friend WithEvents label15 As Label
-    Friend WithEvents label16 As Label
-    Friend WithEvents label17 As Label
-    Friend WithEvents label18 As Label
-    Friend WithEvents label19 As Label
-    Friend WithEvents label20 As Label
-    Friend WithEvents label21 As Label
-    Friend WithEvents label22 As Label
-    Friend WithEvents label23 As Label
-    Friend WithEvents label24 As Label
-    Friend WithEvents label25 As Label
-    Friend WithEvents label26 As Label
+    Public WithEvents Slot01 As TextBox
+    Public WithEvents Slot02 As TextBox
+    Public WithEvents Slot03 As TextBox
+    Public WithEvents Slot04 As TextBox
+    Public WithEvents Slot05 As TextBox
+    Public WithEvents Slot06 As TextBox
+    Public WithEvents Slot07 As TextBox
+    Public WithEvents Slot08 As TextBox
+    Public WithEvents Slot09 As TextBox
+    Public WithEvents Slot10 As TextBox
+    Public WithEvents Slot11 As TextBox
+    Public WithEvents Slot12 As TextBox
+    Public WithEvents Slot13 As TextBox
+    Public WithEvents Slot14 As TextBox
+    Public WithEvents Slot15 As TextBox
+    Public WithEvents Slot16 As TextBox
+    Public WithEvents Slot17 As TextBox
+    Public WithEvents Slot18 As TextBox
+    Public WithEvents Slot19 As TextBox
+    Public WithEvents Slot20 As TextBox
+    Public WithEvents Slot21 As TextBox
+    Public WithEvents Slot22 As TextBox
+    Public WithEvents Slot23 As TextBox
+    Public WithEvents Slot24 As ComboBox
+    Public WithEvents Slot25 As TextBox
+    Public WithEvents Slot26 As TextBox
+    Public WithEvents Slot27 As TextBox
+    Public WithEvents Slot28 As TextBox
+    Public WithEvents Slot29 As ComboBox
+    Public WithEvents Slot30 As Label
+    Public WithEvents Slot31 As Label
+    Public WithEvents Slot32 As Label
+    Public WithEvents Slot33 As Label
+    Public WithEvents Slot34 As Label
+    Public WithEvents Slot35 As Label
+    Public WithEvents Slot36 As Label
+    Public WithEvents Slot37 As Label
+    Public WithEvents Slot38 As Label
+    Public WithEvents Slot39 As Label
+    Public WithEvents Slot40 As Label
+    Public WithEvents Slot41 As Label
+    Friend WithEvents Slot42 As Label
+    Friend WithEvents Slot43 As Label
+    Friend WithEvents Slot44 As Label
+    Friend WithEvents Slot45 As Label
+    Friend WithEvents Slot46 As Label
+    Friend WithEvents Slot47 As Label
+    Friend WithEvents Slot48 As Label
+    Friend WithEvents Slot49 As Label
+    Friend WithEvents Slot50 As Label
+    Friend WithEvents Slot51 As Label
+    Friend WithEvents Slot52 As Label
+    Friend WithEvents Slot53 As Label
+    Friend WithEvents Slot54 As Label
+    Friend WithEvents Slot55 As Label
     Friend WithEvents panel01 As Panel
     Friend WithEvents button01 As Button
     Friend WithEvents button02 As Button
@@ -98,7 +98,6 @@ Partial Friend NotInheritable Class EntryForm
     Friend WithEvents recordset As ADODB.Recordset
     Friend WithEvents auxRecordset As ADODB.Recordset
 
-    Private Declare Ansi Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Public Sub New()

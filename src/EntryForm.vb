@@ -36,10 +36,10 @@ Partial Friend NotInheritable Class EntryForm
     Public WithEvents notesTextBox As System.Windows.Forms.TextBox
     Friend WithEvents footerPanel As System.Windows.Forms.Panel
     Public WithEvents dbConnection As ADODB.Connection
-    Public WithEvents recordset2 As ADODB.Recordset
+    Public WithEvents recordset2 As New ADODB.Recordset
     Public WithEvents secondRecordset As ADODB.Recordset
 
-    Private Sub MoveToFirstRecord(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MoveToFirstRecord(ByVal sender As Object, ByVal e As System.EventArgs) Handles Slot24.SelectedIndexChanged
         ' Closing first is required because ADO will not reopen a recordset that is still open.
         ' This handler therefore assumes a load has already opened it.
         recordset2.Close()
@@ -69,7 +69,7 @@ Partial Friend NotInheritable Class EntryForm
         LoadRecord()
 
     End Sub
-    Private Sub LookupRecordByKey(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LookupRecordByKey(ByVal sender As Object, ByVal e As System.EventArgs) Handles Slot29.SelectedIndexChanged
         My.Forms.Hor.StatusLabel.Text = "Tomo Label3 [  " + Slot29.Text
 
 
@@ -143,7 +143,7 @@ Partial Friend NotInheritable Class EntryForm
                 ' The database file is expected next to the executable. The Jet 4.0 provider
                 ' exists only as 32-bit, so the process must run as x86.
                 dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
-                recordset2.Open("Select * from Prod_Liquid Where LFechaInsert = Cast(GetDate() As Date) Order By LCodLiq ")
+                recordset2.Open("Select * from Prod_Liquid Where LFechaInsert = Cast(GetDate() As Date) Order By LCodLiq ", dbConnection)
                 ' An empty day is flagged here. The branch below then also clears the position
                 ' label.
                 If recordset2.EOF And recordset2.BOF Then
@@ -189,7 +189,7 @@ Partial Friend NotInheritable Class EntryForm
             If My.Forms.Hor.esta_dbf = True Then
                 dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
                 dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
-                recordset2.Open(ResourceStrings.GetString(136285602))
+                recordset2.Open(ResourceStrings.GetString(136285602), dbConnection)
                 If recordset2.EOF And recordset2.BOF Then
                     My.Forms.Hor.Label36.Text = "No Hay Items"
                 End If
@@ -230,7 +230,7 @@ Partial Friend NotInheritable Class EntryForm
             If My.Forms.Hor.esta_dbf = True Then
                 dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
                 dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
-                recordset2.Open(ResourceStrings.GetString(136285444))
+                recordset2.Open(ResourceStrings.GetString(136285444), dbConnection)
                 If recordset2.EOF And recordset2.BOF Then
                     My.Forms.Hor.Label36.Text = "No Hay Items"
                 End If
@@ -253,5 +253,140 @@ Partial Friend NotInheritable Class EntryForm
         Finally
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Loads the records of one category, by the steps of the loads above: the category field as
+    ''' LoadRecord reads it, the value sent as a parameter.
+    ''' </summary>
+    Private Sub LoadRecordsByCategory(ByVal category As String)
+        My.Forms.Hor.Label36.Text = String.Empty
+        Slot29.Text = " Nombre "
+        Slot24.Text = " A.Nombre "
+        Try
+            My.Forms.Hor.StatusLabel.Text = "Start Conexion MDB" + " accionar_Click "
+            If recordset2.State = 0 Then
+            Else
+                recordset2.Close() : ClearFields()
+            End If
+
+            If My.Forms.Hor.esta_dbf = True Then
+                dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+                dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
+                Dim cmd As New ADODB.Command
+                cmd.ActiveConnection = dbConnection
+                cmd.CommandText = "Select * from Prod_Liquid Where [" + ResourceStrings.GetString(136299259) + "] = ? Order By LCodLiq "
+                cmd.CommandType = ADODB.CommandTypeEnum.adCmdText
+                cmd.Parameters.Append(cmd.CreateParameter(ResourceStrings.GetString(136299259), ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(category)), category))
+                recordset2.Open(cmd)
+                If recordset2.EOF And recordset2.BOF Then
+                    My.Forms.Hor.Label36.Text = "No Hay Items"
+                End If
+                If Not recordset2.BOF Then
+                    My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
+                    recordset2.MoveFirst()
+                Else
+                    If recordset2.BOF And recordset2.EOF Then
+                        My.Forms.Hor.Label37.Text = String.Empty : My.Forms.Hor.Label36.Text = "No Items Recordset"
+                    End If
+                End If
+                LoadRecord()
+            End If
+        Catch ex As Exception
+            messageLabel.Text = "No Hay Data para Hoy"
+        End Try
+    End Sub
+
+    Private Sub LoadRecordsByTypeD()
+        LoadRecordsByCategory(ResourceStrings.GetString(136303547))
+    End Sub
+
+    Private Sub LoadRecordsByTypeE()
+        LoadRecordsByCategory(ResourceStrings.GetString(136306095))
+    End Sub
+
+    Private Sub LoadRecordsByTypeF()
+        LoadRecordsByCategory(ResourceStrings.GetString(136302967))
+    End Sub
+
+    Private Sub LoadRecordsByTypeG()
+        LoadRecordsByCategory(ResourceStrings.GetString(136303314))
+    End Sub
+
+    Private Sub LoadRecordsByTypeH()
+        LoadRecordsByCategory(ResourceStrings.GetString(136304250))
+    End Sub
+
+    Private Sub LoadRecordsByTypeI()
+        LoadRecordsByCategory(ResourceStrings.GetString(136304029))
+    End Sub
+
+    Private Sub LoadRecordsByTypeJ()
+        LoadRecordsByCategory(ResourceStrings.GetString(136299239))
+    End Sub
+
+    Private Sub LoadRecordsByTypeK()
+        LoadRecordsByCategory(ResourceStrings.GetString(136304478))
+    End Sub
+
+    ' The recordset and connection that the loads open.
+    Private Function GetRecordset() As ADODB.Recordset
+        Return recordset2
+    End Function
+
+    Private Sub SetRecordset(ByVal value As ADODB.Recordset)
+        recordset2 = value
+    End Sub
+
+    Private Function GetDbConnection() As ADODB.Connection
+        Return dbConnection
+    End Function
+
+    Private Sub SetDbConnection(ByVal value As ADODB.Connection)
+        dbConnection = value
+    End Sub
+
+    ' The boxes that LoadRecord and ClearFields name by their meaning.
+    Private Function GetProjectNoTextBox() As TextBox
+        Return notesTextBox
+    End Function
+
+    Private Function GetCountTextBox() As TextBox
+        Return countTextBox
+    End Function
+
+    Private Function GetCompanyNameTextBox() As TextBox
+        Return Slot03
+    End Function
+
+    Private Function GetYearTextBox() As TextBox
+        Return Slot10
+    End Function
+
+    Private Function GetSupplierAccountTextBox() As TextBox
+        Return Slot18
+    End Function
+
+    Private Function GetSearchTextBox() As TextBox
+        Return searchTextBox
+    End Function
+
+    Private Function GetKeyTextBox() As TextBox
+        Return keyTextBox
+    End Function
+
+    Private Function GetNameTextBox() As TextBox
+        Return nameTextBox
+    End Function
+
+    Private Function GetValueTextBox() As TextBox
+        Return valueTextBox
+    End Function
+
+    ' The label named "Label3": the employee number that the lookups send.
+    Private ReadOnly Property Label3 As Label
+        Get
+            Return Slot33
+        End Get
+    End Property
 
 End Class

@@ -6,21 +6,7 @@ Partial Friend NotInheritable Class MainForm5
     Private _components As System.ComponentModel.IContainer
 
     Public _toolTip As System.Windows.Forms.ToolTip
-    Public WithEvents _radioAuto As System.Windows.Forms.RadioButton
-    Public WithEvents _radioManual As System.Windows.Forms.RadioButton
-    Public WithEvents _startupGroup As System.Windows.Forms.GroupBox
-    Public WithEvents _serviceNameBox As System.Windows.Forms.TextBox
-    Public WithEvents _displayNameBox As System.Windows.Forms.TextBox
-    Public WithEvents _binaryPathBox As System.Windows.Forms.TextBox
-    Public WithEvents _accountBox As System.Windows.Forms.TextBox
     Public _openFileDialog As System.Windows.Forms.OpenFileDialog
-    Public WithEvents _nameLabel As System.Windows.Forms.Label
-    Public WithEvents _startupLabel As System.Windows.Forms.Label
-    Public WithEvents _pathLabel As System.Windows.Forms.Label
-    Public WithEvents _accountLabel As System.Windows.Forms.Label
-    Public WithEvents _passwordLabel As System.Windows.Forms.Label
-    Public WithEvents _descriptionLabel As System.Windows.Forms.Label
-    Public WithEvents _statusLabel As System.Windows.Forms.Label
     Friend WithEvents _actionPanel As System.Windows.Forms.Panel
     Friend WithEvents _applyButton As System.Windows.Forms.Button
     Friend WithEvents _lookupLabel As System.Windows.Forms.Label
@@ -63,7 +49,7 @@ Partial Friend NotInheritable Class MainForm5
 
     Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
     Private Declare Function CloseServiceHandle Lib "advapi32.dll" (ByVal hSCObject As Integer) As Integer
-    Private Declare Function QueryServiceStatus Lib "advapi32.dll" (ByVal hService As Integer, ByRef lpServiceStatus As q) As Integer
+    Private Declare Function QueryServiceStatus Lib "advapi32.dll" (ByVal hService As Integer, ByRef lpServiceStatus As ServiceStatus) As Integer
     Private Declare Function OpenService Lib "advapi32.dll" Alias "OpenServiceA" (ByVal hSCManager As Integer, ByVal lpServiceName As String, ByVal dwDesiredAccess As Integer) As Integer
     Private Declare Function OpenServiceManager Lib "advapi32.dll" Alias "OpenSCManagerA" (ByVal lpMachineName As String, ByVal lpDatabaseName As String, ByVal dwDesiredAccess As Integer) As Integer
     Private Declare Function QueryServiceConfig Lib "advapi32.dll" Alias "QueryServiceConfigA" (ByVal hService As Integer, ByRef lpServiceConfig As Byte, ByVal cbBufSize As Integer, ByRef pcbBytesNeeded As Integer) As Integer

@@ -1,0 +1,4 @@
+' Holds the database engine that DelimitedFieldWriter opens UserData.mdb through.
+Friend Module ApplicationLocator
+    Public ReadOnly Engine As Object = New WordApplication
+End Module

@@ -1,0 +1,22 @@
+' The small status window that EntryForm reports its loads to, shown inside the main window.
+Friend NotInheritable Class Hor
+    Inherits Form
+
+    Public ReadOnly StatusLabel As New Label With {.AutoSize = True, .Location = New Point(8, 8)}
+    Public ReadOnly Label36 As New Label With {.AutoSize = True, .Location = New Point(8, 32)}
+    Public ReadOnly Label37 As New Label With {.AutoSize = True, .Location = New Point(8, 56)}
+
+    Public Sub New()
+        ClientSize = New Size(360, 84)
+        Controls.AddRange(New Control() {StatusLabel, Label36, Label37})
+        MdiParent = AppContext.Forms.MainForm
+        Show()
+    End Sub
+
+    ' True when the database file is there: Cosmos_EC.mdb beside the exe.
+    Public ReadOnly Property esta_dbf As Boolean
+        Get
+            Return IO.File.Exists(IO.Path.Combine(AppContext.Application.Info.DirectoryPath, "Cosmos_EC.mdb"))
+        End Get
+    End Property
+End Class
