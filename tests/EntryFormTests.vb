@@ -1,0 +1,103 @@
+Public Class EntryFormTests
+    Inherits UiTest
+
+    Private ReadOnly _form As EntryForm = CType(OpenFromMenu("EntryForm"), EntryForm)
+
+    Private Shared ReadOnly Property PositionLabel As Label
+        Get
+            Return AppContext.Forms.MainForm.GetPositionLabel()
+        End Get
+    End Property
+
+    ' The first category's load (its button has no caption) over the sample rows 1 to 3.
+    Private Sub LoadFirstCategory()
+        _form.tenthButton.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub TheLoadOnOpenRunsItsHiddenStatementAndShowsItsMessage()
+        Assert.Equal("No Hay Data para Hoy", _form.messageLabel.Text)
+        Assert.Same(AppContext.Forms.MainForm, _form.MdiParent)
+    End Sub
+
+    <Fact>
+    Public Sub ACategoryLoadShowsTheFirstRecordInItsBoxesAndItsPosition()
+        LoadFirstCategory()
+        Assert.Equal("Registro Nº 1 de un total de 3", My.Forms.Hor.Label37.Text)
+        Assert.Equal("136303547", _form.Slot25.Text)
+        Assert.Equal("A-1", _form.Slot05.Text)
+        Assert.Equal("9162-1", _form.Slot02.Text)
+        Assert.Equal("8005-1", _form.Slot03.Text)
+        Assert.Equal("", _form.Slot16.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ACategoryWithoutRowsShowsNoItems()
+        _form.seventeenthButton.PerformClick()
+        Assert.Equal("No Items Recordset", My.Forms.Hor.Label36.Text)
+        Assert.Equal("", _form.Slot02.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PreviousWrapsFromFirstToLastAndNextFromLastToFirst()
+        LoadFirstCategory()
+        _form.secondButton.PerformClick()
+        Assert.Equal("A-3", _form.Slot05.Text)
+        Assert.Equal("1362829473136282994" & "3", PositionLabel.Text)
+        _form.firstButton.PerformClick()
+        Assert.Equal("A-1", _form.Slot05.Text)
+        Assert.Equal("1362829471136282994" & "3", PositionLabel.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ALookupByPeriodAndEmployeeBringsTheMatchingRows()
+        LoadFirstCategory()
+        Assert.True(_form.FillComboFromQuery("Select Distinct LSPeriodo From Prod_Liquid Order By LSPeriodo", _form.Slot24, "LSPeriodo"))
+        Assert.Equal(2, _form.Slot24.Items.Count)
+        _form.Slot33.Text = "100"
+        AnswerMessageBoxes(DialogResult.OK)
+        _form.Slot24.SelectedIndex = 1
+        Assert.Equal("1362829472136282994" & "2", PositionLabel.Text)
+        Assert.Equal("A-3", _form.Slot05.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FillComboFromQueryGivesFalseOnABadQuery()
+        LoadFirstCategory()
+        _form.Slot29.Items.Add("old")
+        AnswerMessageBoxes(DialogResult.OK)
+        Assert.False(_form.FillComboFromQuery("Select Nothing From Nowhere", _form.Slot29, "LSPeriodo"))
+        Assert.Equal(0, _form.Slot29.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAnsweredYesRemovesTheRowFromTheFile()
+        LoadFirstCategory()
+        AnswerMessageBoxes(DialogResult.Yes, DialogResult.OK)
+        _form.sixthButton.PerformClick()
+        Assert.Equal(0L, QueryScalar("Cosmos_EC.mdb", "Select Count(*) From Prod_Liquid Where LCodLiq = 1"))
+        Assert.Equal("A-2", _form.Slot05.Text)
+        Assert.Equal("1362829471136282994" & "2", PositionLabel.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAnsweredNoKeepsTheRow()
+        LoadFirstCategory()
+        AnswerMessageBoxes(DialogResult.No)
+        _form.sixthButton.PerformClick()
+        Assert.Equal(1L, QueryScalar("Cosmos_EC.mdb", "Select Count(*) From Prod_Liquid Where LCodLiq = 1"))
+        Assert.Equal("A-1", _form.Slot05.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CancelClosesTheFormAndClearsTheMainWindowsLabels()
+        LoadFirstCategory()
+        AppContext.Forms.MainForm.GetStatusLabel().Text = "status"
+        AppContext.Forms.MainForm.GetTitleLabel().Text = "title"
+        _form.thirdButton.PerformClick()
+        Assert.Equal("", AppContext.Forms.MainForm.GetStatusLabel().Text)
+        Assert.Equal("", AppContext.Forms.MainForm.GetTitleLabel().Text)
+        Assert.Equal("", PositionLabel.Text)
+        Assert.True(_form.IsDisposed)
+    End Sub
+End Class
