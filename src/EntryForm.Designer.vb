@@ -104,6 +104,14 @@ Partial Friend NotInheritable Class EntryForm
         InitializeComponent()
         MdiParent = AppContext.Forms.MainForm
         AppContext.Forms.MainForm.Show()
+        ' Under Mono, sibling windows stack in the order their handles are made, which puts the
+        ' panel over the buttons that the layout places in front of it; once shown, they come
+        ' forward again.
+        AddHandler Shown, Sub()
+                              For Each b As Button In Controls.OfType(Of Button)().ToList()
+                                  b.BringToFront()
+                              Next
+                          End Sub
     End Sub
 
     'Form requer a substituição do método Dispose para limpar a lista de componentes.

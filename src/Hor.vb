@@ -1,4 +1,5 @@
-' The small status window that EntryForm reports its loads to, shown inside the main window.
+' The small status window that EntryForm reports its loads to. It stays over the main window, in
+' its lower right corner, so that it is seen beside the (maximized) entry screen.
 Friend NotInheritable Class Hor
     Inherits Form
 
@@ -9,7 +10,11 @@ Friend NotInheritable Class Hor
     Public Sub New()
         ClientSize = New Size(360, 84)
         Controls.AddRange(New Control() {StatusLabel, Label36, Label37})
-        MdiParent = AppContext.Forms.MainForm
+        FormBorderStyle = FormBorderStyle.FixedToolWindow
+        Dim main As MonitorForm = AppContext.Forms.MainForm
+        Owner = main
+        StartPosition = FormStartPosition.Manual
+        Location = New Point(main.Right - Width - 16, main.Bottom - Height - 72)
         Show()
     End Sub
 
