@@ -35,7 +35,7 @@ Friend NotInheritable Class MonitorForm
         AddScreen("OptionsForm4", Sub() My.Forms.OptionsForm4.Show())
         AddScreen("OptionsForm5", Sub() My.Forms.OptionsForm5.Show())
         AddScreen("OptionsForm6", Sub() My.Forms.OptionsForm6.Show())
-        AddScreen("OptionsForm7", Sub() My.Forms.OptionsForm7.Show())
+        AddScreen("MainForm2", Sub() My.Forms.MainForm2.Show())
         AddScreen("OptionsForm8", Sub() My.Forms.OptionsForm8.Show())
         AddScreen("OptionsForm9", Sub() My.Forms.OptionsForm9.Show())
         AddScreen("OptionsForm10", Sub() My.Forms.OptionsForm10.Show())

@@ -2,11 +2,13 @@ Public Class MainWindowTests
     Inherits UiTest
 
     <Fact>
-    Public Sub AMenuItemOpensItsScreenInsideOrBesideTheMainWindow()
-        Assert.Same(AppContext.Forms.MainForm, OpenFromMenu("OptionsForm4").MdiParent)
-        Dim tool As Form = OpenFromMenu("DatabaseToolForm")
-        Assert.True(tool.Visible)
-        Assert.Null(tool.MdiParent)
+    Public Sub EveryScreenOpensFromTheMenuInsideOrBesideTheMainWindow()
+        Dim screens As ToolStripMenuItem = CType(AppContext.Forms.MainForm.MainMenuStrip.Items(0), ToolStripMenuItem)
+        For Each name As String In screens.DropDownItems.Cast(Of ToolStripItem)().Select(Function(i) i.Text).ToList()
+            Assert.True(OpenFromMenu(name).Visible, name)
+        Next
+        Assert.Same(AppContext.Forms.MainForm, My.Forms.OptionsForm4.MdiParent)
+        Assert.Null(My.Forms.DatabaseToolForm.MdiParent)
     End Sub
 
     <Fact>

@@ -30,7 +30,7 @@ Public MustInherit Class UiTest
             items.Add(top)
             items.AddRange(top.DropDownItems.Cast(Of ToolStripItem)())
         Next
-        items.First(Function(i) i.Text.Replace("&", "") = itemText).PerformClick()
+        items.First(Function(i) Replace(i.Text, "&", "") = itemText).PerformClick()
         Return System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Last(Function(f) f.GetType().Name = itemText)
     End Function
 

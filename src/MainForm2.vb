@@ -1,7 +1,7 @@
-Partial Friend NotInheritable Class OptionsForm7
+Partial Friend NotInheritable Class MainForm2
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Panel As System.Windows.Forms.Panel
     Friend WithEvents Button1 As Button
     Public WithEvents Button2 As Button
     Public WithEvents Button3 As Button
@@ -59,4 +59,41 @@ Partial Friend NotInheritable Class OptionsForm7
     Public WithEvents ComboBox5 As ComboBox
     Public WithEvents Button4 As Button
     Public WithEvents Button5 As Button
+    Public WithEvents Button6 As System.Windows.Forms.Button
+    Public WithEvents Button7 As System.Windows.Forms.Button
+    Public WithEvents CheckBox31 As System.Windows.Forms.CheckBox
+    Public WithEvents CheckBox32 As System.Windows.Forms.CheckBox
+    Public WithEvents FirstOptionButton As System.Windows.Forms.RadioButton
+    Public WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Public WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Public WithEvents HintLabel As System.Windows.Forms.Label
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Public WithEvents NoteLabel As System.Windows.Forms.Label
+    Public WithEvents OptionsGroupBox As System.Windows.Forms.GroupBox
+    Public WithEvents ResultLabel As System.Windows.Forms.Label
+    Public WithEvents SecondOptionButton As System.Windows.Forms.RadioButton
+    Public WithEvents SourceGroupBox As System.Windows.Forms.GroupBox
+    Public WithEvents SourceLabel As System.Windows.Forms.Label
+    Public WithEvents SourceTextBox As System.Windows.Forms.TextBox
+    Public WithEvents StatusLabel As System.Windows.Forms.Label
+    Public WithEvents TargetTextBox As System.Windows.Forms.TextBox
+    Public WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Public WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Public WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Public WithEvents _dLicense_0 As System.Windows.Forms.Button
+    Public WithEvents txtRenewDayCount As System.Windows.Forms.TextBox
+    Public HelpToolTip As System.Windows.Forms.ToolTip
+    Public OpenFileDialog As System.Windows.Forms.OpenFileDialog
+    Private Components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 End Class
