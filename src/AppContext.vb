@@ -1,10 +1,6 @@
 ' The program's own name for My: the forms it serves and the running application.
 Friend Module AppContext
-    Public ReadOnly Property Forms As AppForms
-        Get
-            Return New AppForms
-        End Get
-    End Property
+    Public ReadOnly Forms As New AppForms
 
     Public ReadOnly Property Application As My.MyApplication
         Get

@@ -76,7 +76,6 @@ Namespace ADODB
     End Class
 
     Public Class Parameter
-        Public Name As String
         Public Value As Object
     End Class
 
@@ -95,7 +94,7 @@ Namespace ADODB
         Public ReadOnly Parameters As New Parameters
 
         Public Function CreateParameter(ByVal name As String, ByVal type As DataTypeEnum, ByVal direction As ParameterDirectionEnum, ByVal size As Integer, ByVal value As Object) As Parameter
-            Return New Parameter With {.Name = name, .Value = value}
+            Return New Parameter With {.Value = value}
         End Function
     End Class
 
