@@ -66,6 +66,12 @@ Namespace ADODB
             Return db
         End Function
 
+        ' The table a query reads from: the name after its first FROM, or Nothing.
+        Friend Shared Function BaseTable(ByVal sql As String) As String
+            Dim m As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(sql, "\bfrom\s+\[?(\w+)", Text.RegularExpressions.RegexOptions.IgnoreCase)
+            Return If(m.Success, m.Groups(1).Value, Nothing)
+        End Function
+
         Friend Shared Function AdoError(ByVal message As String, Optional ByVal inner As Exception = Nothing) As COMException
             Return New COMException(message, inner)
         End Function
@@ -192,8 +198,7 @@ Namespace ADODB
             Catch ex As SqliteException
                 Throw Connection.AdoError(ex.Message, ex)
             End Try
-            Dim m As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(sql, "\bfrom\s+\[?(\w+)", Text.RegularExpressions.RegexOptions.IgnoreCase)
-            _table = If(m.Success, m.Groups(1).Value, Nothing)
+            _table = Connection.BaseTable(sql)
             _position = 0
             _isOpen = True
         End Sub

@@ -20,7 +20,6 @@ Public Class SourceDocument
 
     ' Runs the query to learn its columns and base table; the rows themselves are not read.
     Public Function OpenRecordset(ByVal sql As String) As DocumentVariables
-        Dim m As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(sql, "\bfrom\s+\[?(\w+)", Text.RegularExpressions.RegexOptions.IgnoreCase)
         Dim columns As New List(Of String)
         Try
             Using cmd As SqliteCommand = _db.CreateCommand()
@@ -34,7 +33,7 @@ Public Class SourceDocument
         Catch ex As SqliteException
             Throw New COMException(ex.Message, ex)
         End Try
-        Return New DocumentVariables(_db, m.Groups(1).Value, columns)
+        Return New DocumentVariables(_db, ADODB.Connection.BaseTable(sql), columns)
     End Function
 
     Public Sub Close()
