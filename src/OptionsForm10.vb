@@ -172,4 +172,111 @@ Partial Friend NotInheritable Class OptionsForm10
         MyBase.Dispose(Disposing)
     End Sub
 
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me._components = New System.ComponentModel.Container
+        Me.HelpToolTips = New ToolTip(Me._components)
+        Me._serviceNameBox = New TextBox With {.Name = "_serviceNameBox", .Location = New Point(12, 12), .Size = New Size(130, 22)}
+        Me._serviceNameLabel = New Label With {.Name = "_serviceNameLabel", .Text = "_serviceNameLabel", .Location = New Point(164, 12), .Size = New Size(130, 22)}
+        Me._serviceGroup = New GroupBox With {.Name = "_serviceGroup", .Text = "_serviceGroup", .Location = New Point(316, 12), .Size = New Size(146, 98)}
+        Me._autoStartRadio = New RadioButton With {.Name = "_autoStartRadio", .Text = "_autoStartRadio", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me._manualStartRadio = New RadioButton With {.Name = "_manualStartRadio", .Text = "_manualStartRadio", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me._disabledStartRadio = New RadioButton With {.Name = "_disabledStartRadio", .Text = "_disabledStartRadio", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me._statusGroup = New GroupBox With {.Name = "_statusGroup", .Text = "_statusGroup", .Location = New Point(468, 12), .Size = New Size(146, 146)}
+        Me._statusBox = New TextBox With {.Name = "_statusBox", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me._statusLabel = New Label With {.Name = "_statusLabel", .Text = "_statusLabel", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me._statusTitleLabel = New Label With {.Name = "_statusTitleLabel", .Text = "_statusTitleLabel", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me._pathLabel = New Label With {.Name = "_pathLabel", .Text = "_pathLabel", .Location = New Point(8, 92), .Size = New Size(130, 22)}
+        Me._accountLabel = New Label With {.Name = "_accountLabel", .Text = "_accountLabel", .Location = New Point(8, 116), .Size = New Size(130, 22)}
+        Me._buttonPanel = New Panel With {.Name = "_buttonPanel", .Location = New Point(620, 12), .Size = New Size(146, 110)}
+        Me._queryButton = New Button With {.Name = "_queryButton", .Text = "_queryButton", .Location = New Point(8, 8), .Size = New Size(130, 22)}
+        Me._startButton = New Button With {.Name = "_startButton", .Text = "_startButton", .Location = New Point(8, 32), .Size = New Size(130, 22)}
+        Me._stopButton = New Button With {.Name = "_stopButton", .Text = "_stopButton", .Location = New Point(8, 56), .Size = New Size(130, 22)}
+        Me._allowInteractCheck = New CheckBox With {.Name = "_allowInteractCheck", .Text = "_allowInteractCheck", .Location = New Point(8, 80), .Size = New Size(130, 22)}
+        Me._interactGroup = New GroupBox With {.Name = "_interactGroup", .Text = "_interactGroup", .Location = New Point(12, 40), .Size = New Size(282, 170)}
+        Me._acceptStopCheck = New CheckBox With {.Name = "_acceptStopCheck", .Text = "_acceptStopCheck", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me._acceptPauseCheck = New CheckBox With {.Name = "_acceptPauseCheck", .Text = "_acceptPauseCheck", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me._acceptShutdownCheck = New CheckBox With {.Name = "_acceptShutdownCheck", .Text = "_acceptShutdownCheck", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me._acceptNetBindCheck = New CheckBox With {.Name = "_acceptNetBindCheck", .Text = "_acceptNetBindCheck", .Location = New Point(8, 92), .Size = New Size(130, 22)}
+        Me._acceptParamChangeCheck = New CheckBox With {.Name = "_acceptParamChangeCheck", .Text = "_acceptParamChangeCheck", .Location = New Point(8, 116), .Size = New Size(130, 22)}
+        Me._acceptPowerCheck = New CheckBox With {.Name = "_acceptPowerCheck", .Text = "_acceptPowerCheck", .Location = New Point(8, 140), .Size = New Size(130, 22)}
+        Me._acceptSessionCheck = New CheckBox With {.Name = "_acceptSessionCheck", .Text = "_acceptSessionCheck", .Location = New Point(144, 20), .Size = New Size(130, 22)}
+        Me._controlsGroup = New GroupBox With {.Name = "_controlsGroup", .Text = "_controlsGroup", .Location = New Point(620, 128), .Size = New Size(282, 170)}
+        Me._ctrlStopCheck = New CheckBox With {.Name = "_ctrlStopCheck", .Text = "_ctrlStopCheck", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me._ctrlPauseCheck = New CheckBox With {.Name = "_ctrlPauseCheck", .Text = "_ctrlPauseCheck", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me._ctrlContinueCheck = New CheckBox With {.Name = "_ctrlContinueCheck", .Text = "_ctrlContinueCheck", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me._ctrlShutdownCheck = New CheckBox With {.Name = "_ctrlShutdownCheck", .Text = "_ctrlShutdownCheck", .Location = New Point(8, 92), .Size = New Size(130, 22)}
+        Me._ctrlParamChangeCheck = New CheckBox With {.Name = "_ctrlParamChangeCheck", .Text = "_ctrlParamChangeCheck", .Location = New Point(8, 116), .Size = New Size(130, 22)}
+        Me._ctrlNetBindCheck = New CheckBox With {.Name = "_ctrlNetBindCheck", .Text = "_ctrlNetBindCheck", .Location = New Point(8, 140), .Size = New Size(130, 22)}
+        Me._ctrlHardwareCheck = New CheckBox With {.Name = "_ctrlHardwareCheck", .Text = "_ctrlHardwareCheck", .Location = New Point(144, 20), .Size = New Size(130, 22)}
+        Me._ctrlPowerCheck = New CheckBox With {.Name = "_ctrlPowerCheck", .Text = "_ctrlPowerCheck", .Location = New Point(144, 44), .Size = New Size(130, 22)}
+        Me._ctrlSessionCheck = New CheckBox With {.Name = "_ctrlSessionCheck", .Text = "_ctrlSessionCheck", .Location = New Point(144, 68), .Size = New Size(130, 22)}
+        Me._ctrlPreshutdownCheck = New CheckBox With {.Name = "_ctrlPreshutdownCheck", .Text = "_ctrlPreshutdownCheck", .Location = New Point(144, 92), .Size = New Size(130, 22)}
+        Me._ctrlTriggerCheck = New CheckBox With {.Name = "_ctrlTriggerCheck", .Text = "_ctrlTriggerCheck", .Location = New Point(144, 116), .Size = New Size(130, 22)}
+        Me._ctrlFileChangeCheck = New CheckBox With {.Name = "_ctrlFileChangeCheck", .Text = "_ctrlFileChangeCheck", .Location = New Point(144, 140), .Size = New Size(130, 22)}
+        Me._typeGroup = New GroupBox With {.Name = "_typeGroup", .Text = "_typeGroup", .Location = New Point(316, 116), .Size = New Size(146, 122)}
+        Me._typeOwnProcCheck = New CheckBox With {.Name = "_typeOwnProcCheck", .Text = "_typeOwnProcCheck", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me._typeShareProcCheck = New CheckBox With {.Name = "_typeShareProcCheck", .Text = "_typeShareProcCheck", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me._typeInteractiveCheck = New CheckBox With {.Name = "_typeInteractiveCheck", .Text = "_typeInteractiveCheck", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me._typeFileSystemCheck = New CheckBox With {.Name = "_typeFileSystemCheck", .Text = "_typeFileSystemCheck", .Location = New Point(8, 92), .Size = New Size(130, 22)}
+        Me._errorGroup = New GroupBox With {.Name = "_errorGroup", .Text = "_errorGroup", .Location = New Point(468, 164), .Size = New Size(146, 98)}
+        Me._errorIgnoreCheck = New CheckBox With {.Name = "_errorIgnoreCheck", .Text = "_errorIgnoreCheck", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me._errorNormalCheck = New CheckBox With {.Name = "_errorNormalCheck", .Text = "_errorNormalCheck", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me._errorSevereCheck = New CheckBox With {.Name = "_errorSevereCheck", .Text = "_errorSevereCheck", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me._tagGroup = New GroupBox With {.Name = "_tagGroup", .Text = "_tagGroup", .Location = New Point(12, 216), .Size = New Size(146, 98)}
+        Me._tagNoneCheck = New CheckBox With {.Name = "_tagNoneCheck", .Text = "_tagNoneCheck", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me._tagOneCheck = New CheckBox With {.Name = "_tagOneCheck", .Text = "_tagOneCheck", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me._tagAllCheck = New CheckBox With {.Name = "_tagAllCheck", .Text = "_tagAllCheck", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me._binaryGroup = New GroupBox With {.Name = "_binaryGroup", .Text = "_binaryGroup", .Location = New Point(164, 244), .Size = New Size(282, 170)}
+        Me._binaryPathBox = New TextBox With {.Name = "_binaryPathBox", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me._dependenciesBox = New TextBox With {.Name = "_dependenciesBox", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me._accountNameBox = New TextBox With {.Name = "_accountNameBox", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me._displayNameBox = New TextBox With {.Name = "_displayNameBox", .Location = New Point(8, 92), .Size = New Size(130, 22)}
+        Me._descriptionBox = New TextBox With {.Name = "_descriptionBox", .Location = New Point(8, 116), .Size = New Size(130, 22)}
+        Me._binaryPathLabel = New Label With {.Name = "_binaryPathLabel", .Text = "_binaryPathLabel", .Location = New Point(8, 140), .Size = New Size(130, 22)}
+        Me._dependenciesLabel = New Label With {.Name = "_dependenciesLabel", .Text = "_dependenciesLabel", .Location = New Point(144, 20), .Size = New Size(130, 22)}
+        Me._accountNameLabel = New Label With {.Name = "_accountNameLabel", .Text = "_accountNameLabel", .Location = New Point(144, 44), .Size = New Size(130, 22)}
+        Me._displayNameLabel = New Label With {.Name = "_displayNameLabel", .Text = "_displayNameLabel", .Location = New Point(144, 68), .Size = New Size(130, 22)}
+        Me._descriptionLabel = New Label With {.Name = "_descriptionLabel", .Text = "_descriptionLabel", .Location = New Point(144, 92), .Size = New Size(130, 22)}
+        Me._startupGroup = New GroupBox With {.Name = "_startupGroup", .Text = "_startupGroup", .Location = New Point(468, 304), .Size = New Size(418, 170)}
+        Me._startTypeCombo = New ComboBox With {.Name = "_startTypeCombo", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me._errorControlCombo = New ComboBox With {.Name = "_errorControlCombo", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me._loadGroupCombo = New ComboBox With {.Name = "_loadGroupCombo", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me._serviceTypeCombo = New ComboBox With {.Name = "_serviceTypeCombo", .Location = New Point(8, 92), .Size = New Size(130, 22)}
+        Me._stateCombo = New ComboBox With {.Name = "_stateCombo", .Location = New Point(8, 116), .Size = New Size(130, 22)}
+        Me._applyButton = New Button With {.Name = "_applyButton", .Text = "_applyButton", .Location = New Point(8, 140), .Size = New Size(130, 22)}
+        Me._refreshButton = New Button With {.Name = "_refreshButton", .Text = "_refreshButton", .Location = New Point(144, 20), .Size = New Size(130, 22)}
+        Me._closeButton = New Button With {.Name = "_closeButton", .Text = "_closeButton", .Location = New Point(144, 44), .Size = New Size(130, 22)}
+        Me._browseButton = New Button With {.Name = "_browseButton", .Text = "_browseButton", .Location = New Point(144, 68), .Size = New Size(130, 22)}
+        Me._typeLabel = New Label With {.Name = "_typeLabel", .Text = "_typeLabel", .Location = New Point(144, 92), .Size = New Size(130, 22)}
+        Me._errorLabel = New Label With {.Name = "_errorLabel", .Text = "_errorLabel", .Location = New Point(144, 116), .Size = New Size(130, 22)}
+        Me._startLabel = New Label With {.Name = "_startLabel", .Text = "_startLabel", .Location = New Point(144, 140), .Size = New Size(130, 22)}
+        Me._groupLabel = New Label With {.Name = "_groupLabel", .Text = "_groupLabel", .Location = New Point(280, 20), .Size = New Size(130, 22)}
+        Me._tagLabel = New Label With {.Name = "_tagLabel", .Text = "_tagLabel", .Location = New Point(280, 44), .Size = New Size(130, 22)}
+        Me._triggerGroup = New GroupBox With {.Name = "_triggerGroup", .Text = "_triggerGroup", .Location = New Point(12, 320), .Size = New Size(146, 74)}
+        Me._triggerCheck = New CheckBox With {.Name = "_triggerCheck", .Text = "_triggerCheck", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me._triggerStopCheck = New CheckBox With {.Name = "_triggerStopCheck", .Text = "_triggerStopCheck", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me._recoveryGroup = New GroupBox With {.Name = "_recoveryGroup", .Text = "_recoveryGroup", .Location = New Point(12, 400), .Size = New Size(146, 170)}
+        Me._failCountBox = New TextBox With {.Name = "_failCountBox", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me._resetPeriodBox = New TextBox With {.Name = "_resetPeriodBox", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me._rebootMessageBox = New TextBox With {.Name = "_rebootMessageBox", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me._failCountLabel = New Label With {.Name = "_failCountLabel", .Text = "_failCountLabel", .Location = New Point(8, 92), .Size = New Size(130, 22)}
+        Me._resetPeriodLabel = New Label With {.Name = "_resetPeriodLabel", .Text = "_resetPeriodLabel", .Location = New Point(8, 116), .Size = New Size(130, 22)}
+        Me._rebootMessageLabel = New Label With {.Name = "_rebootMessageLabel", .Text = "_rebootMessageLabel", .Location = New Point(8, 140), .Size = New Size(130, 22)}
+        Me._serviceGroup.Controls.AddRange(New Control() {Me._autoStartRadio, Me._manualStartRadio, Me._disabledStartRadio})
+        Me._statusGroup.Controls.AddRange(New Control() {Me._statusBox, Me._statusLabel, Me._statusTitleLabel, Me._pathLabel, Me._accountLabel})
+        Me._buttonPanel.Controls.AddRange(New Control() {Me._queryButton, Me._startButton, Me._stopButton, Me._allowInteractCheck})
+        Me._interactGroup.Controls.AddRange(New Control() {Me._acceptStopCheck, Me._acceptPauseCheck, Me._acceptShutdownCheck, Me._acceptNetBindCheck, Me._acceptParamChangeCheck, Me._acceptPowerCheck, Me._acceptSessionCheck})
+        Me._controlsGroup.Controls.AddRange(New Control() {Me._ctrlStopCheck, Me._ctrlPauseCheck, Me._ctrlContinueCheck, Me._ctrlShutdownCheck, Me._ctrlParamChangeCheck, Me._ctrlNetBindCheck, Me._ctrlHardwareCheck, Me._ctrlPowerCheck, Me._ctrlSessionCheck, Me._ctrlPreshutdownCheck, Me._ctrlTriggerCheck, Me._ctrlFileChangeCheck})
+        Me._typeGroup.Controls.AddRange(New Control() {Me._typeOwnProcCheck, Me._typeShareProcCheck, Me._typeInteractiveCheck, Me._typeFileSystemCheck})
+        Me._errorGroup.Controls.AddRange(New Control() {Me._errorIgnoreCheck, Me._errorNormalCheck, Me._errorSevereCheck})
+        Me._tagGroup.Controls.AddRange(New Control() {Me._tagNoneCheck, Me._tagOneCheck, Me._tagAllCheck})
+        Me._binaryGroup.Controls.AddRange(New Control() {Me._binaryPathBox, Me._dependenciesBox, Me._accountNameBox, Me._displayNameBox, Me._descriptionBox, Me._binaryPathLabel, Me._dependenciesLabel, Me._accountNameLabel, Me._displayNameLabel, Me._descriptionLabel})
+        Me._startupGroup.Controls.AddRange(New Control() {Me._startTypeCombo, Me._errorControlCombo, Me._loadGroupCombo, Me._serviceTypeCombo, Me._stateCombo, Me._applyButton, Me._refreshButton, Me._closeButton, Me._browseButton, Me._typeLabel, Me._errorLabel, Me._startLabel, Me._groupLabel, Me._tagLabel})
+        Me._triggerGroup.Controls.AddRange(New Control() {Me._triggerCheck, Me._triggerStopCheck})
+        Me._recoveryGroup.Controls.AddRange(New Control() {Me._failCountBox, Me._resetPeriodBox, Me._rebootMessageBox, Me._failCountLabel, Me._resetPeriodLabel, Me._rebootMessageLabel})
+        Me.Name = "OptionsForm10"
+        Me.Text = "OptionsForm10"
+        Me.ClientSize = New Size(914, 582)
+        Me.Controls.AddRange(New Control() {Me._serviceNameBox, Me._serviceNameLabel, Me._serviceGroup, Me._statusGroup, Me._buttonPanel, Me._interactGroup, Me._controlsGroup, Me._typeGroup, Me._errorGroup, Me._tagGroup, Me._binaryGroup, Me._startupGroup, Me._triggerGroup, Me._recoveryGroup})
+    End Sub
 End Class

@@ -200,4 +200,110 @@ Partial Friend NotInheritable Class OptionsForm4
         MyBase.Dispose(disposing)
     End Sub
 
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.HintToolTip = New ToolTip(Me.components)
+        Me.ServiceNameCombo = New ComboBox With {.Name = "ServiceNameCombo", .Location = New Point(12, 12), .Size = New Size(130, 22)}
+        Me.ServiceTypeCombo = New ComboBox With {.Name = "ServiceTypeCombo", .Location = New Point(164, 12), .Size = New Size(130, 22)}
+        Me.AutoStartCheck = New CheckBox With {.Name = "AutoStartCheck", .Text = "AutoStartCheck", .Location = New Point(316, 12), .Size = New Size(130, 22)}
+        Me.ServiceNameLabel = New Label With {.Name = "ServiceNameLabel", .Text = "ServiceNameLabel", .Location = New Point(468, 12), .Size = New Size(130, 22)}
+        Me.MachineLabel = New Label With {.Name = "MachineLabel", .Text = "MachineLabel", .Location = New Point(620, 12), .Size = New Size(130, 22)}
+        Me.ConnectionGroup = New GroupBox With {.Name = "ConnectionGroup", .Text = "ConnectionGroup", .Location = New Point(772, 12), .Size = New Size(146, 122)}
+        Me.MachineNameText = New TextBox With {.Name = "MachineNameText", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me.UserNameText = New TextBox With {.Name = "UserNameText", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me.BrowseButton = New Button With {.Name = "BrowseButton", .Text = "BrowseButton", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me.PasswordLabel = New Label With {.Name = "PasswordLabel", .Text = "PasswordLabel", .Location = New Point(8, 92), .Size = New Size(130, 22)}
+        Me.OptionsGroup = New GroupBox With {.Name = "OptionsGroup", .Text = "OptionsGroup", .Location = New Point(12, 40), .Size = New Size(146, 122)}
+        Me.PathText = New TextBox With {.Name = "PathText", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me.FileText = New TextBox With {.Name = "FileText", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me.FileLabel = New Label With {.Name = "FileLabel", .Text = "FileLabel", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me.PathLabel = New Label With {.Name = "PathLabel", .Text = "PathLabel", .Location = New Point(8, 92), .Size = New Size(130, 22)}
+        Me.PathGroup = New GroupBox With {.Name = "PathGroup", .Text = "PathGroup", .Location = New Point(164, 40), .Size = New Size(146, 146)}
+        Me.OutputText = New TextBox With {.Name = "OutputText", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me.SourceFileDialog = New OpenFileDialog
+        Me.OutputLabel = New Label With {.Name = "OutputLabel", .Text = "OutputLabel", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me.StatusLabel = New Label With {.Name = "StatusLabel", .Text = "StatusLabel", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me.TimeoutLabel = New Label With {.Name = "TimeoutLabel", .Text = "TimeoutLabel", .Location = New Point(8, 92), .Size = New Size(130, 22)}
+        Me.RetryLabel = New Label With {.Name = "RetryLabel", .Text = "RetryLabel", .Location = New Point(8, 116), .Size = New Size(130, 22)}
+        Me.ButtonPanel = New Panel With {.Name = "ButtonPanel", .Location = New Point(316, 40), .Size = New Size(146, 110)}
+        Me.OkButton = New Button With {.Name = "OkButton", .Text = "OkButton", .Location = New Point(8, 8), .Size = New Size(130, 22)}
+        Me.CancelDialogButton = New Button With {.Name = "CancelDialogButton", .Text = "CancelDialogButton", .Location = New Point(8, 32), .Size = New Size(130, 22)}
+        Me.ApplyButton = New Button With {.Name = "ApplyButton", .Text = "ApplyButton", .Location = New Point(8, 56), .Size = New Size(130, 22)}
+        Me.VerboseCheck = New CheckBox With {.Name = "VerboseCheck", .Text = "VerboseCheck", .Location = New Point(8, 80), .Size = New Size(130, 22)}
+        Me.FlagsGroup = New GroupBox With {.Name = "FlagsGroup", .Text = "FlagsGroup", .Location = New Point(468, 40), .Size = New Size(282, 170)}
+        Me.ReadFlag = New CheckBox With {.Name = "ReadFlag", .Text = "ReadFlag", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me.WriteFlag = New CheckBox With {.Name = "WriteFlag", .Text = "WriteFlag", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me.ExecuteFlag = New CheckBox With {.Name = "ExecuteFlag", .Text = "ExecuteFlag", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me.DependencyFlag = New CheckBox With {.Name = "DependencyFlag", .Text = "DependencyFlag", .Location = New Point(8, 92), .Size = New Size(130, 22)}
+        Me.RecoveryFlag = New CheckBox With {.Name = "RecoveryFlag", .Text = "RecoveryFlag", .Location = New Point(8, 116), .Size = New Size(130, 22)}
+        Me.DelayedFlag = New CheckBox With {.Name = "DelayedFlag", .Text = "DelayedFlag", .Location = New Point(8, 140), .Size = New Size(130, 22)}
+        Me.InteractiveFlag = New CheckBox With {.Name = "InteractiveFlag", .Text = "InteractiveFlag", .Location = New Point(144, 20), .Size = New Size(130, 22)}
+        Me.RecoveryGroup = New GroupBox With {.Name = "RecoveryGroup", .Text = "RecoveryGroup", .Location = New Point(12, 192), .Size = New Size(282, 170)}
+        Me.StartOnBootCheck = New CheckBox With {.Name = "StartOnBootCheck", .Text = "StartOnBootCheck", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me.StopOnExitCheck = New CheckBox With {.Name = "StopOnExitCheck", .Text = "StopOnExitCheck", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me.LogEnabledCheck = New CheckBox With {.Name = "LogEnabledCheck", .Text = "LogEnabledCheck", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me.TraceCheck = New CheckBox With {.Name = "TraceCheck", .Text = "TraceCheck", .Location = New Point(8, 92), .Size = New Size(130, 22)}
+        Me.RetryCheck = New CheckBox With {.Name = "RetryCheck", .Text = "RetryCheck", .Location = New Point(8, 116), .Size = New Size(130, 22)}
+        Me.NotifyCheck = New CheckBox With {.Name = "NotifyCheck", .Text = "NotifyCheck", .Location = New Point(8, 140), .Size = New Size(130, 22)}
+        Me.EncryptCheck = New CheckBox With {.Name = "EncryptCheck", .Text = "EncryptCheck", .Location = New Point(144, 20), .Size = New Size(130, 22)}
+        Me.CompressCheck = New CheckBox With {.Name = "CompressCheck", .Text = "CompressCheck", .Location = New Point(144, 44), .Size = New Size(130, 22)}
+        Me.BackupCheck = New CheckBox With {.Name = "BackupCheck", .Text = "BackupCheck", .Location = New Point(144, 68), .Size = New Size(130, 22)}
+        Me.HiddenCheck = New CheckBox With {.Name = "HiddenCheck", .Text = "HiddenCheck", .Location = New Point(144, 92), .Size = New Size(130, 22)}
+        Me.ReadOnlyCheck = New CheckBox With {.Name = "ReadOnlyCheck", .Text = "ReadOnlyCheck", .Location = New Point(144, 116), .Size = New Size(130, 22)}
+        Me.ArchiveCheck = New CheckBox With {.Name = "ArchiveCheck", .Text = "ArchiveCheck", .Location = New Point(144, 140), .Size = New Size(130, 22)}
+        Me.AuditGroup = New GroupBox With {.Name = "AuditGroup", .Text = "AuditGroup", .Location = New Point(772, 140), .Size = New Size(146, 98)}
+        Me.AuditReadCheck = New CheckBox With {.Name = "AuditReadCheck", .Text = "AuditReadCheck", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me.AuditWriteCheck = New CheckBox With {.Name = "AuditWriteCheck", .Text = "AuditWriteCheck", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me.AuditDeleteCheck = New CheckBox With {.Name = "AuditDeleteCheck", .Text = "AuditDeleteCheck", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me.AlertGroup = New GroupBox With {.Name = "AlertGroup", .Text = "AlertGroup", .Location = New Point(316, 156), .Size = New Size(146, 98)}
+        Me.AlertEmailCheck = New CheckBox With {.Name = "AlertEmailCheck", .Text = "AlertEmailCheck", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me.AlertSoundCheck = New CheckBox With {.Name = "AlertSoundCheck", .Text = "AlertSoundCheck", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me.AlertPopupCheck = New CheckBox With {.Name = "AlertPopupCheck", .Text = "AlertPopupCheck", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me.LogGroup = New GroupBox With {.Name = "LogGroup", .Text = "LogGroup", .Location = New Point(468, 216), .Size = New Size(146, 98)}
+        Me.LogInfoCheck = New CheckBox With {.Name = "LogInfoCheck", .Text = "LogInfoCheck", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me.LogWarnCheck = New CheckBox With {.Name = "LogWarnCheck", .Text = "LogWarnCheck", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me.LogErrorCheck = New CheckBox With {.Name = "LogErrorCheck", .Text = "LogErrorCheck", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me.LimitsGroup = New GroupBox With {.Name = "LimitsGroup", .Text = "LimitsGroup", .Location = New Point(620, 244), .Size = New Size(282, 170)}
+        Me.MaxSizeText = New TextBox With {.Name = "MaxSizeText", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me.MaxCountText = New TextBox With {.Name = "MaxCountText", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me.MinIntervalText = New TextBox With {.Name = "MinIntervalText", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me.MaxIntervalText = New TextBox With {.Name = "MaxIntervalText", .Location = New Point(8, 92), .Size = New Size(130, 22)}
+        Me.TimeoutText = New TextBox With {.Name = "TimeoutText", .Location = New Point(8, 116), .Size = New Size(130, 22)}
+        Me.MaxSizeLabel = New Label With {.Name = "MaxSizeLabel", .Text = "MaxSizeLabel", .Location = New Point(8, 140), .Size = New Size(130, 22)}
+        Me.MaxCountLabel = New Label With {.Name = "MaxCountLabel", .Text = "MaxCountLabel", .Location = New Point(144, 20), .Size = New Size(130, 22)}
+        Me.MinIntervalLabel = New Label With {.Name = "MinIntervalLabel", .Text = "MinIntervalLabel", .Location = New Point(144, 44), .Size = New Size(130, 22)}
+        Me.MaxIntervalLabel = New Label With {.Name = "MaxIntervalLabel", .Text = "MaxIntervalLabel", .Location = New Point(144, 68), .Size = New Size(130, 22)}
+        Me.TimeoutUnitLabel = New Label With {.Name = "TimeoutUnitLabel", .Text = "TimeoutUnitLabel", .Location = New Point(144, 92), .Size = New Size(130, 22)}
+        Me.ScheduleGroup = New GroupBox With {.Name = "ScheduleGroup", .Text = "ScheduleGroup", .Location = New Point(12, 368), .Size = New Size(418, 170)}
+        Me.DayCombo = New ComboBox With {.Name = "DayCombo", .Location = New Point(8, 20), .Size = New Size(130, 22)}
+        Me.HourCombo = New ComboBox With {.Name = "HourCombo", .Location = New Point(8, 44), .Size = New Size(130, 22)}
+        Me.MinuteCombo = New ComboBox With {.Name = "MinuteCombo", .Location = New Point(8, 68), .Size = New Size(130, 22)}
+        Me.MonthCombo = New ComboBox With {.Name = "MonthCombo", .Location = New Point(8, 92), .Size = New Size(130, 22)}
+        Me.YearCombo = New ComboBox With {.Name = "YearCombo", .Location = New Point(8, 116), .Size = New Size(130, 22)}
+        Me.SaveButton = New Button With {.Name = "SaveButton", .Text = "SaveButton", .Location = New Point(8, 140), .Size = New Size(130, 22)}
+        Me.ResetButton = New Button With {.Name = "ResetButton", .Text = "ResetButton", .Location = New Point(144, 20), .Size = New Size(130, 22)}
+        Me.TestButton = New Button With {.Name = "TestButton", .Text = "TestButton", .Location = New Point(144, 44), .Size = New Size(130, 22)}
+        Me.HelpDialogButton = New Button With {.Name = "HelpDialogButton", .Text = "HelpDialogButton", .Location = New Point(144, 68), .Size = New Size(130, 22)}
+        Me.DayLabel = New Label With {.Name = "DayLabel", .Text = "DayLabel", .Location = New Point(144, 92), .Size = New Size(130, 22)}
+        Me.HourLabel = New Label With {.Name = "HourLabel", .Text = "HourLabel", .Location = New Point(144, 116), .Size = New Size(130, 22)}
+        Me.MinuteLabel = New Label With {.Name = "MinuteLabel", .Text = "MinuteLabel", .Location = New Point(144, 140), .Size = New Size(130, 22)}
+        Me.MonthLabel = New Label With {.Name = "MonthLabel", .Text = "MonthLabel", .Location = New Point(280, 20), .Size = New Size(130, 22)}
+        Me.YearLabel = New Label With {.Name = "YearLabel", .Text = "YearLabel", .Location = New Point(280, 44), .Size = New Size(130, 22)}
+        Me.EnabledCheck = New CheckBox With {.Name = "EnabledCheck", .Text = "EnabledCheck", .Location = New Point(280, 68), .Size = New Size(130, 22)}
+        Me.ConnectionGroup.Controls.AddRange(New Control() {Me.MachineNameText, Me.UserNameText, Me.BrowseButton, Me.PasswordLabel})
+        Me.OptionsGroup.Controls.AddRange(New Control() {Me.PathText, Me.FileText, Me.FileLabel, Me.PathLabel})
+        Me.PathGroup.Controls.AddRange(New Control() {Me.OutputText, Me.OutputLabel, Me.StatusLabel, Me.TimeoutLabel, Me.RetryLabel})
+        Me.ButtonPanel.Controls.AddRange(New Control() {Me.OkButton, Me.CancelDialogButton, Me.ApplyButton, Me.VerboseCheck})
+        Me.FlagsGroup.Controls.AddRange(New Control() {Me.ReadFlag, Me.WriteFlag, Me.ExecuteFlag, Me.DependencyFlag, Me.RecoveryFlag, Me.DelayedFlag, Me.InteractiveFlag})
+        Me.RecoveryGroup.Controls.AddRange(New Control() {Me.StartOnBootCheck, Me.StopOnExitCheck, Me.LogEnabledCheck, Me.TraceCheck, Me.RetryCheck, Me.NotifyCheck, Me.EncryptCheck, Me.CompressCheck, Me.BackupCheck, Me.HiddenCheck, Me.ReadOnlyCheck, Me.ArchiveCheck})
+        Me.AuditGroup.Controls.AddRange(New Control() {Me.AuditReadCheck, Me.AuditWriteCheck, Me.AuditDeleteCheck})
+        Me.AlertGroup.Controls.AddRange(New Control() {Me.AlertEmailCheck, Me.AlertSoundCheck, Me.AlertPopupCheck})
+        Me.LogGroup.Controls.AddRange(New Control() {Me.LogInfoCheck, Me.LogWarnCheck, Me.LogErrorCheck})
+        Me.LimitsGroup.Controls.AddRange(New Control() {Me.MaxSizeText, Me.MaxCountText, Me.MinIntervalText, Me.MaxIntervalText, Me.TimeoutText, Me.MaxSizeLabel, Me.MaxCountLabel, Me.MinIntervalLabel, Me.MaxIntervalLabel, Me.TimeoutUnitLabel})
+        Me.ScheduleGroup.Controls.AddRange(New Control() {Me.DayCombo, Me.HourCombo, Me.MinuteCombo, Me.MonthCombo, Me.YearCombo, Me.SaveButton, Me.ResetButton, Me.TestButton, Me.HelpDialogButton, Me.DayLabel, Me.HourLabel, Me.MinuteLabel, Me.MonthLabel, Me.YearLabel, Me.EnabledCheck})
+        Me.Name = "OptionsForm4"
+        Me.Text = "OptionsForm4"
+        Me.ClientSize = New Size(930, 550)
+        Me.Controls.AddRange(New Control() {Me.ServiceNameCombo, Me.ServiceTypeCombo, Me.AutoStartCheck, Me.ServiceNameLabel, Me.MachineLabel, Me.ConnectionGroup, Me.OptionsGroup, Me.PathGroup, Me.ButtonPanel, Me.FlagsGroup, Me.RecoveryGroup, Me.AuditGroup, Me.AlertGroup, Me.LogGroup, Me.LimitsGroup, Me.ScheduleGroup})
+    End Sub
 End Class
