@@ -121,21 +121,13 @@ Partial Friend NotInheritable Class EntryForm
         recordset2.Open(cmd)
     End Sub
     Private Sub LoadDefaultRecords()
-        LoadRecords("Start Conexion MDB" + " accionar ", Sub() recordset2.Open("Select * from Prod_Liquid Where LFechaInsert = Cast(GetDate() As Date) Order By LCodLiq ", dbConnection), "No Items Recordset")
-    End Sub
-
-    ''' <summary>
-    ''' The steps of every load: openRecords opens recordset2 on dbConnection, and emptyText is
-    ''' what Label36 shows when nothing came back.
-    ''' </summary>
-    Private Sub LoadRecords(ByVal statusText As String, ByVal openRecords As Action, ByVal emptyText As String)
         My.Forms.Hor.Label36.Text = String.Empty
         ' Until the user edits them, these texts are what the lookup handlers send as the period
         ' parameter.
         Slot29.Text = " Nombre "
         Slot24.Text = " A.Nombre "
         Try
-            My.Forms.Hor.StatusLabel.Text = statusText
+            My.Forms.Hor.StatusLabel.Text = "Start Conexion MDB" + " accionar "
             ' A State of 0 means closed. Close is only called on an open recordset, because
             ' closing a closed one raises an error.
             If recordset2.State = 0 Then
@@ -151,8 +143,8 @@ Partial Friend NotInheritable Class EntryForm
                 ' The database file is expected next to the executable. The Jet 4.0 provider
                 ' exists only as 32-bit, so the process must run as x86.
                 dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
-                openRecords()
-                ' An empty result is flagged here. The branch below then also clears the position
+                recordset2.Open("Select * from Prod_Liquid Where LFechaInsert = Cast(GetDate() As Date) Order By LCodLiq ", dbConnection)
+                ' An empty day is flagged here. The branch below then also clears the position
                 ' label.
                 If recordset2.EOF And recordset2.BOF Then
                     My.Forms.Hor.Label36.Text = "No Hay Items"
@@ -164,7 +156,7 @@ Partial Friend NotInheritable Class EntryForm
                     recordset2.MoveFirst()
                 Else
                     If recordset2.BOF And recordset2.EOF Then
-                        My.Forms.Hor.Label37.Text = String.Empty : My.Forms.Hor.Label36.Text = emptyText
+                        My.Forms.Hor.Label37.Text = String.Empty : My.Forms.Hor.Label36.Text = "No Items Recordset"
                     End If
                 End If
                 LoadRecord()
@@ -184,30 +176,127 @@ Partial Friend NotInheritable Class EntryForm
     ''' Runs on the form's Load event, so this query is what fills the form when it opens.
     ''' </summary>
     Private Sub LoadRecordsByTypeB() Handles MyBase.Load
-        LoadRecords("Start Conexion MDB" + " accionar_Click ", Sub() recordset2.Open(ResourceStrings.GetString(136285602), dbConnection), "No Hay Items")
+        My.Forms.Hor.Label36.Text = String.Empty
+        Slot29.Text = " Nombre "
+        Slot24.Text = " A.Nombre "
+        Try
+            My.Forms.Hor.StatusLabel.Text = "Start Conexion MDB" + " accionar_Click "
+            If recordset2.State = 0 Then
+            Else
+                recordset2.Close() : ClearFields()
+            End If
+
+            If My.Forms.Hor.esta_dbf = True Then
+                dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+                dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
+                recordset2.Open(ResourceStrings.GetString(136285602), dbConnection)
+                If recordset2.EOF And recordset2.BOF Then
+                    My.Forms.Hor.Label36.Text = "No Hay Items"
+                End If
+                If Not recordset2.BOF Then
+                    ' El primer registro es lo primero que quiero visualizar en el
+                    ' Sub se Carga la bsq ya posicionada en el Primer Criterio
+                    My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
+                    recordset2.MoveFirst()
+                Else
+                    If recordset2.BOF And recordset2.EOF Then
+                        My.Forms.Hor.Label37.Text = String.Empty : My.Forms.Hor.Label36.Text = "No Hay Items"
+                    End If
+                End If
+                LoadRecord()
+            End If
+
+
+        Catch ex As Exception
+            messageLabel.Text = "No Hay Data para Hoy"
+        Finally
+        End Try
     End Sub
     ''' <summary>
     ''' Same sequence as the load above, with the status text and the statement taken from
     ''' ResourceStrings.
     ''' </summary>
     Private Sub LoadRecordsByTypeC()
-        LoadRecords(ResourceStrings.GetString(136285666), Sub() recordset2.Open(ResourceStrings.GetString(136285444), dbConnection), "No Items Recordset")
+        My.Forms.Hor.Label36.Text = String.Empty
+        Slot29.Text = " Nombre "
+        Slot24.Text = " A.Nombre "
+        Try
+            My.Forms.Hor.StatusLabel.Text = ResourceStrings.GetString(136285666)
+            If recordset2.State = 0 Then
+            Else
+                recordset2.Close() : ClearFields()
+            End If
+
+            If My.Forms.Hor.esta_dbf = True Then
+                dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+                dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
+                recordset2.Open(ResourceStrings.GetString(136285444), dbConnection)
+                If recordset2.EOF And recordset2.BOF Then
+                    My.Forms.Hor.Label36.Text = "No Hay Items"
+                End If
+                If Not recordset2.BOF Then
+                    ' El primer registro es lo primero que quiero visualizar en el
+                    ' Sub se Carga la bsq ya posicionada en el Primer Criterio
+                    My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
+                    recordset2.MoveFirst()
+                Else
+                    If recordset2.BOF And recordset2.EOF Then
+                        My.Forms.Hor.Label37.Text = String.Empty : My.Forms.Hor.Label36.Text = "No Items Recordset"
+                    End If
+                End If
+                LoadRecord()
+            End If
+
+
+        Catch ex As Exception
+            messageLabel.Text = "No Hay Data para Hoy"
+        Finally
+        End Try
     End Sub
 
     ''' <summary>
-    ''' Loads the records of one category, by the steps of the loads above: the category field as
-    ''' LoadRecord reads it, the value sent as a parameter.
+    ''' Loads the records of one category, by the same sequence as LoadRecordsByTypeB: the category
+    ''' field as LoadRecord reads it, the value sent as a parameter.
     ''' </summary>
     Private Sub LoadRecordsByCategory(ByVal category As String)
-        LoadRecords("Start Conexion MDB" + " accionar_Click ",
-                    Sub()
-                        Dim cmd As New ADODB.Command
-                        cmd.ActiveConnection = dbConnection
-                        cmd.CommandText = "Select * from Prod_Liquid Where [" + ResourceStrings.GetString(136299259) + "] = ? Order By LCodLiq "
-                        cmd.CommandType = ADODB.CommandTypeEnum.adCmdText
-                        cmd.Parameters.Append(cmd.CreateParameter(ResourceStrings.GetString(136299259), ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(category)), category))
-                        recordset2.Open(cmd)
-                    End Sub, "No Items Recordset")
+        My.Forms.Hor.Label36.Text = String.Empty
+        Slot29.Text = " Nombre "
+        Slot24.Text = " A.Nombre "
+        Try
+            My.Forms.Hor.StatusLabel.Text = "Start Conexion MDB" + " accionar_Click "
+            If recordset2.State = 0 Then
+            Else
+                recordset2.Close() : ClearFields()
+            End If
+
+            If My.Forms.Hor.esta_dbf = True Then
+                dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+                dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
+                Dim cmd As New ADODB.Command
+                cmd.ActiveConnection = dbConnection
+                cmd.CommandText = "Select * from Prod_Liquid Where [" + ResourceStrings.GetString(136299259) + "] = ? Order By LCodLiq "
+                cmd.CommandType = ADODB.CommandTypeEnum.adCmdText
+                cmd.Parameters.Append(cmd.CreateParameter(ResourceStrings.GetString(136299259), ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(category)), category))
+                recordset2.Open(cmd)
+                If recordset2.EOF And recordset2.BOF Then
+                    My.Forms.Hor.Label36.Text = "No Hay Items"
+                End If
+                If Not recordset2.BOF Then
+                    My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
+                    recordset2.MoveFirst()
+                Else
+                    If recordset2.BOF And recordset2.EOF Then
+                        My.Forms.Hor.Label37.Text = String.Empty : My.Forms.Hor.Label36.Text = "No Items Recordset"
+                    End If
+                End If
+                LoadRecord()
+            End If
+
+
+        Catch ex As Exception
+            messageLabel.Text = "No Hay Data para Hoy"
+        Finally
+        End Try
     End Sub
 
     Private Sub LoadRecordsByTypeD()
