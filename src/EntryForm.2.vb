@@ -253,8 +253,7 @@ Partial Friend NotInheritable Class EntryForm
             End If
 
             If GetRecordset().Fields(ResourceStrings.GetString(136299259)).Value = ResourceStrings.GetString(136296277) Then
-                ' This category keeps Slot21 and Slot09 from above. The Search and Key boxes are
-                ' not touched here.
+                ' This category keeps Slot21 and Slot09 from above.
                 Slot04().Text = String.Empty
                 Slot05().Text = String.Empty
                 Slot06().Text = String.Empty
@@ -272,6 +271,8 @@ Partial Friend NotInheritable Class EntryForm
                 Slot13().Text = String.Empty
                 Slot08().Text = String.Empty
                 GetYearTextBox().Text = String.Empty
+                GetSearchTextBox().Text = String.Empty
+                GetKeyTextBox().Text = String.Empty
                 GetNameTextBox().Text = GetRecordset().Fields(ResourceStrings.GetString(136311298)).Value & String.Empty
                 GetValueTextBox().Text = GetRecordset().Fields(ResourceStrings.GetString(136311682)).Value & String.Empty
 

@@ -8,8 +8,8 @@ Partial Friend NotInheritable Class EntryForm
 
     Private Sub DeleteCurrentRecord()
 
-        ' The handler covers the whole routine, so a failed delete or move closes the connection
-        ' and the form.
+        ' The handler covers the whole routine, so a failed delete or move is shown and then
+        ' closes the connection and the form.
         On Error GoTo ErrHandler
         ' DefaultButton2 makes No the default answer, so pressing Enter does not delete the
         ' record.
@@ -20,12 +20,12 @@ Partial Friend NotInheritable Class EntryForm
             ' before anything reads its fields.
             GetRecordset().MoveNext()
         End If
+        ' Deleting the last row leaves the cursor past the end, so it wraps back to the first
+        ' record, unless no record is left.
+        If GetRecordset().EOF = True And GetRecordset().BOF = False Then GetRecordset().MoveFirst()
         ' The label reads as prefix, position, separator and count, for example position 3 of 10
         ' records.
         AppContext.Forms.GetMainForm().GetPositionLabel().Text = ResourceStrings.GetString(136282947) & GetRecordset().AbsolutePosition & ResourceStrings.GetString(136282994) & GetRecordset().RecordCount
-        ' Deleting the last row leaves the cursor past the end, so it wraps back to the first
-        ' record.
-        If GetRecordset().EOF = True Then GetRecordset().MoveFirst()
         LoadRecord()
         ' BOF here means there is no current record left to show, so the fields are blanked
         ' instead.
@@ -35,6 +35,7 @@ Partial Friend NotInheritable Class EntryForm
         End If
         Exit Sub
 ErrHandler:
+        ShowError()
         CloseDatabase()
     End Sub
 
@@ -93,6 +94,7 @@ ErrHandler:
             ctlList.Items.Add(Results.Fields(ColumnName).Value) 'Use this line for ListBox or ComboBox
             Results.MoveNext()
         Loop
+        Results.Close()
 ExitPoint:
         Exit Function
 
@@ -126,6 +128,7 @@ ErrHandler:
             ctlList.Items.Add(Results.Fields(ColumnName).Value) 'Use this line for ListBox or ComboBox
             Results.MoveNext()
         Loop
+        Results.Close()
 ExitPoint:
         Exit Function
 
@@ -334,9 +337,11 @@ ErrHandler:
 
                 Nav_Flag = GetRecordset().BOF
 
-                Nav_Flag = GetRecordset().EOF
+                If Nav_Flag = False Then GetRecordset().MoveLast()
 
             End If
+
+            AppContext.Forms.GetMainForm().GetPositionLabel().Text = ResourceStrings.GetString(136282947) & GetRecordset().AbsolutePosition & ResourceStrings.GetString(136282994) & GetRecordset().RecordCount
 
             LoadRecord()
 

@@ -41,8 +41,8 @@ Partial Friend NotInheritable Class EntryForm
 
     Private Sub MoveToFirstRecord(ByVal sender As Object, ByVal e As System.EventArgs) Handles Slot24.SelectedIndexChanged
         ' Closing first is required because ADO will not reopen a recordset that is still open.
-        ' This handler therefore assumes a load has already opened it.
-        recordset2.Close()
+        ' A load that failed or did not run leaves it closed, and closing it again is an error.
+        If recordset2.State <> 0 Then recordset2.Close()
 
         MsgBox("Se ha Posicionado el puntero de Liquidaciones en " + Slot24.Text, MsgBoxStyle.Information)
 
@@ -61,6 +61,7 @@ Partial Friend NotInheritable Class EntryForm
         ' both true.
         If Not recordset2.BOF Then
             recordset2.MoveFirst()
+            AppContext.Forms.GetMainForm().GetPositionLabel().Text = ResourceStrings.GetString(136282947) & GetRecordset().AbsolutePosition & ResourceStrings.GetString(136282994) & GetRecordset().RecordCount
         Else
             If recordset2.BOF And recordset2.EOF Then
             End If
@@ -73,7 +74,7 @@ Partial Friend NotInheritable Class EntryForm
         My.Forms.Hor.StatusLabel.Text = "Tomo Label3 [  " + Slot29.Text
 
 
-        recordset2.Close()
+        If recordset2.State <> 0 Then recordset2.Close()
 
         MsgBox("Se ha Posicionado el puntero de Liquidaciones en " + Slot29.Text, MsgBoxStyle.Information)
 
@@ -89,10 +90,9 @@ Partial Friend NotInheritable Class EntryForm
         If Not recordset2.BOF Then
             ' El primer registro es lo primero que quiero visualizar en el
             ' Sub se Carga la bsq ya posicionada en el Primer Criterio
-            My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
-            ' The position text above is read before this move, so it shows where NavigateNext
-            ' left the cursor.
             recordset2.MoveFirst()
+            My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
+            AppContext.Forms.GetMainForm().GetPositionLabel().Text = ResourceStrings.GetString(136282947) & GetRecordset().AbsolutePosition & ResourceStrings.GetString(136282994) & GetRecordset().RecordCount
         Else
             ' Both flags true means the query returned no rows.
             If recordset2.BOF And recordset2.EOF Then
@@ -137,6 +137,7 @@ Partial Friend NotInheritable Class EntryForm
 
             ' When this flag is false, nothing is opened and recordset2 stays closed.
             If My.Forms.Hor.esta_dbf = True Then
+                If dbConnection IsNot Nothing AndAlso dbConnection.State <> 0 Then dbConnection.Close()
                 ' Set before Open so recordsets opened on this connection use a client-side
                 ' cursor.
                 dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
@@ -187,6 +188,7 @@ Partial Friend NotInheritable Class EntryForm
             End If
 
             If My.Forms.Hor.esta_dbf = True Then
+                If dbConnection IsNot Nothing AndAlso dbConnection.State <> 0 Then dbConnection.Close()
                 dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
                 dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
                 recordset2.Open(ResourceStrings.GetString(136285602), dbConnection)
@@ -228,6 +230,7 @@ Partial Friend NotInheritable Class EntryForm
             End If
 
             If My.Forms.Hor.esta_dbf = True Then
+                If dbConnection IsNot Nothing AndAlso dbConnection.State <> 0 Then dbConnection.Close()
                 dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
                 dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
                 recordset2.Open(ResourceStrings.GetString(136285444), dbConnection)
@@ -270,6 +273,7 @@ Partial Friend NotInheritable Class EntryForm
             End If
 
             If My.Forms.Hor.esta_dbf = True Then
+                If dbConnection IsNot Nothing AndAlso dbConnection.State <> 0 Then dbConnection.Close()
                 dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
                 dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
                 Dim cmd As New ADODB.Command

@@ -45,6 +45,12 @@ Namespace ADODB
             Db = OpenSqlite(connectionString)
         End Sub
 
+        Public ReadOnly Property State As ObjectStateEnum
+            Get
+                Return If(Db IsNot Nothing, ObjectStateEnum.adStateOpen, ObjectStateEnum.adStateClosed)
+            End Get
+        End Property
+
         Public Sub Close()
             If Db Is Nothing Then Throw AdoError("Operation is not allowed when the object is closed.")
             Db.Close()

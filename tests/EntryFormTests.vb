@@ -49,16 +49,39 @@ Public Class EntryFormTests
         Assert.Equal("1362829471136282994" & "3", PositionLabel.Text)
     End Sub
 
+    ' The lookup as the user runs it: the periods in Slot24, the employee in Label3, then a period
+    ' picked (period 202402 is the second).
+    Private Sub LookUp(ByVal employee As String)
+        Assert.True(_form.FillComboFromQuery("Select Distinct LSPeriodo From Prod_Liquid Order By LSPeriodo", _form.Slot24, "LSPeriodo"))
+        Assert.Equal(2, _form.Slot24.Items.Count)
+        _form.Slot33.Text = employee
+        AnswerMessageBoxes(DialogResult.OK)
+        _form.Slot24.SelectedIndex = 1
+    End Sub
+
     <Fact>
     Public Sub ALookupByPeriodAndEmployeeBringsTheMatchingRows()
         LoadFirstCategory()
-        Assert.True(_form.FillComboFromQuery("Select Distinct LSPeriodo From Prod_Liquid Order By LSPeriodo", _form.Slot24, "LSPeriodo"))
-        Assert.Equal(2, _form.Slot24.Items.Count)
-        _form.Slot33.Text = "100"
-        AnswerMessageBoxes(DialogResult.OK)
-        _form.Slot24.SelectedIndex = 1
-        Assert.Equal("1362829472136282994" & "2", PositionLabel.Text)
+        LookUp("100")
+        Assert.Equal("1362829471136282994" & "2", PositionLabel.Text)
         Assert.Equal("A-3", _form.Slot05.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ALookupRightAfterTheFailedLoadOnOpenStillRuns()
+        LookUp("100")
+        Assert.Equal("A-3", _form.Slot05.Text)
+    End Sub
+
+    <Fact>
+    Public Sub MovingFromASearchRecordToOneOfTheLastCategoryBlanksSearchAndKey()
+        LoadFirstCategory()
+        LookUp("300")
+        Assert.Equal("4427-6", _form.searchTextBox.Text)
+        _form.firstButton.PerformClick()
+        Assert.Equal("136296277", _form.Slot25.Text)
+        Assert.Equal("", _form.searchTextBox.Text)
+        Assert.Equal("", _form.keyTextBox.Text)
     End Sub
 
     <Fact>
@@ -78,6 +101,17 @@ Public Class EntryFormTests
         Assert.Equal(0L, QueryScalar("Cosmos_EC.mdb", "Select Count(*) From Prod_Liquid Where LCodLiq = 1"))
         Assert.Equal("A-2", _form.Slot05.Text)
         Assert.Equal("1362829471136282994" & "2", PositionLabel.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DeletingTheOnlyRecordBlanksTheFieldsAndKeepsTheFormOpen()
+        _form.thirteenthButton.PerformClick()
+        Assert.Equal("B-1", _form.Slot16.Text)
+        AnswerMessageBoxes(DialogResult.Yes, DialogResult.OK)
+        _form.sixthButton.PerformClick()
+        Assert.Equal(0L, QueryScalar("Cosmos_EC.mdb", "Select Count(*) From Prod_Liquid Where LCodLiq = 4"))
+        Assert.False(_form.IsDisposed)
+        Assert.Equal("", _form.Slot16.Text)
     End Sub
 
     <Fact>
