@@ -1,4 +1,4 @@
 ' Holds the database engine that DelimitedFieldWriter opens UserData.mdb through.
 Friend Module ApplicationLocator
-    Public ReadOnly Engine As Object = New WordApplication
+    Public ReadOnly Engine As Object = New DAO.DBEngine
 End Module

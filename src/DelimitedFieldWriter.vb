@@ -10,8 +10,8 @@ Friend NotInheritable Class DelimitedFieldWriter
 	Private fields() As String 'Array to hold data
 	Private parseChar_Renamed As String 'Data is parsed at this character
 	Private text_Renamed As String 'String to be parsed
-	Private paramDB_Renamed As SourceDocument
-	Private paramRS_Renamed As DocumentVariables
+	Private paramDB_Renamed As DAO.Database
+	Private paramRS_Renamed As DAO.Recordset
 
 	' PROPERTY GET/LET/SET FUNCTIONS
 	' ===================================================================
@@ -34,7 +34,7 @@ Friend NotInheritable Class DelimitedFieldWriter
 
 				'  PUT FIELDS INTO DB AND PARSE THE RAW STRING
 
-				Me.paramDB_Renamed = CType(ApplicationLocator.Engine, WordApplication).OpenDatabase(My.Application.Info.DirectoryPath & "\UserData.mdb")
+				Me.paramDB_Renamed = CType(ApplicationLocator.Engine, DAO.DBEngine).OpenDatabase(My.Application.Info.DirectoryPath & "\UserData.mdb")
 				Me.paramRS_Renamed = Me.paramDB_Renamed.OpenRecordset("SELECT Rawdata,field01,field02,field03,field04,field05,field06,field07,field08,field09,field10,field11,field12,field13 FROM RawdataFields")
 
 				Value = My.Forms.DataEntryForm.Text_Input
