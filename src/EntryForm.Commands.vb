@@ -191,7 +191,7 @@ ErrHandler:
     ''' This is the same logic as NavigateNext, but any error is ignored. It does nothing while the
     ''' main form is not ready.
     ''' </summary>
-    Private Sub MoveNextRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles firstButton.Click
+    Private Sub MoveNextRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles nextRecordButton.Click
 
         If AppContext.Forms.GetMainForm().IsReady = False Then Exit Sub
 
@@ -238,7 +238,7 @@ ErrHandler:
 
     End Sub
 
-    Private Sub MoveFirstRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fourthButton.Click
+    Private Sub MoveFirstRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles firstRecordButton.Click
 
         If AppContext.Forms.GetMainForm().IsReady = False Then Exit Sub
 
@@ -276,7 +276,7 @@ ErrHandler:
     ''' <summary>
     ''' Moving before the first record wraps to the last one.
     ''' </summary>
-    Private Sub MovePreviousRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles secondButton.Click
+    Private Sub MovePreviousRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles previousRecordButton.Click
         If AppContext.Forms.GetMainForm().IsReady = False Then Exit Sub
 
         Try
@@ -320,7 +320,7 @@ ErrHandler:
 
     End Sub
 
-    Private Sub MoveLastRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fifthButton.Click
+    Private Sub MoveLastRecord(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lastRecordButton.Click
         If AppContext.Forms.GetMainForm().IsReady = False Then Exit Sub
 
         Try
@@ -353,7 +353,7 @@ ErrHandler:
     ''' The Finally block clears the main window even when closing the recordset or connection
     ''' fails.
     ''' </summary>
-    Private Sub OnCloseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles thirdButton.Click
+    Private Sub OnCloseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles closeButton.Click
 
         Try
 
@@ -380,78 +380,78 @@ ErrHandler:
 
     End Sub
 
-    Private Sub OnNextClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles seventhButton.Click
+    Private Sub OnLoadTypeCClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles loadTypeCButton.Click
 
         LoadRecordsByTypeC()
 
     End Sub
 
-    Private Sub OnReloadData(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ninthButton.Click
+    Private Sub OnReloadData(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles loadTypeBButton.Click
 
         LoadRecordsByTypeB()
 
     End Sub
 
-    Private Sub OnFirstClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tenthButton.Click
+    Private Sub OnLoadTypeDClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles loadTypeDButton.Click
 
         LoadRecordsByTypeD()
 
     End Sub
 
-    Private Sub OnFirstButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles eleventhButton.Click
+    Private Sub OnLoadTypeJClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles loadTypeJButton.Click
 
         LoadRecordsByTypeJ()
 
     End Sub
 
-    Private Sub OnRefreshClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles twelfthButton.Click
+    Private Sub OnLoadTypeIClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles loadTypeIButton.Click
 
         LoadRecordsByTypeI()
 
     End Sub
 
-    Private Sub OnUpdateClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles eighthButton.Click
+    Private Sub OnLoadDefaultClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles loadDefaultButton.Click
 
         LoadDefaultRecords()
 
     End Sub
 
-    Private Sub OnDeleteClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles thirteenthButton.Click
+    Private Sub OnLoadTypeEClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles loadTypeEButton.Click
 
         LoadRecordsByTypeE()
 
     End Sub
 
-    Private Sub OnNextButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fourteenthButton.Click
+    Private Sub OnLoadTypeHClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles loadTypeHButton.Click
 
         LoadRecordsByTypeH()
 
     End Sub
 
-    Private Sub OnFileOpenClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fifteenthButton.Click
+    Private Sub OnLoadTypeKClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles loadTypeKButton.Click
 
         LoadRecordsByTypeK()
 
     End Sub
 
-    Private Sub OnDeleteButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles sixthButton.Click
+    Private Sub OnDeleteButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles deleteButton.Click
 
         DeleteCurrentRecord()
 
     End Sub
 
-    Private Sub OnLastClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles sixteenthButton.Click
+    Private Sub OnLoadTypeFClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles loadTypeFButton.Click
         LoadRecordsByTypeF()
     End Sub
 
-    Private Sub OnFormClosedClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles seventeenthButton.Click
+    Private Sub OnLoadTypeGClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles loadTypeGButton.Click
         LoadRecordsByTypeG()
     End Sub
 
-    Private Sub OnBlankEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles headerPanel.Click
+    Private Sub OnHeaderPanelClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles headerPanel.Click
 
     End Sub
-    Private Sub OnEmptyAction(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles footerPanel.Click
+    Private Sub OnFooterPanelClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles footerPanel.Click
 
     End Sub
 End Class

@@ -67,25 +67,25 @@ Partial Friend NotInheritable Class EntryForm
         Me.headerPanel = New System.Windows.Forms.Panel
         Me.footerLabel = New System.Windows.Forms.Label
         Me.notesTextBox = New System.Windows.Forms.TextBox
-        Me.firstButton = New System.Windows.Forms.Button
-        Me.secondButton = New System.Windows.Forms.Button
-        Me.thirdButton = New System.Windows.Forms.Button
-        Me.fourthButton = New System.Windows.Forms.Button
-        Me.fifthButton = New System.Windows.Forms.Button
-        Me.sixthButton = New System.Windows.Forms.Button
-        Me.seventhButton = New System.Windows.Forms.Button
-        Me.eighthButton = New System.Windows.Forms.Button
-        Me.ninthButton = New System.Windows.Forms.Button
-        Me.tenthButton = New System.Windows.Forms.Button
-        Me.eleventhButton = New System.Windows.Forms.Button
-        Me.twelfthButton = New System.Windows.Forms.Button
-        Me.thirteenthButton = New System.Windows.Forms.Button
-        Me.fourteenthButton = New System.Windows.Forms.Button
-        Me.fifteenthButton = New System.Windows.Forms.Button
+        Me.nextRecordButton = New System.Windows.Forms.Button
+        Me.previousRecordButton = New System.Windows.Forms.Button
+        Me.closeButton = New System.Windows.Forms.Button
+        Me.firstRecordButton = New System.Windows.Forms.Button
+        Me.lastRecordButton = New System.Windows.Forms.Button
+        Me.deleteButton = New System.Windows.Forms.Button
+        Me.loadTypeCButton = New System.Windows.Forms.Button
+        Me.loadDefaultButton = New System.Windows.Forms.Button
+        Me.loadTypeBButton = New System.Windows.Forms.Button
+        Me.loadTypeDButton = New System.Windows.Forms.Button
+        Me.loadTypeJButton = New System.Windows.Forms.Button
+        Me.loadTypeIButton = New System.Windows.Forms.Button
+        Me.loadTypeEButton = New System.Windows.Forms.Button
+        Me.loadTypeHButton = New System.Windows.Forms.Button
+        Me.loadTypeKButton = New System.Windows.Forms.Button
         Me.titleLabel = New System.Windows.Forms.Label
         Me.messageLabel = New System.Windows.Forms.Label
-        Me.sixteenthButton = New System.Windows.Forms.Button
-        Me.seventeenthButton = New System.Windows.Forms.Button
+        Me.loadTypeFButton = New System.Windows.Forms.Button
+        Me.loadTypeGButton = New System.Windows.Forms.Button
         Me.searchTextBox = New System.Windows.Forms.TextBox
         Me.searchLabel = New System.Windows.Forms.Label
         Me.keyTextBox = New System.Windows.Forms.TextBox
@@ -892,11 +892,11 @@ Partial Friend NotInheritable Class EntryForm
         '
         Me.headerPanel.Controls.Add(Me.footerLabel)
         Me.headerPanel.Controls.Add(Me.notesTextBox)
-        Me.headerPanel.Controls.Add(Me.firstButton)
-        Me.headerPanel.Controls.Add(Me.secondButton)
-        Me.headerPanel.Controls.Add(Me.thirdButton)
-        Me.headerPanel.Controls.Add(Me.fourthButton)
-        Me.headerPanel.Controls.Add(Me.fifthButton)
+        Me.headerPanel.Controls.Add(Me.nextRecordButton)
+        Me.headerPanel.Controls.Add(Me.previousRecordButton)
+        Me.headerPanel.Controls.Add(Me.closeButton)
+        Me.headerPanel.Controls.Add(Me.firstRecordButton)
+        Me.headerPanel.Controls.Add(Me.lastRecordButton)
         Me.headerPanel.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.headerPanel.Location = New System.Drawing.Point(0, 540)
         Me.headerPanel.Name = "Panel2"
@@ -932,280 +932,280 @@ Partial Friend NotInheritable Class EntryForm
         Me.notesTextBox.Size = New System.Drawing.Size(120, 16)
         Me.notesTextBox.TabIndex = 216
         '
-        'firstButton
+        'nextRecordButton
         '
-        Me.firstButton.BackColor = System.Drawing.Color.White
-        Me.firstButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.firstButton.FlatAppearance.BorderSize = 0
-        Me.firstButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.firstButton.Font = New System.Drawing.Font("Arial", 11.25!)
-        Me.firstButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.firstButton.Image = ImageResources.Bitmap35()
-        Me.firstButton.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.firstButton.Location = New System.Drawing.Point(478, 10)
-        Me.firstButton.Name = "CmdSiguiente"
-        Me.firstButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.firstButton.Size = New System.Drawing.Size(150, 40)
-        Me.firstButton.TabIndex = 67
-        Me.firstButton.Text = "Siguiente"
-        Me.firstButton.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
-        Me.firstButton.UseVisualStyleBackColor = False
+        Me.nextRecordButton.BackColor = System.Drawing.Color.White
+        Me.nextRecordButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.nextRecordButton.FlatAppearance.BorderSize = 0
+        Me.nextRecordButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.nextRecordButton.Font = New System.Drawing.Font("Arial", 11.25!)
+        Me.nextRecordButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.nextRecordButton.Image = ImageResources.Bitmap35()
+        Me.nextRecordButton.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.nextRecordButton.Location = New System.Drawing.Point(478, 10)
+        Me.nextRecordButton.Name = "CmdSiguiente"
+        Me.nextRecordButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.nextRecordButton.Size = New System.Drawing.Size(150, 40)
+        Me.nextRecordButton.TabIndex = 67
+        Me.nextRecordButton.Text = "Siguiente"
+        Me.nextRecordButton.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
+        Me.nextRecordButton.UseVisualStyleBackColor = False
         '
-        'secondButton
+        'previousRecordButton
         '
-        Me.secondButton.BackColor = System.Drawing.Color.White
-        Me.secondButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.secondButton.FlatAppearance.BorderSize = 0
-        Me.secondButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.secondButton.Font = New System.Drawing.Font("Arial", 11.25!)
-        Me.secondButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.secondButton.Image = ImageResources.Bitmap36()
-        Me.secondButton.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.secondButton.Location = New System.Drawing.Point(322, 10)
-        Me.secondButton.Name = "CmdAtras"
-        Me.secondButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.secondButton.Size = New System.Drawing.Size(150, 40)
-        Me.secondButton.TabIndex = 66
-        Me.secondButton.Text = "Atrás"
-        Me.secondButton.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
-        Me.secondButton.UseVisualStyleBackColor = False
+        Me.previousRecordButton.BackColor = System.Drawing.Color.White
+        Me.previousRecordButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.previousRecordButton.FlatAppearance.BorderSize = 0
+        Me.previousRecordButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.previousRecordButton.Font = New System.Drawing.Font("Arial", 11.25!)
+        Me.previousRecordButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.previousRecordButton.Image = ImageResources.Bitmap36()
+        Me.previousRecordButton.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.previousRecordButton.Location = New System.Drawing.Point(322, 10)
+        Me.previousRecordButton.Name = "CmdAtras"
+        Me.previousRecordButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.previousRecordButton.Size = New System.Drawing.Size(150, 40)
+        Me.previousRecordButton.TabIndex = 66
+        Me.previousRecordButton.Text = "Atrás"
+        Me.previousRecordButton.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
+        Me.previousRecordButton.UseVisualStyleBackColor = False
         '
-        'thirdButton
+        'closeButton
         '
-        Me.thirdButton.BackColor = System.Drawing.Color.White
-        Me.thirdButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.thirdButton.FlatAppearance.BorderSize = 0
-        Me.thirdButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.thirdButton.Font = New System.Drawing.Font("Arial", 11.25!)
-        Me.thirdButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.thirdButton.Image = ImageResources.Bitmap37()
-        Me.thirdButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.thirdButton.Location = New System.Drawing.Point(166, 10)
-        Me.thirdButton.Name = "CmdCancel"
-        Me.thirdButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.thirdButton.Size = New System.Drawing.Size(150, 40)
-        Me.thirdButton.TabIndex = 65
-        Me.thirdButton.Text = "Cancelar"
-        Me.thirdButton.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
-        Me.thirdButton.UseVisualStyleBackColor = False
+        Me.closeButton.BackColor = System.Drawing.Color.White
+        Me.closeButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.closeButton.FlatAppearance.BorderSize = 0
+        Me.closeButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.closeButton.Font = New System.Drawing.Font("Arial", 11.25!)
+        Me.closeButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.closeButton.Image = ImageResources.Bitmap37()
+        Me.closeButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.closeButton.Location = New System.Drawing.Point(166, 10)
+        Me.closeButton.Name = "CmdCancel"
+        Me.closeButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.closeButton.Size = New System.Drawing.Size(150, 40)
+        Me.closeButton.TabIndex = 65
+        Me.closeButton.Text = "Cancelar"
+        Me.closeButton.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
+        Me.closeButton.UseVisualStyleBackColor = False
         '
-        'fourthButton
+        'firstRecordButton
         '
-        Me.fourthButton.BackColor = System.Drawing.Color.White
-        Me.fourthButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.fourthButton.FlatAppearance.BorderSize = 0
-        Me.fourthButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.fourthButton.Font = New System.Drawing.Font("Arial", 11.25!)
-        Me.fourthButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.fourthButton.Image = ImageResources.Bitmap39()
-        Me.fourthButton.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.fourthButton.Location = New System.Drawing.Point(1024, 10)
-        Me.fourthButton.Name = "CmdAgregar"
-        Me.fourthButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.fourthButton.Size = New System.Drawing.Size(150, 40)
-        Me.fourthButton.TabIndex = 64
-        Me.fourthButton.Text = "Agregar"
-        Me.fourthButton.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
-        Me.fourthButton.UseVisualStyleBackColor = False
+        Me.firstRecordButton.BackColor = System.Drawing.Color.White
+        Me.firstRecordButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.firstRecordButton.FlatAppearance.BorderSize = 0
+        Me.firstRecordButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.firstRecordButton.Font = New System.Drawing.Font("Arial", 11.25!)
+        Me.firstRecordButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.firstRecordButton.Image = ImageResources.Bitmap39()
+        Me.firstRecordButton.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.firstRecordButton.Location = New System.Drawing.Point(1024, 10)
+        Me.firstRecordButton.Name = "CmdAgregar"
+        Me.firstRecordButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.firstRecordButton.Size = New System.Drawing.Size(150, 40)
+        Me.firstRecordButton.TabIndex = 64
+        Me.firstRecordButton.Text = "Agregar"
+        Me.firstRecordButton.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
+        Me.firstRecordButton.UseVisualStyleBackColor = False
         '
-        'fifthButton
+        'lastRecordButton
         '
-        Me.fifthButton.BackColor = System.Drawing.Color.White
-        Me.fifthButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.fifthButton.FlatAppearance.BorderSize = 0
-        Me.fifthButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.fifthButton.Font = New System.Drawing.Font("Arial", 11.25!)
-        Me.fifthButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.fifthButton.Image = ImageResources.Bitmap34()
-        Me.fifthButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.fifthButton.Location = New System.Drawing.Point(10, 10)
-        Me.fifthButton.Name = "CmdModificar"
-        Me.fifthButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.fifthButton.Size = New System.Drawing.Size(150, 40)
-        Me.fifthButton.TabIndex = 63
-        Me.fifthButton.Text = "Modificar"
-        Me.fifthButton.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
-        Me.fifthButton.UseVisualStyleBackColor = False
+        Me.lastRecordButton.BackColor = System.Drawing.Color.White
+        Me.lastRecordButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lastRecordButton.FlatAppearance.BorderSize = 0
+        Me.lastRecordButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.lastRecordButton.Font = New System.Drawing.Font("Arial", 11.25!)
+        Me.lastRecordButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.lastRecordButton.Image = ImageResources.Bitmap34()
+        Me.lastRecordButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lastRecordButton.Location = New System.Drawing.Point(10, 10)
+        Me.lastRecordButton.Name = "CmdModificar"
+        Me.lastRecordButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lastRecordButton.Size = New System.Drawing.Size(150, 40)
+        Me.lastRecordButton.TabIndex = 63
+        Me.lastRecordButton.Text = "Modificar"
+        Me.lastRecordButton.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
+        Me.lastRecordButton.UseVisualStyleBackColor = False
         '
-        'sixthButton
+        'deleteButton
         '
-        Me.sixthButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
-        Me.sixthButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.sixthButton.FlatAppearance.BorderSize = 0
-        Me.sixthButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.sixthButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.sixthButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.sixthButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.sixthButton.Location = New System.Drawing.Point(797, 105)
-        Me.sixthButton.Name = "cmdEliminar"
-        Me.sixthButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.sixthButton.Size = New System.Drawing.Size(150, 40)
-        Me.sixthButton.TabIndex = 66
-        Me.sixthButton.Text = "Eliminar"
-        Me.sixthButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.sixthButton.UseVisualStyleBackColor = False
+        Me.deleteButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.deleteButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.deleteButton.FlatAppearance.BorderSize = 0
+        Me.deleteButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.deleteButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.deleteButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.deleteButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.deleteButton.Location = New System.Drawing.Point(797, 105)
+        Me.deleteButton.Name = "cmdEliminar"
+        Me.deleteButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.deleteButton.Size = New System.Drawing.Size(150, 40)
+        Me.deleteButton.TabIndex = 66
+        Me.deleteButton.Text = "Eliminar"
+        Me.deleteButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.deleteButton.UseVisualStyleBackColor = False
         '
-        'seventhButton
+        'loadTypeCButton
         '
-        Me.seventhButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
-        Me.seventhButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.seventhButton.FlatAppearance.BorderSize = 0
-        Me.seventhButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.seventhButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.seventhButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.seventhButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.seventhButton.Location = New System.Drawing.Point(953, 379)
-        Me.seventhButton.Name = "cmdClientesExcel"
-        Me.seventhButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.seventhButton.Size = New System.Drawing.Size(150, 40)
-        Me.seventhButton.TabIndex = 70
-        Me.seventhButton.Text = "Pasar a Excel"
-        Me.seventhButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.seventhButton.UseVisualStyleBackColor = False
+        Me.loadTypeCButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.loadTypeCButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.loadTypeCButton.FlatAppearance.BorderSize = 0
+        Me.loadTypeCButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.loadTypeCButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.loadTypeCButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.loadTypeCButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeCButton.Location = New System.Drawing.Point(953, 379)
+        Me.loadTypeCButton.Name = "cmdClientesExcel"
+        Me.loadTypeCButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.loadTypeCButton.Size = New System.Drawing.Size(150, 40)
+        Me.loadTypeCButton.TabIndex = 70
+        Me.loadTypeCButton.Text = "Pasar a Excel"
+        Me.loadTypeCButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeCButton.UseVisualStyleBackColor = False
         '
-        'eighthButton
+        'loadDefaultButton
         '
-        Me.eighthButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
-        Me.eighthButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.eighthButton.FlatAppearance.BorderSize = 0
-        Me.eighthButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.eighthButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.eighthButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.eighthButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.eighthButton.Location = New System.Drawing.Point(971, 289)
-        Me.eighthButton.Name = "cmdBuscarCliente"
-        Me.eighthButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.eighthButton.Size = New System.Drawing.Size(150, 40)
-        Me.eighthButton.TabIndex = 71
-        Me.eighthButton.Text = "&BUSCAR"
-        Me.eighthButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.eighthButton.UseVisualStyleBackColor = False
+        Me.loadDefaultButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.loadDefaultButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.loadDefaultButton.FlatAppearance.BorderSize = 0
+        Me.loadDefaultButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.loadDefaultButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.loadDefaultButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.loadDefaultButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadDefaultButton.Location = New System.Drawing.Point(971, 289)
+        Me.loadDefaultButton.Name = "cmdBuscarCliente"
+        Me.loadDefaultButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.loadDefaultButton.Size = New System.Drawing.Size(150, 40)
+        Me.loadDefaultButton.TabIndex = 71
+        Me.loadDefaultButton.Text = "&BUSCAR"
+        Me.loadDefaultButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadDefaultButton.UseVisualStyleBackColor = False
         '
-        'ninthButton
+        'loadTypeBButton
         '
-        Me.ninthButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
-        Me.ninthButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.ninthButton.FlatAppearance.BorderSize = 0
-        Me.ninthButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ninthButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ninthButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.ninthButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ninthButton.Location = New System.Drawing.Point(797, 378)
-        Me.ninthButton.Name = "btnEnviarAFacturador"
-        Me.ninthButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.ninthButton.Size = New System.Drawing.Size(150, 40)
-        Me.ninthButton.TabIndex = 72
-        Me.ninthButton.Text = "Pasar a Facturar"
-        Me.ninthButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ninthButton.UseVisualStyleBackColor = False
+        Me.loadTypeBButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.loadTypeBButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.loadTypeBButton.FlatAppearance.BorderSize = 0
+        Me.loadTypeBButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.loadTypeBButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.loadTypeBButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.loadTypeBButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeBButton.Location = New System.Drawing.Point(797, 378)
+        Me.loadTypeBButton.Name = "btnEnviarAFacturador"
+        Me.loadTypeBButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.loadTypeBButton.Size = New System.Drawing.Size(150, 40)
+        Me.loadTypeBButton.TabIndex = 72
+        Me.loadTypeBButton.Text = "Pasar a Facturar"
+        Me.loadTypeBButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeBButton.UseVisualStyleBackColor = False
         '
-        'tenthButton
+        'loadTypeDButton
         '
-        Me.tenthButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
-        Me.tenthButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.tenthButton.FlatAppearance.BorderSize = 0
-        Me.tenthButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.tenthButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tenthButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.tenthButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.tenthButton.Location = New System.Drawing.Point(953, 152)
-        Me.tenthButton.Name = ""
-        Me.tenthButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.tenthButton.Size = New System.Drawing.Size(150, 40)
-        Me.tenthButton.TabIndex = 73
-        Me.tenthButton.Text = ""
-        Me.tenthButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.tenthButton.UseVisualStyleBackColor = False
+        Me.loadTypeDButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.loadTypeDButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.loadTypeDButton.FlatAppearance.BorderSize = 0
+        Me.loadTypeDButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.loadTypeDButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.loadTypeDButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.loadTypeDButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeDButton.Location = New System.Drawing.Point(953, 152)
+        Me.loadTypeDButton.Name = ""
+        Me.loadTypeDButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.loadTypeDButton.Size = New System.Drawing.Size(150, 40)
+        Me.loadTypeDButton.TabIndex = 73
+        Me.loadTypeDButton.Text = ""
+        Me.loadTypeDButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeDButton.UseVisualStyleBackColor = False
         '
-        'eleventhButton
+        'loadTypeJButton
         '
-        Me.eleventhButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
-        Me.eleventhButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.eleventhButton.FlatAppearance.BorderSize = 0
-        Me.eleventhButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.eleventhButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.eleventhButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.eleventhButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.eleventhButton.Location = New System.Drawing.Point(953, 198)
-        Me.eleventhButton.Name = ""
-        Me.eleventhButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.eleventhButton.Size = New System.Drawing.Size(150, 40)
-        Me.eleventhButton.TabIndex = 74
-        Me.eleventhButton.Text = ""
-        Me.eleventhButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.eleventhButton.UseVisualStyleBackColor = False
+        Me.loadTypeJButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.loadTypeJButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.loadTypeJButton.FlatAppearance.BorderSize = 0
+        Me.loadTypeJButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.loadTypeJButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.loadTypeJButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.loadTypeJButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeJButton.Location = New System.Drawing.Point(953, 198)
+        Me.loadTypeJButton.Name = ""
+        Me.loadTypeJButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.loadTypeJButton.Size = New System.Drawing.Size(150, 40)
+        Me.loadTypeJButton.TabIndex = 74
+        Me.loadTypeJButton.Text = ""
+        Me.loadTypeJButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeJButton.UseVisualStyleBackColor = False
         '
-        'twelfthButton
+        'loadTypeIButton
         '
-        Me.twelfthButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
-        Me.twelfthButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.twelfthButton.FlatAppearance.BorderSize = 0
-        Me.twelfthButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.twelfthButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.twelfthButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.twelfthButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.twelfthButton.Location = New System.Drawing.Point(953, 106)
-        Me.twelfthButton.Name = ""
-        Me.twelfthButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.twelfthButton.Size = New System.Drawing.Size(150, 40)
-        Me.twelfthButton.TabIndex = 75
-        Me.twelfthButton.Text = ""
-        Me.twelfthButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.twelfthButton.UseVisualStyleBackColor = False
+        Me.loadTypeIButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.loadTypeIButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.loadTypeIButton.FlatAppearance.BorderSize = 0
+        Me.loadTypeIButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.loadTypeIButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.loadTypeIButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.loadTypeIButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeIButton.Location = New System.Drawing.Point(953, 106)
+        Me.loadTypeIButton.Name = ""
+        Me.loadTypeIButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.loadTypeIButton.Size = New System.Drawing.Size(150, 40)
+        Me.loadTypeIButton.TabIndex = 75
+        Me.loadTypeIButton.Text = ""
+        Me.loadTypeIButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeIButton.UseVisualStyleBackColor = False
         '
-        'thirteenthButton
+        'loadTypeEButton
         '
-        Me.thirteenthButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
-        Me.thirteenthButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.thirteenthButton.FlatAppearance.BorderSize = 0
-        Me.thirteenthButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.thirteenthButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.thirteenthButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.thirteenthButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.thirteenthButton.Location = New System.Drawing.Point(797, 243)
-        Me.thirteenthButton.Name = "cmdBuscarCLienteVenta"
-        Me.thirteenthButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.thirteenthButton.Size = New System.Drawing.Size(150, 40)
-        Me.thirteenthButton.TabIndex = 76
-        Me.thirteenthButton.Text = "Buscar para Venta"
-        Me.thirteenthButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.thirteenthButton.UseVisualStyleBackColor = False
+        Me.loadTypeEButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.loadTypeEButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.loadTypeEButton.FlatAppearance.BorderSize = 0
+        Me.loadTypeEButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.loadTypeEButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.loadTypeEButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.loadTypeEButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeEButton.Location = New System.Drawing.Point(797, 243)
+        Me.loadTypeEButton.Name = "cmdBuscarCLienteVenta"
+        Me.loadTypeEButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.loadTypeEButton.Size = New System.Drawing.Size(150, 40)
+        Me.loadTypeEButton.TabIndex = 76
+        Me.loadTypeEButton.Text = "Buscar para Venta"
+        Me.loadTypeEButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeEButton.UseVisualStyleBackColor = False
         '
-        'fourteenthButton
+        'loadTypeHButton
         '
-        Me.fourteenthButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
-        Me.fourteenthButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.fourteenthButton.FlatAppearance.BorderSize = 0
-        Me.fourteenthButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.fourteenthButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.fourteenthButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.fourteenthButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.fourteenthButton.Location = New System.Drawing.Point(797, 197)
-        Me.fourteenthButton.Name = "btnVentasMostradorExcel"
-        Me.fourteenthButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.fourteenthButton.Size = New System.Drawing.Size(150, 40)
-        Me.fourteenthButton.TabIndex = 77
-        Me.fourteenthButton.Text = "Mostrador"
-        Me.fourteenthButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.fourteenthButton.UseVisualStyleBackColor = False
+        Me.loadTypeHButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.loadTypeHButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.loadTypeHButton.FlatAppearance.BorderSize = 0
+        Me.loadTypeHButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.loadTypeHButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.loadTypeHButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.loadTypeHButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeHButton.Location = New System.Drawing.Point(797, 197)
+        Me.loadTypeHButton.Name = "btnVentasMostradorExcel"
+        Me.loadTypeHButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.loadTypeHButton.Size = New System.Drawing.Size(150, 40)
+        Me.loadTypeHButton.TabIndex = 77
+        Me.loadTypeHButton.Text = "Mostrador"
+        Me.loadTypeHButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeHButton.UseVisualStyleBackColor = False
         '
-        'fifteenthButton
+        'loadTypeKButton
         '
-        Me.fifteenthButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
-        Me.fifteenthButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.fifteenthButton.FlatAppearance.BorderSize = 0
-        Me.fifteenthButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.fifteenthButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.fifteenthButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.fifteenthButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.fifteenthButton.Location = New System.Drawing.Point(797, 151)
-        Me.fifteenthButton.Name = "btnVentasOnline"
-        Me.fifteenthButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.fifteenthButton.Size = New System.Drawing.Size(150, 40)
-        Me.fifteenthButton.TabIndex = 78
-        Me.fifteenthButton.Text = "Online"
-        Me.fifteenthButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.fifteenthButton.UseVisualStyleBackColor = False
+        Me.loadTypeKButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.loadTypeKButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.loadTypeKButton.FlatAppearance.BorderSize = 0
+        Me.loadTypeKButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.loadTypeKButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.loadTypeKButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.loadTypeKButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeKButton.Location = New System.Drawing.Point(797, 151)
+        Me.loadTypeKButton.Name = "btnVentasOnline"
+        Me.loadTypeKButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.loadTypeKButton.Size = New System.Drawing.Size(150, 40)
+        Me.loadTypeKButton.TabIndex = 78
+        Me.loadTypeKButton.Text = "Online"
+        Me.loadTypeKButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeKButton.UseVisualStyleBackColor = False
         '
         'titleLabel
         '
@@ -1233,41 +1233,41 @@ Partial Friend NotInheritable Class EntryForm
         Me.messageLabel.TabIndex = 200
         Me.messageLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'sixteenthButton
+        'loadTypeFButton
         '
-        Me.sixteenthButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
-        Me.sixteenthButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.sixteenthButton.FlatAppearance.BorderSize = 0
-        Me.sixteenthButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.sixteenthButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.sixteenthButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.sixteenthButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.sixteenthButton.Location = New System.Drawing.Point(953, 244)
-        Me.sixteenthButton.Name = "CmdVentasMostrador"
-        Me.sixteenthButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.sixteenthButton.Size = New System.Drawing.Size(150, 40)
-        Me.sixteenthButton.TabIndex = 201
-        Me.sixteenthButton.Text = "PARA  FACTURAR"
-        Me.sixteenthButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.sixteenthButton.UseVisualStyleBackColor = False
+        Me.loadTypeFButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.loadTypeFButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.loadTypeFButton.FlatAppearance.BorderSize = 0
+        Me.loadTypeFButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.loadTypeFButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.loadTypeFButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.loadTypeFButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeFButton.Location = New System.Drawing.Point(953, 244)
+        Me.loadTypeFButton.Name = "CmdVentasMostrador"
+        Me.loadTypeFButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.loadTypeFButton.Size = New System.Drawing.Size(150, 40)
+        Me.loadTypeFButton.TabIndex = 201
+        Me.loadTypeFButton.Text = "PARA  FACTURAR"
+        Me.loadTypeFButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeFButton.UseVisualStyleBackColor = False
         '
-        'seventeenthButton
+        'loadTypeGButton
         '
-        Me.seventeenthButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
-        Me.seventeenthButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.seventeenthButton.FlatAppearance.BorderSize = 0
-        Me.seventeenthButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.seventeenthButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.seventeenthButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.seventeenthButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.seventeenthButton.Location = New System.Drawing.Point(797, 289)
-        Me.seventeenthButton.Name = "btnEnviaraPagos"
-        Me.seventeenthButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.seventeenthButton.Size = New System.Drawing.Size(150, 40)
-        Me.seventeenthButton.TabIndex = 202
-        Me.seventeenthButton.Text = "Pasar a Pagos"
-        Me.seventeenthButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.seventeenthButton.UseVisualStyleBackColor = False
+        Me.loadTypeGButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.loadTypeGButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.loadTypeGButton.FlatAppearance.BorderSize = 0
+        Me.loadTypeGButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.loadTypeGButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.loadTypeGButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.loadTypeGButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeGButton.Location = New System.Drawing.Point(797, 289)
+        Me.loadTypeGButton.Name = "btnEnviaraPagos"
+        Me.loadTypeGButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.loadTypeGButton.Size = New System.Drawing.Size(150, 40)
+        Me.loadTypeGButton.TabIndex = 202
+        Me.loadTypeGButton.Text = "Pasar a Pagos"
+        Me.loadTypeGButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.loadTypeGButton.UseVisualStyleBackColor = False
         '
         'searchTextBox
         '
@@ -1450,19 +1450,19 @@ Partial Friend NotInheritable Class EntryForm
         Me.Controls.Add(Me.keyTextBox)
         Me.Controls.Add(Me.searchLabel)
         Me.Controls.Add(Me.searchTextBox)
-        Me.Controls.Add(Me.seventeenthButton)
-        Me.Controls.Add(Me.sixteenthButton)
+        Me.Controls.Add(Me.loadTypeGButton)
+        Me.Controls.Add(Me.loadTypeFButton)
         Me.Controls.Add(Me.messageLabel)
-        Me.Controls.Add(Me.fifteenthButton)
-        Me.Controls.Add(Me.fourteenthButton)
-        Me.Controls.Add(Me.thirteenthButton)
-        Me.Controls.Add(Me.twelfthButton)
-        Me.Controls.Add(Me.eleventhButton)
-        Me.Controls.Add(Me.tenthButton)
-        Me.Controls.Add(Me.ninthButton)
-        Me.Controls.Add(Me.eighthButton)
-        Me.Controls.Add(Me.seventhButton)
-        Me.Controls.Add(Me.sixthButton)
+        Me.Controls.Add(Me.loadTypeKButton)
+        Me.Controls.Add(Me.loadTypeHButton)
+        Me.Controls.Add(Me.loadTypeEButton)
+        Me.Controls.Add(Me.loadTypeIButton)
+        Me.Controls.Add(Me.loadTypeJButton)
+        Me.Controls.Add(Me.loadTypeDButton)
+        Me.Controls.Add(Me.loadTypeBButton)
+        Me.Controls.Add(Me.loadDefaultButton)
+        Me.Controls.Add(Me.loadTypeCButton)
+        Me.Controls.Add(Me.deleteButton)
         Me.Controls.Add(Me.headerPanel)
         Me.Controls.Add(Me.Slot01)
         Me.Controls.Add(Me.Slot02)

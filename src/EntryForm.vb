@@ -2,25 +2,25 @@ Partial Friend NotInheritable Class EntryForm
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents headerPanel As System.Windows.Forms.Panel
-    Public WithEvents firstButton As System.Windows.Forms.Button
-    Public WithEvents secondButton As System.Windows.Forms.Button
-    Public WithEvents thirdButton As System.Windows.Forms.Button
-    Public WithEvents fourthButton As System.Windows.Forms.Button
-    Public WithEvents fifthButton As System.Windows.Forms.Button
-    Public WithEvents sixthButton As System.Windows.Forms.Button
-    Public WithEvents seventhButton As System.Windows.Forms.Button
-    Public WithEvents eighthButton As System.Windows.Forms.Button
-    Public WithEvents ninthButton As System.Windows.Forms.Button
-    Public WithEvents tenthButton As System.Windows.Forms.Button
-    Public WithEvents eleventhButton As System.Windows.Forms.Button
-    Public WithEvents twelfthButton As System.Windows.Forms.Button
-    Public WithEvents thirteenthButton As System.Windows.Forms.Button
-    Public WithEvents fourteenthButton As System.Windows.Forms.Button
-    Public WithEvents fifteenthButton As System.Windows.Forms.Button
+    Public WithEvents nextRecordButton As System.Windows.Forms.Button
+    Public WithEvents previousRecordButton As System.Windows.Forms.Button
+    Public WithEvents closeButton As System.Windows.Forms.Button
+    Public WithEvents firstRecordButton As System.Windows.Forms.Button
+    Public WithEvents lastRecordButton As System.Windows.Forms.Button
+    Public WithEvents deleteButton As System.Windows.Forms.Button
+    Public WithEvents loadTypeCButton As System.Windows.Forms.Button
+    Public WithEvents loadDefaultButton As System.Windows.Forms.Button
+    Public WithEvents loadTypeBButton As System.Windows.Forms.Button
+    Public WithEvents loadTypeDButton As System.Windows.Forms.Button
+    Public WithEvents loadTypeJButton As System.Windows.Forms.Button
+    Public WithEvents loadTypeIButton As System.Windows.Forms.Button
+    Public WithEvents loadTypeEButton As System.Windows.Forms.Button
+    Public WithEvents loadTypeHButton As System.Windows.Forms.Button
+    Public WithEvents loadTypeKButton As System.Windows.Forms.Button
     Friend WithEvents titleLabel As System.Windows.Forms.Label
     Public WithEvents messageLabel As System.Windows.Forms.Label
-    Public WithEvents sixteenthButton As System.Windows.Forms.Button
-    Public WithEvents seventeenthButton As System.Windows.Forms.Button
+    Public WithEvents loadTypeFButton As System.Windows.Forms.Button
+    Public WithEvents loadTypeGButton As System.Windows.Forms.Button
     Public WithEvents searchTextBox As System.Windows.Forms.TextBox
     Public WithEvents searchLabel As System.Windows.Forms.Label
     Public WithEvents keyTextBox As System.Windows.Forms.TextBox
@@ -52,9 +52,6 @@ Partial Friend NotInheritable Class EntryForm
         ' markers.
         OpenLiquidaciones("Select * from Prod_Liquid Where LSPeriodo=" + "?" + " and LSNumEmp= " + "?" + " Order By LFechaInsert ", Slot24.Text, Label3.Text)
 
-        Dim W1 = recordset2.EOF
-        Dim W2 = recordset2.BOF
-
         NavigateNext()
 
         ' Skips MoveFirst when BOF is set, which covers the empty result where BOF and EOF are
@@ -81,9 +78,6 @@ Partial Friend NotInheritable Class EntryForm
         ClearFields()
 
         OpenLiquidaciones(ResourceStrings.GetString(136282920) + "?" + " and LSNumEmp= " + "?" + " Order By LFechaInsert ", Slot29.Text, Label3.Text)
-
-        Dim W1 = recordset2.EOF
-        Dim W2 = recordset2.BOF
 
         NavigateNext()
 

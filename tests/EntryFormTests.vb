@@ -11,7 +11,7 @@ Public Class EntryFormTests
 
     ' The first category's load (its button has no caption) over the sample rows 1 to 3.
     Private Sub LoadFirstCategory()
-        _form.tenthButton.PerformClick()
+        _form.loadTypeDButton.PerformClick()
     End Sub
 
     <Fact>
@@ -33,7 +33,7 @@ Public Class EntryFormTests
 
     <Fact>
     Public Sub ACategoryWithoutRowsShowsNoItems()
-        _form.seventeenthButton.PerformClick()
+        _form.loadTypeGButton.PerformClick()
         Assert.Equal("No Items Recordset", My.Forms.Hor.Label36.Text)
         Assert.Equal("", _form.Slot02.Text)
     End Sub
@@ -41,10 +41,10 @@ Public Class EntryFormTests
     <Fact>
     Public Sub PreviousWrapsFromFirstToLastAndNextFromLastToFirst()
         LoadFirstCategory()
-        _form.secondButton.PerformClick()
+        _form.previousRecordButton.PerformClick()
         Assert.Equal("A-3", _form.Slot05.Text)
         Assert.Equal("1362829473136282994" & "3", PositionLabel.Text)
-        _form.firstButton.PerformClick()
+        _form.nextRecordButton.PerformClick()
         Assert.Equal("A-1", _form.Slot05.Text)
         Assert.Equal("1362829471136282994" & "3", PositionLabel.Text)
     End Sub
@@ -78,7 +78,7 @@ Public Class EntryFormTests
         LoadFirstCategory()
         LookUp("300")
         Assert.Equal("4427-6", _form.searchTextBox.Text)
-        _form.firstButton.PerformClick()
+        _form.nextRecordButton.PerformClick()
         Assert.Equal("136296277", _form.Slot25.Text)
         Assert.Equal("", _form.searchTextBox.Text)
         Assert.Equal("", _form.keyTextBox.Text)
@@ -97,7 +97,7 @@ Public Class EntryFormTests
     Public Sub DeleteAnsweredYesRemovesTheRowFromTheFile()
         LoadFirstCategory()
         AnswerMessageBoxes(DialogResult.Yes, DialogResult.OK)
-        _form.sixthButton.PerformClick()
+        _form.deleteButton.PerformClick()
         Assert.Equal(0L, QueryScalar("Cosmos_EC.mdb", "Select Count(*) From Prod_Liquid Where LCodLiq = 1"))
         Assert.Equal("A-2", _form.Slot05.Text)
         Assert.Equal("1362829471136282994" & "2", PositionLabel.Text)
@@ -105,10 +105,10 @@ Public Class EntryFormTests
 
     <Fact>
     Public Sub DeletingTheOnlyRecordBlanksTheFieldsAndKeepsTheFormOpen()
-        _form.thirteenthButton.PerformClick()
+        _form.loadTypeEButton.PerformClick()
         Assert.Equal("B-1", _form.Slot16.Text)
         AnswerMessageBoxes(DialogResult.Yes, DialogResult.OK)
-        _form.sixthButton.PerformClick()
+        _form.deleteButton.PerformClick()
         Assert.Equal(0L, QueryScalar("Cosmos_EC.mdb", "Select Count(*) From Prod_Liquid Where LCodLiq = 4"))
         Assert.False(_form.IsDisposed)
         Assert.Equal("", _form.Slot16.Text)
@@ -118,7 +118,7 @@ Public Class EntryFormTests
     Public Sub DeleteAnsweredNoKeepsTheRow()
         LoadFirstCategory()
         AnswerMessageBoxes(DialogResult.No)
-        _form.sixthButton.PerformClick()
+        _form.deleteButton.PerformClick()
         Assert.Equal(1L, QueryScalar("Cosmos_EC.mdb", "Select Count(*) From Prod_Liquid Where LCodLiq = 1"))
         Assert.Equal("A-1", _form.Slot05.Text)
     End Sub
@@ -128,7 +128,7 @@ Public Class EntryFormTests
         LoadFirstCategory()
         AppContext.Forms.MainForm.GetStatusLabel().Text = "status"
         AppContext.Forms.MainForm.GetTitleLabel().Text = "title"
-        _form.thirdButton.PerformClick()
+        _form.closeButton.PerformClick()
         Assert.Equal("", AppContext.Forms.MainForm.GetStatusLabel().Text)
         Assert.Equal("", AppContext.Forms.MainForm.GetTitleLabel().Text)
         Assert.Equal("", PositionLabel.Text)
