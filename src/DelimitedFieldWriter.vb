@@ -6,12 +6,12 @@ Friend NotInheritable Class DelimitedFieldWriter
 	'
 	' MEMBER VARIABLES						   DESCRIPTIONS
 	' ===================================================================
-	Private numFields_Renamed As Short 'Small int value from 0 to 32,767
+	Private numFields As Short 'Small int value from 0 to 32,767
 	Private fields() As String 'Array to hold data
-	Private parseChar_Renamed As String 'Data is parsed at this character
-	Private text_Renamed As String 'String to be parsed
-	Private paramDB_Renamed As DAO.Database
-	Private paramRS_Renamed As DAO.Recordset
+	Private parseChar As String 'Data is parsed at this character
+	Private rawText As String 'String to be parsed
+	Private paramDB As DAO.Database
+	Private paramRS As DAO.Recordset
 
 	' PROPERTY GET/LET/SET FUNCTIONS
 	' ===================================================================
@@ -22,11 +22,11 @@ Friend NotInheritable Class DelimitedFieldWriter
 	'			sub strings into the fields array and into the database.
 	Public Property Text() As String
 		Get
-			Text = text_Renamed
+			Text = rawText
 		End Get
 		Set(ByVal Value As String)
 			Dim c, c1, c2, c3, c4, c5, c6, c7, c8, c9, c10, c11, c12 As String
-			Dim bookmark_Renamed, nextBookmark As Short
+			Dim bookmark, nextBookmark As Short
 			Dim fieldText As String
 
 			Try
@@ -34,255 +34,255 @@ Friend NotInheritable Class DelimitedFieldWriter
 
 				'  PUT FIELDS INTO DB AND PARSE THE RAW STRING
 
-				Me.paramDB_Renamed = CType(ApplicationLocator.Engine, DAO.DBEngine).OpenDatabase(My.Application.Info.DirectoryPath & "\UserData.mdb")
-				Me.paramRS_Renamed = Me.paramDB_Renamed.OpenRecordset("SELECT Rawdata,field01,field02,field03,field04,field05,field06,field07,field08,field09,field10,field11,field12,field13 FROM RawdataFields")
+				Me.paramDB = CType(ApplicationLocator.Engine, DAO.DBEngine).OpenDatabase(My.Application.Info.DirectoryPath & "\UserData.mdb")
+				Me.paramRS = Me.paramDB.OpenRecordset("SELECT Rawdata,field01,field02,field03,field04,field05,field06,field07,field08,field09,field10,field11,field12,field13 FROM RawdataFields")
 
 				Value = My.Forms.DataEntryForm.Text_Input
-				Me.text_Renamed = Value
+				Me.rawText = Value
 
-				Me.numFields_Renamed = 0
-				ReDim Preserve Me.fields(Me.numFields_Renamed)
-				Me.fields(0) = Me.text_Renamed
+				Me.numFields = 0
+				ReDim Preserve Me.fields(Me.numFields)
+				Me.fields(0) = Me.rawText
 
 				' Existence check for the raw data string...
-				If Me.text_Renamed <> "" Then
+				If Me.rawText <> "" Then
 					' Step through the string looking for parse characters
-					Me.numFields_Renamed = 0
-					ReDim Preserve Me.fields(Me.numFields_Renamed)
-					Me.fields(0) = Me.text_Renamed
-					If Me.parseChar_Renamed <> "" Then
-						bookmark_Renamed = 0
-						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+					Me.numFields = 0
+					ReDim Preserve Me.fields(Me.numFields)
+					Me.fields(0) = Me.rawText
+					If Me.parseChar <> "" Then
+						bookmark = 0
+						nextBookmark = InStr(bookmark + 1, Me.rawText & Me.parseChar, Me.parseChar)
 						If nextBookmark > 0 Then
-							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							fieldText = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							c = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
 							End If
 							If fieldText <> "" Then
-								Me.numFields_Renamed = Me.numFields_Renamed + 1
-								ReDim Preserve Me.fields(Me.numFields_Renamed)
-								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+								Me.numFields = Me.numFields + 1
+								ReDim Preserve Me.fields(Me.numFields)
+								Me.fields(Me.numFields) = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							End If
 						End If
-						bookmark_Renamed = nextBookmark
+						bookmark = nextBookmark
 						If nextBookmark = 0 Then
-							GoTo Exit_Renamed
+							GoTo StoreFields
 						End If
-						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						nextBookmark = InStr(bookmark + 1, Me.rawText & Me.parseChar, Me.parseChar)
 						If nextBookmark > 0 Then
-							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							fieldText = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							c1 = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
 							End If
 							If fieldText <> "" Then
-								Me.numFields_Renamed = Me.numFields_Renamed + 1
-								ReDim Preserve Me.fields(Me.numFields_Renamed)
-								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+								Me.numFields = Me.numFields + 1
+								ReDim Preserve Me.fields(Me.numFields)
+								Me.fields(Me.numFields) = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							End If
 						End If
-						bookmark_Renamed = nextBookmark
+						bookmark = nextBookmark
 						If nextBookmark = 0 Then
-							GoTo Exit_Renamed
+							GoTo StoreFields
 						End If
-						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						nextBookmark = InStr(bookmark + 1, Me.rawText & Me.parseChar, Me.parseChar)
 						If nextBookmark > 0 Then
-							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							fieldText = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							c2 = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
 							End If
 							If fieldText <> "" Then
-								Me.numFields_Renamed = Me.numFields_Renamed + 1
-								ReDim Preserve Me.fields(Me.numFields_Renamed)
-								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+								Me.numFields = Me.numFields + 1
+								ReDim Preserve Me.fields(Me.numFields)
+								Me.fields(Me.numFields) = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							End If
 						End If
-						bookmark_Renamed = nextBookmark
+						bookmark = nextBookmark
 						If nextBookmark = 0 Then
-							GoTo Exit_Renamed
+							GoTo StoreFields
 						End If
-						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						nextBookmark = InStr(bookmark + 1, Me.rawText & Me.parseChar, Me.parseChar)
 						If nextBookmark > 0 Then
-							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							fieldText = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							c3 = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
 							End If
 							If fieldText <> "" Then
-								Me.numFields_Renamed = Me.numFields_Renamed + 1
-								ReDim Preserve Me.fields(Me.numFields_Renamed)
-								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+								Me.numFields = Me.numFields + 1
+								ReDim Preserve Me.fields(Me.numFields)
+								Me.fields(Me.numFields) = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							End If
 						End If
-						bookmark_Renamed = nextBookmark
+						bookmark = nextBookmark
 						If nextBookmark = 0 Then
-							GoTo Exit_Renamed
+							GoTo StoreFields
 						End If
-						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						nextBookmark = InStr(bookmark + 1, Me.rawText & Me.parseChar, Me.parseChar)
 						If nextBookmark > 0 Then
-							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							fieldText = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							c4 = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
 							End If
 							If fieldText <> "" Then
-								Me.numFields_Renamed = Me.numFields_Renamed + 1
-								ReDim Preserve Me.fields(Me.numFields_Renamed)
-								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+								Me.numFields = Me.numFields + 1
+								ReDim Preserve Me.fields(Me.numFields)
+								Me.fields(Me.numFields) = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							End If
 						End If
-						bookmark_Renamed = nextBookmark
+						bookmark = nextBookmark
 						If nextBookmark = 0 Then
-							GoTo Exit_Renamed
+							GoTo StoreFields
 						End If
-						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						nextBookmark = InStr(bookmark + 1, Me.rawText & Me.parseChar, Me.parseChar)
 						If nextBookmark > 0 Then
-							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							fieldText = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							c5 = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
 							End If
 							If fieldText <> "" Then
-								Me.numFields_Renamed = Me.numFields_Renamed + 1
-								ReDim Preserve Me.fields(Me.numFields_Renamed)
-								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+								Me.numFields = Me.numFields + 1
+								ReDim Preserve Me.fields(Me.numFields)
+								Me.fields(Me.numFields) = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							End If
 						End If
-						bookmark_Renamed = nextBookmark
+						bookmark = nextBookmark
 						If nextBookmark = 0 Then
-							GoTo Exit_Renamed
+							GoTo StoreFields
 						End If
-						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						nextBookmark = InStr(bookmark + 1, Me.rawText & Me.parseChar, Me.parseChar)
 						If nextBookmark > 0 Then
-							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							fieldText = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							c6 = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
 							End If
 							If fieldText <> "" Then
-								Me.numFields_Renamed = Me.numFields_Renamed + 1
-								ReDim Preserve Me.fields(Me.numFields_Renamed)
-								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+								Me.numFields = Me.numFields + 1
+								ReDim Preserve Me.fields(Me.numFields)
+								Me.fields(Me.numFields) = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							End If
 						End If
-						bookmark_Renamed = nextBookmark
+						bookmark = nextBookmark
 						If nextBookmark = 0 Then
-							GoTo Exit_Renamed
+							GoTo StoreFields
 						End If
-						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						nextBookmark = InStr(bookmark + 1, Me.rawText & Me.parseChar, Me.parseChar)
 						If nextBookmark > 0 Then
-							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							fieldText = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							c7 = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
 							End If
 							If fieldText <> "" Then
-								Me.numFields_Renamed = Me.numFields_Renamed + 1
-								ReDim Preserve Me.fields(Me.numFields_Renamed)
-								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+								Me.numFields = Me.numFields + 1
+								ReDim Preserve Me.fields(Me.numFields)
+								Me.fields(Me.numFields) = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							End If
 						End If
-						bookmark_Renamed = nextBookmark
+						bookmark = nextBookmark
 						If nextBookmark = 0 Then
-							GoTo Exit_Renamed
+							GoTo StoreFields
 						End If
-						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						nextBookmark = InStr(bookmark + 1, Me.rawText & Me.parseChar, Me.parseChar)
 						If nextBookmark > 0 Then
-							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							fieldText = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							c8 = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
 							End If
 							If fieldText <> "" Then
-								Me.numFields_Renamed = Me.numFields_Renamed + 1
-								ReDim Preserve Me.fields(Me.numFields_Renamed)
-								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+								Me.numFields = Me.numFields + 1
+								ReDim Preserve Me.fields(Me.numFields)
+								Me.fields(Me.numFields) = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							End If
 						End If
-						bookmark_Renamed = nextBookmark
+						bookmark = nextBookmark
 						If nextBookmark = 0 Then
-							GoTo Exit_Renamed
+							GoTo StoreFields
 						End If
-						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						nextBookmark = InStr(bookmark + 1, Me.rawText & Me.parseChar, Me.parseChar)
 						If nextBookmark > 0 Then
-							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							fieldText = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							c9 = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
 							End If
 							If fieldText <> "" Then
-								Me.numFields_Renamed = Me.numFields_Renamed + 1
-								ReDim Preserve Me.fields(Me.numFields_Renamed)
-								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+								Me.numFields = Me.numFields + 1
+								ReDim Preserve Me.fields(Me.numFields)
+								Me.fields(Me.numFields) = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							End If
 						End If
-						bookmark_Renamed = nextBookmark
+						bookmark = nextBookmark
 						If nextBookmark = 0 Then
-							GoTo Exit_Renamed
+							GoTo StoreFields
 						End If
-						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						nextBookmark = InStr(bookmark + 1, Me.rawText & Me.parseChar, Me.parseChar)
 						If nextBookmark > 0 Then
-							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							fieldText = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							c10 = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
 							End If
 							If fieldText <> "" Then
-								Me.numFields_Renamed = Me.numFields_Renamed + 1
-								ReDim Preserve Me.fields(Me.numFields_Renamed)
-								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+								Me.numFields = Me.numFields + 1
+								ReDim Preserve Me.fields(Me.numFields)
+								Me.fields(Me.numFields) = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							End If
 						End If
-						bookmark_Renamed = nextBookmark
+						bookmark = nextBookmark
 						If nextBookmark = 0 Then
-							GoTo Exit_Renamed
+							GoTo StoreFields
 						End If
-						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						nextBookmark = InStr(bookmark + 1, Me.rawText & Me.parseChar, Me.parseChar)
 						If nextBookmark > 0 Then
-							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							fieldText = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							c11 = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
 							End If
 							If fieldText <> "" Then
-								Me.numFields_Renamed = Me.numFields_Renamed + 1
-								ReDim Preserve Me.fields(Me.numFields_Renamed)
-								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+								Me.numFields = Me.numFields + 1
+								ReDim Preserve Me.fields(Me.numFields)
+								Me.fields(Me.numFields) = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							End If
 						End If
-						bookmark_Renamed = nextBookmark
+						bookmark = nextBookmark
 						If nextBookmark = 0 Then
-							GoTo Exit_Renamed
+							GoTo StoreFields
 						End If
-						nextBookmark = InStr(bookmark_Renamed + 1, Me.text_Renamed & Me.parseChar_Renamed, Me.parseChar_Renamed)
+						nextBookmark = InStr(bookmark + 1, Me.rawText & Me.parseChar, Me.parseChar)
 						If nextBookmark > 0 Then
-							fieldText = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+							fieldText = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							c12 = fieldText
 							If fieldText = "" Then
 								fieldText = "RECORD WITH NO FIELDS"
 							End If
 							If fieldText <> "" Then
-								Me.numFields_Renamed = Me.numFields_Renamed + 1
-								ReDim Preserve Me.fields(Me.numFields_Renamed)
-								Me.fields(Me.numFields_Renamed) = Mid(Me.text_Renamed, bookmark_Renamed + 1, nextBookmark - 1 - bookmark_Renamed)
+								Me.numFields = Me.numFields + 1
+								ReDim Preserve Me.fields(Me.numFields)
+								Me.fields(Me.numFields) = Mid(Me.rawText, bookmark + 1, nextBookmark - 1 - bookmark)
 							End If
 						End If
-						bookmark_Renamed = nextBookmark
+						bookmark = nextBookmark
 					Else
-						Me.numFields_Renamed = 1
-						ReDim Preserve Me.fields(Me.numFields_Renamed)
-						Me.fields(1) = Me.text_Renamed
+						Me.numFields = 1
+						ReDim Preserve Me.fields(Me.numFields)
+						Me.fields(1) = Me.rawText
 					End If
 				Else
-					Me.numFields_Renamed = 0
-					ReDim Preserve Me.fields(Me.numFields_Renamed)
+					Me.numFields = 0
+					ReDim Preserve Me.fields(Me.numFields)
 					Me.fields(0) = ""
 				End If
 				' Store in DB
-Exit_Renamed:
-				With Me.paramRS_Renamed
+StoreFields:
+				With Me.paramRS
 					.AddNew()
 					.Fields("field01").Value = c
 					.Fields("field02").Value = c1
@@ -302,17 +302,17 @@ Exit_Renamed:
 			Catch eDupeInDB As System.Runtime.InteropServices.COMException
 				My.Forms.DataEntryForm.ErrorLabel.Text = "Duplicate record to be stored in database table."
 			Finally
-				If Not Me.paramRS_Renamed Is Nothing Then
-					Me.paramRS_Renamed.Close()
+				If Not Me.paramRS Is Nothing Then
+					Me.paramRS.Close()
 				End If
-				If Not Me.paramDB_Renamed Is Nothing Then
-					Me.paramDB_Renamed.Close()
+				If Not Me.paramDB Is Nothing Then
+					Me.paramDB.Close()
 				End If
-				If Not Me.paramRS_Renamed Is Nothing Then
-					System.Runtime.InteropServices.Marshal.ReleaseComObject(Me.paramRS_Renamed)
+				If Not Me.paramRS Is Nothing Then
+					System.Runtime.InteropServices.Marshal.ReleaseComObject(Me.paramRS)
 				End If
-				If Not Me.paramDB_Renamed Is Nothing Then
-					System.Runtime.InteropServices.Marshal.ReleaseComObject(Me.paramDB_Renamed)
+				If Not Me.paramDB Is Nothing Then
+					System.Runtime.InteropServices.Marshal.ReleaseComObject(Me.paramDB)
 				End If
 			End Try
 		End Set
@@ -322,10 +322,10 @@ Exit_Renamed:
 	' Does:		Gets or sets the current parse character.
 	Public Property Parse() As String
 		Get
-			Parse = parseChar_Renamed
+			Parse = parseChar
 		End Get
 		Set(ByVal Value As String)
-			parseChar_Renamed = Left(Value, 1)
+			parseChar = Left(Value, 1)
 		End Set
 	End Property
 	' Input:	Index of the field
@@ -339,7 +339,7 @@ Exit_Renamed:
 	' Does:		Gets the number of fields parsed
 	Public ReadOnly Property NumberOfFields() As Short
 		Get
-			NumberOfFields = numFields_Renamed
+			NumberOfFields = numFields
 		End Get
 	End Property
 	' Permit definition of the data source
