@@ -7,14 +7,14 @@ Partial Friend NotInheritable Class EntryForm
     Public HintTip As ToolTip
     Public WithEvents Slot01 As TextBox
     Public WithEvents Slot02 As TextBox
-    Public WithEvents Slot03 As TextBox
+    Public WithEvents companyNameTextBox As TextBox
     Public WithEvents Slot04 As TextBox
     Public WithEvents Slot05 As TextBox
     Public WithEvents Slot06 As TextBox
     Public WithEvents Slot07 As TextBox
     Public WithEvents Slot08 As TextBox
     Public WithEvents Slot09 As TextBox
-    Public WithEvents Slot10 As TextBox
+    Public WithEvents yearTextBox As TextBox
     Public WithEvents Slot11 As TextBox
     Public WithEvents Slot12 As TextBox
     Public WithEvents Slot13 As TextBox
@@ -22,14 +22,14 @@ Partial Friend NotInheritable Class EntryForm
     Public WithEvents Slot15 As TextBox
     Public WithEvents Slot16 As TextBox
     Public WithEvents Slot17 As TextBox
-    Public WithEvents Slot18 As TextBox
+    Public WithEvents supplierAccountTextBox As TextBox
     Public WithEvents Slot19 As TextBox
     Public WithEvents Slot20 As TextBox
     Public WithEvents Slot21 As TextBox
     Public WithEvents Slot22 As TextBox
     Public WithEvents Slot23 As TextBox
-    Public WithEvents Slot24 As ComboBox
-    Public WithEvents Slot25 As TextBox
+    Public WithEvents periodComboBox As ComboBox
+    Public WithEvents categoryTextBox As TextBox
     Public WithEvents Slot26 As TextBox
     Public WithEvents Slot27 As TextBox
     Public WithEvents Slot28 As TextBox
@@ -37,7 +37,7 @@ Partial Friend NotInheritable Class EntryForm
     Public WithEvents Slot30 As Label
     Public WithEvents Slot31 As Label
     Public WithEvents Slot32 As Label
-    Public WithEvents Slot33 As Label
+    Public WithEvents employeeNumberLabel As Label
     Public WithEvents Slot34 As Label
     Public WithEvents Slot35 As Label
     Public WithEvents Slot36 As Label

@@ -24,9 +24,9 @@ Partial Friend NotInheritable Class EntryForm
             Slot19().Text = GetRecordset().Fields(ResourceStrings.GetString(136304354)).Value & String.Empty
             Slot06().Text = GetRecordset().Fields(ResourceStrings.GetString(136302907)).Value & String.Empty
             Slot15().Text = GetRecordset().Fields(ResourceStrings.GetString(136314714)).Value & String.Empty
-            ' Slot25 shows the category field itself, the same field every category test below
-            ' reads.
-            Slot25().Text = GetRecordset().Fields(ResourceStrings.GetString(136299259)).Value & String.Empty
+            ' categoryTextBox shows the category field itself, the same field every category test
+            ' below reads.
+            categoryTextBox().Text = GetRecordset().Fields(ResourceStrings.GetString(136299259)).Value & String.Empty
             Slot26().Text = GetRecordset().Fields(ResourceStrings.GetString(136299144)).Value & String.Empty
             Slot27().Text = GetRecordset().Fields(ResourceStrings.GetString(136308179)).Value & String.Empty
             Slot28().Text = GetRecordset().Fields(ResourceStrings.GetString(136308058)).Value & String.Empty
@@ -300,7 +300,7 @@ Partial Friend NotInheritable Class EntryForm
         Slot04().Text = String.Empty
         Slot01().Text = String.Empty
         Slot23().Text = String.Empty
-        Slot25().Text = String.Empty
+        categoryTextBox().Text = String.Empty
         Slot26().Text = String.Empty
         Slot27().Text = String.Empty
         Slot28().Text = String.Empty

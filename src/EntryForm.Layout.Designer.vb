@@ -11,14 +11,14 @@ Partial Friend NotInheritable Class EntryForm
         Me.HintTip = New System.Windows.Forms.ToolTip(Me._components)
         Me.Slot01 = New System.Windows.Forms.TextBox
         Me.Slot02 = New System.Windows.Forms.TextBox
-        Me.Slot03 = New System.Windows.Forms.TextBox
+        Me.companyNameTextBox = New System.Windows.Forms.TextBox
         Me.Slot04 = New System.Windows.Forms.TextBox
         Me.Slot05 = New System.Windows.Forms.TextBox
         Me.Slot06 = New System.Windows.Forms.TextBox
         Me.Slot07 = New System.Windows.Forms.TextBox
         Me.Slot08 = New System.Windows.Forms.TextBox
         Me.Slot09 = New System.Windows.Forms.TextBox
-        Me.Slot10 = New System.Windows.Forms.TextBox
+        Me.yearTextBox = New System.Windows.Forms.TextBox
         Me.Slot11 = New System.Windows.Forms.TextBox
         Me.Slot12 = New System.Windows.Forms.TextBox
         Me.Slot13 = New System.Windows.Forms.TextBox
@@ -26,14 +26,14 @@ Partial Friend NotInheritable Class EntryForm
         Me.Slot15 = New System.Windows.Forms.TextBox
         Me.Slot16 = New System.Windows.Forms.TextBox
         Me.Slot17 = New System.Windows.Forms.TextBox
-        Me.Slot18 = New System.Windows.Forms.TextBox
+        Me.supplierAccountTextBox = New System.Windows.Forms.TextBox
         Me.Slot19 = New System.Windows.Forms.TextBox
         Me.Slot20 = New System.Windows.Forms.TextBox
         Me.Slot21 = New System.Windows.Forms.TextBox
         Me.Slot22 = New System.Windows.Forms.TextBox
         Me.Slot23 = New System.Windows.Forms.TextBox
-        Me.Slot24 = New System.Windows.Forms.ComboBox
-        Me.Slot25 = New System.Windows.Forms.TextBox
+        Me.periodComboBox = New System.Windows.Forms.ComboBox
+        Me.categoryTextBox = New System.Windows.Forms.TextBox
         Me.Slot26 = New System.Windows.Forms.TextBox
         Me.Slot27 = New System.Windows.Forms.TextBox
         Me.Slot28 = New System.Windows.Forms.TextBox
@@ -41,7 +41,7 @@ Partial Friend NotInheritable Class EntryForm
         Me.Slot30 = New System.Windows.Forms.Label
         Me.Slot31 = New System.Windows.Forms.Label
         Me.Slot32 = New System.Windows.Forms.Label
-        Me.Slot33 = New System.Windows.Forms.Label
+        Me.employeeNumberLabel = New System.Windows.Forms.Label
         Me.Slot34 = New System.Windows.Forms.Label
         Me.Slot35 = New System.Windows.Forms.Label
         Me.Slot36 = New System.Windows.Forms.Label
@@ -134,21 +134,21 @@ Partial Friend NotInheritable Class EntryForm
         Me.Slot02.Size = New System.Drawing.Size(240, 16)
         Me.Slot02.TabIndex = 56
         '
-        'Slot03
+        'companyNameTextBox
         '
-        Me.Slot03.AcceptsReturn = True
-        Me.Slot03.BackColor = System.Drawing.Color.White
-        Me.Slot03.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Slot03.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me.Slot03.Enabled = False
-        Me.Slot03.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Slot03.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Slot03.Location = New System.Drawing.Point(130, 116)
-        Me.Slot03.MaxLength = 0
-        Me.Slot03.Name = ""
-        Me.Slot03.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Slot03.Size = New System.Drawing.Size(240, 16)
-        Me.Slot03.TabIndex = 55
+        Me.companyNameTextBox.AcceptsReturn = True
+        Me.companyNameTextBox.BackColor = System.Drawing.Color.White
+        Me.companyNameTextBox.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.companyNameTextBox.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.companyNameTextBox.Enabled = False
+        Me.companyNameTextBox.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.companyNameTextBox.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.companyNameTextBox.Location = New System.Drawing.Point(130, 116)
+        Me.companyNameTextBox.MaxLength = 0
+        Me.companyNameTextBox.Name = ""
+        Me.companyNameTextBox.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.companyNameTextBox.Size = New System.Drawing.Size(240, 16)
+        Me.companyNameTextBox.TabIndex = 55
         '
         'Slot04
         '
@@ -240,20 +240,20 @@ Partial Friend NotInheritable Class EntryForm
         Me.Slot09.Size = New System.Drawing.Size(41, 23)
         Me.Slot09.TabIndex = 49
         '
-        'Slot10
+        'yearTextBox
         '
-        Me.Slot10.AcceptsReturn = True
-        Me.Slot10.BackColor = System.Drawing.Color.White
-        Me.Slot10.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me.Slot10.Enabled = False
-        Me.Slot10.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Slot10.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Slot10.Location = New System.Drawing.Point(130, 446)
-        Me.Slot10.MaxLength = 0
-        Me.Slot10.Name = ""
-        Me.Slot10.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Slot10.Size = New System.Drawing.Size(240, 23)
-        Me.Slot10.TabIndex = 48
+        Me.yearTextBox.AcceptsReturn = True
+        Me.yearTextBox.BackColor = System.Drawing.Color.White
+        Me.yearTextBox.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.yearTextBox.Enabled = False
+        Me.yearTextBox.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.yearTextBox.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.yearTextBox.Location = New System.Drawing.Point(130, 446)
+        Me.yearTextBox.MaxLength = 0
+        Me.yearTextBox.Name = ""
+        Me.yearTextBox.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.yearTextBox.Size = New System.Drawing.Size(240, 23)
+        Me.yearTextBox.TabIndex = 48
         '
         'Slot11
         '
@@ -360,20 +360,20 @@ Partial Friend NotInheritable Class EntryForm
         Me.Slot17.Size = New System.Drawing.Size(240, 23)
         Me.Slot17.TabIndex = 40
         '
-        'Slot18
+        'supplierAccountTextBox
         '
-        Me.Slot18.AcceptsReturn = True
-        Me.Slot18.BackColor = System.Drawing.Color.White
-        Me.Slot18.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me.Slot18.Enabled = False
-        Me.Slot18.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Slot18.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Slot18.Location = New System.Drawing.Point(461, 148)
-        Me.Slot18.MaxLength = 0
-        Me.Slot18.Name = ""
-        Me.Slot18.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Slot18.Size = New System.Drawing.Size(240, 23)
-        Me.Slot18.TabIndex = 39
+        Me.supplierAccountTextBox.AcceptsReturn = True
+        Me.supplierAccountTextBox.BackColor = System.Drawing.Color.White
+        Me.supplierAccountTextBox.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.supplierAccountTextBox.Enabled = False
+        Me.supplierAccountTextBox.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.supplierAccountTextBox.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.supplierAccountTextBox.Location = New System.Drawing.Point(461, 148)
+        Me.supplierAccountTextBox.MaxLength = 0
+        Me.supplierAccountTextBox.Name = ""
+        Me.supplierAccountTextBox.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.supplierAccountTextBox.Size = New System.Drawing.Size(240, 23)
+        Me.supplierAccountTextBox.TabIndex = 39
         '
         'Slot19
         '
@@ -451,34 +451,34 @@ Partial Friend NotInheritable Class EntryForm
         Me.Slot23.Size = New System.Drawing.Size(240, 16)
         Me.Slot23.TabIndex = 34
         '
-        'Slot24
+        'periodComboBox
         '
-        Me.Slot24.BackColor = System.Drawing.SystemColors.Window
-        Me.Slot24.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Slot24.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.Slot24.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Slot24.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Slot24.Location = New System.Drawing.Point(903, 467)
-        Me.Slot24.Name = "cbxTipo"
-        Me.Slot24.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Slot24.Size = New System.Drawing.Size(211, 23)
-        Me.Slot24.TabIndex = 31
+        Me.periodComboBox.BackColor = System.Drawing.SystemColors.Window
+        Me.periodComboBox.Cursor = System.Windows.Forms.Cursors.Default
+        Me.periodComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.periodComboBox.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.periodComboBox.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.periodComboBox.Location = New System.Drawing.Point(903, 467)
+        Me.periodComboBox.Name = "cbxTipo"
+        Me.periodComboBox.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.periodComboBox.Size = New System.Drawing.Size(211, 23)
+        Me.periodComboBox.TabIndex = 31
         '
-        'Slot25
+        'categoryTextBox
         '
-        Me.Slot25.AcceptsReturn = True
-        Me.Slot25.BackColor = System.Drawing.SystemColors.Window
-        Me.Slot25.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me.Slot25.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Slot25.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Slot25.Location = New System.Drawing.Point(1051, 59)
-        Me.Slot25.MaxLength = 0
-        Me.Slot25.Name = "txtcuil"
-        Me.Slot25.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Slot25.Size = New System.Drawing.Size(10, 20)
-        Me.Slot25.TabIndex = 3
-        Me.Slot25.Text = "txtcuil"
-        Me.Slot25.Visible = False
+        Me.categoryTextBox.AcceptsReturn = True
+        Me.categoryTextBox.BackColor = System.Drawing.SystemColors.Window
+        Me.categoryTextBox.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.categoryTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.categoryTextBox.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.categoryTextBox.Location = New System.Drawing.Point(1051, 59)
+        Me.categoryTextBox.MaxLength = 0
+        Me.categoryTextBox.Name = "txtcuil"
+        Me.categoryTextBox.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.categoryTextBox.Size = New System.Drawing.Size(10, 20)
+        Me.categoryTextBox.TabIndex = 3
+        Me.categoryTextBox.Text = "txtcuil"
+        Me.categoryTextBox.Visible = False
         '
         'Slot26
         '
@@ -586,18 +586,18 @@ Partial Friend NotInheritable Class EntryForm
         Me.Slot32.Text = "Empresa:"
         Me.Slot32.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'Slot33
+        'employeeNumberLabel
         '
-        Me.Slot33.BackColor = System.Drawing.Color.Transparent
-        Me.Slot33.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Slot33.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Slot33.ForeColor = System.Drawing.Color.Black
-        Me.Slot33.Location = New System.Drawing.Point(42, 150)
-        Me.Slot33.Name = "Label3"
-        Me.Slot33.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Slot33.Size = New System.Drawing.Size(49, 17)
-        Me.Slot33.TabIndex = 28
-        Me.Slot33.Text = "Calle :"
+        Me.employeeNumberLabel.BackColor = System.Drawing.Color.Transparent
+        Me.employeeNumberLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.employeeNumberLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.employeeNumberLabel.ForeColor = System.Drawing.Color.Black
+        Me.employeeNumberLabel.Location = New System.Drawing.Point(42, 150)
+        Me.employeeNumberLabel.Name = "Label3"
+        Me.employeeNumberLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.employeeNumberLabel.Size = New System.Drawing.Size(49, 17)
+        Me.employeeNumberLabel.TabIndex = 28
+        Me.employeeNumberLabel.Text = "Calle :"
         '
         'Slot34
         '
@@ -1466,14 +1466,14 @@ Partial Friend NotInheritable Class EntryForm
         Me.Controls.Add(Me.headerPanel)
         Me.Controls.Add(Me.Slot01)
         Me.Controls.Add(Me.Slot02)
-        Me.Controls.Add(Me.Slot03)
+        Me.Controls.Add(Me.companyNameTextBox)
         Me.Controls.Add(Me.Slot04)
         Me.Controls.Add(Me.Slot05)
         Me.Controls.Add(Me.Slot06)
         Me.Controls.Add(Me.Slot07)
         Me.Controls.Add(Me.Slot08)
         Me.Controls.Add(Me.Slot09)
-        Me.Controls.Add(Me.Slot10)
+        Me.Controls.Add(Me.yearTextBox)
         Me.Controls.Add(Me.Slot11)
         Me.Controls.Add(Me.Slot12)
         Me.Controls.Add(Me.Slot13)
@@ -1481,14 +1481,14 @@ Partial Friend NotInheritable Class EntryForm
         Me.Controls.Add(Me.Slot15)
         Me.Controls.Add(Me.Slot16)
         Me.Controls.Add(Me.Slot17)
-        Me.Controls.Add(Me.Slot18)
+        Me.Controls.Add(Me.supplierAccountTextBox)
         Me.Controls.Add(Me.Slot19)
         Me.Controls.Add(Me.Slot20)
         Me.Controls.Add(Me.Slot21)
         Me.Controls.Add(Me.Slot22)
         Me.Controls.Add(Me.Slot23)
-        Me.Controls.Add(Me.Slot24)
-        Me.Controls.Add(Me.Slot25)
+        Me.Controls.Add(Me.periodComboBox)
+        Me.Controls.Add(Me.categoryTextBox)
         Me.Controls.Add(Me.Slot26)
         Me.Controls.Add(Me.Slot27)
         Me.Controls.Add(Me.Slot28)
@@ -1496,7 +1496,7 @@ Partial Friend NotInheritable Class EntryForm
         Me.Controls.Add(Me.Slot30)
         Me.Controls.Add(Me.Slot31)
         Me.Controls.Add(Me.Slot32)
-        Me.Controls.Add(Me.Slot33)
+        Me.Controls.Add(Me.employeeNumberLabel)
         Me.Controls.Add(Me.Slot34)
         Me.Controls.Add(Me.Slot35)
         Me.Controls.Add(Me.Slot36)

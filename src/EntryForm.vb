@@ -39,18 +39,18 @@ Partial Friend NotInheritable Class EntryForm
     Public WithEvents recordset2 As New ADODB.Recordset
     Public WithEvents secondRecordset As ADODB.Recordset
 
-    Private Sub MoveToFirstRecord(ByVal sender As Object, ByVal e As System.EventArgs) Handles Slot24.SelectedIndexChanged
+    Private Sub MoveToFirstRecord(ByVal sender As Object, ByVal e As System.EventArgs) Handles periodComboBox.SelectedIndexChanged
         ' Closing first is required because ADO will not reopen a recordset that is still open.
         ' A load that failed or did not run leaves it closed, and closing it again is an error.
         If recordset2.State <> 0 Then recordset2.Close()
 
-        MsgBox("Se ha Posicionado el puntero de Liquidaciones en " + Slot24.Text, MsgBoxStyle.Information)
+        MsgBox("Se ha Posicionado el puntero de Liquidaciones en " + periodComboBox.Text, MsgBoxStyle.Information)
 
         ClearFields()
 
-        ' Slot24 supplies the period and Label3 the employee number, in the same order as the two
-        ' markers.
-        OpenLiquidaciones("Select * from Prod_Liquid Where LSPeriodo=" + "?" + " and LSNumEmp= " + "?" + " Order By LFechaInsert ", Slot24.Text, Label3.Text)
+        ' periodComboBox supplies the period and Label3 the employee number, in the same order as
+        ' the two markers.
+        OpenLiquidaciones("Select * from Prod_Liquid Where LSPeriodo=" + "?" + " and LSNumEmp= " + "?" + " Order By LFechaInsert ", periodComboBox.Text, Label3.Text)
 
         NavigateNext()
 
@@ -119,7 +119,7 @@ Partial Friend NotInheritable Class EntryForm
         ' Until the user edits them, these texts are what the lookup handlers send as the period
         ' parameter.
         Slot29.Text = " Nombre "
-        Slot24.Text = " A.Nombre "
+        periodComboBox.Text = " A.Nombre "
         Try
             My.Forms.Hor.StatusLabel.Text = "Start Conexion MDB" + " accionar "
             ' A State of 0 means closed. Close is only called on an open recordset, because
@@ -173,7 +173,7 @@ Partial Friend NotInheritable Class EntryForm
     Private Sub LoadRecordsByTypeB() Handles MyBase.Load
         My.Forms.Hor.Label36.Text = String.Empty
         Slot29.Text = " Nombre "
-        Slot24.Text = " A.Nombre "
+        periodComboBox.Text = " A.Nombre "
         Try
             My.Forms.Hor.StatusLabel.Text = "Start Conexion MDB" + " accionar_Click "
             If recordset2.State = 0 Then
@@ -215,7 +215,7 @@ Partial Friend NotInheritable Class EntryForm
     Private Sub LoadRecordsByTypeC()
         My.Forms.Hor.Label36.Text = String.Empty
         Slot29.Text = " Nombre "
-        Slot24.Text = " A.Nombre "
+        periodComboBox.Text = " A.Nombre "
         Try
             My.Forms.Hor.StatusLabel.Text = ResourceStrings.GetString(136285666)
             If recordset2.State = 0 Then
@@ -258,7 +258,7 @@ Partial Friend NotInheritable Class EntryForm
     Private Sub LoadRecordsByCategory(ByVal category As String)
         My.Forms.Hor.Label36.Text = String.Empty
         Slot29.Text = " Nombre "
-        Slot24.Text = " A.Nombre "
+        periodComboBox.Text = " A.Nombre "
         Try
             My.Forms.Hor.StatusLabel.Text = "Start Conexion MDB" + " accionar_Click "
             If recordset2.State = 0 Then
@@ -356,15 +356,15 @@ Partial Friend NotInheritable Class EntryForm
     End Function
 
     Private Function GetCompanyNameTextBox() As TextBox
-        Return Slot03
+        Return companyNameTextBox
     End Function
 
     Private Function GetYearTextBox() As TextBox
-        Return Slot10
+        Return yearTextBox
     End Function
 
     Private Function GetSupplierAccountTextBox() As TextBox
-        Return Slot18
+        Return supplierAccountTextBox
     End Function
 
     Private Function GetSearchTextBox() As TextBox
@@ -386,7 +386,7 @@ Partial Friend NotInheritable Class EntryForm
     ' The label named "Label3": the employee number that the lookups send.
     Private ReadOnly Property Label3 As Label
         Get
-            Return Slot33
+            Return employeeNumberLabel
         End Get
     End Property
 

@@ -24,10 +24,10 @@ Public Class EntryFormTests
     Public Sub ACategoryLoadShowsTheFirstRecordInItsBoxesAndItsPosition()
         LoadFirstCategory()
         Assert.Equal("Registro Nº 1 de un total de 3", My.Forms.Hor.Label37.Text)
-        Assert.Equal("136303547", _form.Slot25.Text)
+        Assert.Equal("136303547", _form.categoryTextBox.Text)
         Assert.Equal("A-1", _form.Slot05.Text)
         Assert.Equal("9162-1", _form.Slot02.Text)
-        Assert.Equal("8005-1", _form.Slot03.Text)
+        Assert.Equal("8005-1", _form.companyNameTextBox.Text)
         Assert.Equal("", _form.Slot16.Text)
     End Sub
 
@@ -49,14 +49,14 @@ Public Class EntryFormTests
         Assert.Equal("1362829471136282994" & "3", PositionLabel.Text)
     End Sub
 
-    ' The lookup as the user runs it: the periods in Slot24, the employee in Label3, then a period
-    ' picked (period 202402 is the second).
+    ' The lookup as the user runs it: the periods in periodComboBox, the employee in Label3, then a
+    ' period picked (period 202402 is the second).
     Private Sub LookUp(ByVal employee As String)
-        Assert.True(_form.FillComboFromQuery("Select Distinct LSPeriodo From Prod_Liquid Order By LSPeriodo", _form.Slot24, "LSPeriodo"))
-        Assert.Equal(2, _form.Slot24.Items.Count)
-        _form.Slot33.Text = employee
+        Assert.True(_form.FillComboFromQuery("Select Distinct LSPeriodo From Prod_Liquid Order By LSPeriodo", _form.periodComboBox, "LSPeriodo"))
+        Assert.Equal(2, _form.periodComboBox.Items.Count)
+        _form.employeeNumberLabel.Text = employee
         AnswerMessageBoxes(DialogResult.OK)
-        _form.Slot24.SelectedIndex = 1
+        _form.periodComboBox.SelectedIndex = 1
     End Sub
 
     <Fact>
@@ -79,7 +79,7 @@ Public Class EntryFormTests
         LookUp("300")
         Assert.Equal("4427-6", _form.searchTextBox.Text)
         _form.nextRecordButton.PerformClick()
-        Assert.Equal("136296277", _form.Slot25.Text)
+        Assert.Equal("136296277", _form.categoryTextBox.Text)
         Assert.Equal("", _form.searchTextBox.Text)
         Assert.Equal("", _form.keyTextBox.Text)
     End Sub
