@@ -34,7 +34,7 @@ Friend NotInheritable Class DelimitedFieldWriter
 
 				'  PUT FIELDS INTO DB AND PARSE THE RAW STRING
 
-				Me.paramDB = CType(ApplicationLocator.Engine, DAO.DBEngine).OpenDatabase(My.Application.Info.DirectoryPath & "\UserData.mdb")
+				Me.paramDB = DaoEngine.Engine.OpenDatabase(My.Application.Info.DirectoryPath & "\UserData.mdb")
 				Me.paramRS = Me.paramDB.OpenRecordset("SELECT Rawdata,field01,field02,field03,field04,field05,field06,field07,field08,field09,field10,field11,field12,field13 FROM RawdataFields")
 
 				Value = My.Forms.DataEntryForm.Text_Input

@@ -23,7 +23,7 @@ Public NotInheritable Class InfoDialog
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles BackButton.Click
+    Private Sub BackButton_Click(sender As Object, e As EventArgs) Handles BackButton.Click
         Me.Close()
     End Sub
 End Class

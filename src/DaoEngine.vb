@@ -1,4 +1,4 @@
 ' Holds the database engine that DelimitedFieldWriter opens UserData.mdb through.
-Friend Module ApplicationLocator
-    Public ReadOnly Engine As Object = New DAO.DBEngine
+Friend Module DaoEngine
+    Public ReadOnly Engine As New DAO.DBEngine
 End Module
