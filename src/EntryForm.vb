@@ -42,7 +42,7 @@ Partial Friend NotInheritable Class EntryForm
     Private Sub MoveToFirstRecord(ByVal sender As Object, ByVal e As System.EventArgs) Handles periodComboBox.SelectedIndexChanged
         ' Closing first is required because ADO will not reopen a recordset that is still open.
         ' A load that failed or did not run leaves it closed, and closing it again is an error.
-        If recordset2.State <> 0 Then recordset2.Close()
+        If recordset2.State <> ADODB.ObjectStateEnum.adStateClosed Then recordset2.Close()
 
         MsgBox("Se ha Posicionado el puntero de Liquidaciones en " + periodComboBox.Text, MsgBoxStyle.Information)
 
@@ -71,7 +71,7 @@ Partial Friend NotInheritable Class EntryForm
         My.Forms.Hor.StatusLabel.Text = "Tomo Label3 [  " + Slot29.Text
 
 
-        If recordset2.State <> 0 Then recordset2.Close()
+        If recordset2.State <> ADODB.ObjectStateEnum.adStateClosed Then recordset2.Close()
 
         MsgBox("Se ha Posicionado el puntero de Liquidaciones en " + Slot29.Text, MsgBoxStyle.Information)
 
@@ -122,16 +122,16 @@ Partial Friend NotInheritable Class EntryForm
         periodComboBox.Text = " A.Nombre "
         Try
             My.Forms.Hor.StatusLabel.Text = "Start Conexion MDB" + " accionar "
-            ' A State of 0 means closed. Close is only called on an open recordset, because
-            ' closing a closed one raises an error.
-            If recordset2.State = 0 Then
+            ' Close is only called on an open recordset, because closing a closed one raises an
+            ' error.
+            If recordset2.State = ADODB.ObjectStateEnum.adStateClosed Then
             Else
                 recordset2.Close() : ClearFields()
             End If
 
             ' When this flag is false, nothing is opened and recordset2 stays closed.
             If My.Forms.Hor.esta_dbf = True Then
-                If dbConnection IsNot Nothing AndAlso dbConnection.State <> 0 Then dbConnection.Close()
+                If dbConnection IsNot Nothing AndAlso dbConnection.State <> ADODB.ObjectStateEnum.adStateClosed Then dbConnection.Close()
                 ' Set before Open so recordsets opened on this connection use a client-side
                 ' cursor.
                 dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
@@ -176,13 +176,13 @@ Partial Friend NotInheritable Class EntryForm
         periodComboBox.Text = " A.Nombre "
         Try
             My.Forms.Hor.StatusLabel.Text = "Start Conexion MDB" + " accionar_Click "
-            If recordset2.State = 0 Then
+            If recordset2.State = ADODB.ObjectStateEnum.adStateClosed Then
             Else
                 recordset2.Close() : ClearFields()
             End If
 
             If My.Forms.Hor.esta_dbf = True Then
-                If dbConnection IsNot Nothing AndAlso dbConnection.State <> 0 Then dbConnection.Close()
+                If dbConnection IsNot Nothing AndAlso dbConnection.State <> ADODB.ObjectStateEnum.adStateClosed Then dbConnection.Close()
                 dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
                 dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
                 recordset2.Open(ResourceStrings.GetString(136285602), dbConnection)
@@ -218,13 +218,13 @@ Partial Friend NotInheritable Class EntryForm
         periodComboBox.Text = " A.Nombre "
         Try
             My.Forms.Hor.StatusLabel.Text = ResourceStrings.GetString(136285666)
-            If recordset2.State = 0 Then
+            If recordset2.State = ADODB.ObjectStateEnum.adStateClosed Then
             Else
                 recordset2.Close() : ClearFields()
             End If
 
             If My.Forms.Hor.esta_dbf = True Then
-                If dbConnection IsNot Nothing AndAlso dbConnection.State <> 0 Then dbConnection.Close()
+                If dbConnection IsNot Nothing AndAlso dbConnection.State <> ADODB.ObjectStateEnum.adStateClosed Then dbConnection.Close()
                 dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
                 dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
                 recordset2.Open(ResourceStrings.GetString(136285444), dbConnection)
@@ -261,13 +261,13 @@ Partial Friend NotInheritable Class EntryForm
         periodComboBox.Text = " A.Nombre "
         Try
             My.Forms.Hor.StatusLabel.Text = "Start Conexion MDB" + " accionar_Click "
-            If recordset2.State = 0 Then
+            If recordset2.State = ADODB.ObjectStateEnum.adStateClosed Then
             Else
                 recordset2.Close() : ClearFields()
             End If
 
             If My.Forms.Hor.esta_dbf = True Then
-                If dbConnection IsNot Nothing AndAlso dbConnection.State <> 0 Then dbConnection.Close()
+                If dbConnection IsNot Nothing AndAlso dbConnection.State <> ADODB.ObjectStateEnum.adStateClosed Then dbConnection.Close()
                 dbConnection = New ADODB.Connection : dbConnection.CursorLocation = ADODB.CursorLocationEnum.adUseClient
                 dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
                 Dim cmd As New ADODB.Command
