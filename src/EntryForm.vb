@@ -85,12 +85,12 @@ Partial Friend NotInheritable Class EntryForm
             ' El primer registro es lo primero que quiero visualizar en el
             ' Sub se Carga la bsq ya posicionada en el Primer Criterio
             recordset2.MoveFirst()
-            My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
+            My.Forms.Hor.PositionLabel.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
             AppContext.Forms.GetMainForm().GetPositionLabel().Text = ResourceStrings.GetString(136282947) & GetRecordset().AbsolutePosition & ResourceStrings.GetString(136282994) & GetRecordset().RecordCount
         Else
             ' Both flags true means the query returned no rows.
             If recordset2.BOF And recordset2.EOF Then
-                My.Forms.Hor.Label36.Text = "No Items Recordset"
+                My.Forms.Hor.ItemsLabel.Text = "No Items Recordset"
             End If
         End If
 
@@ -115,7 +115,7 @@ Partial Friend NotInheritable Class EntryForm
         recordset2.Open(cmd)
     End Sub
     Private Sub LoadDefaultRecords()
-        My.Forms.Hor.Label36.Text = String.Empty
+        My.Forms.Hor.ItemsLabel.Text = String.Empty
         ' Until the user edits them, these texts are what the lookup handlers send as the period
         ' parameter.
         Slot29.Text = " Nombre "
@@ -142,16 +142,16 @@ Partial Friend NotInheritable Class EntryForm
                 ' An empty day is flagged here. The branch below then also clears the position
                 ' label.
                 If recordset2.EOF And recordset2.BOF Then
-                    My.Forms.Hor.Label36.Text = "No Hay Items"
+                    My.Forms.Hor.ItemsLabel.Text = "No Hay Items"
                 End If
                 If Not recordset2.BOF Then
                     ' El primer registro es lo primero que quiero visualizar en el
                     ' Sub se Carga la bsq ya posicionada en el Primer Criterio
-                    My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
+                    My.Forms.Hor.PositionLabel.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
                     recordset2.MoveFirst()
                 Else
                     If recordset2.BOF And recordset2.EOF Then
-                        My.Forms.Hor.Label37.Text = String.Empty : My.Forms.Hor.Label36.Text = "No Items Recordset"
+                        My.Forms.Hor.PositionLabel.Text = String.Empty : My.Forms.Hor.ItemsLabel.Text = "No Items Recordset"
                     End If
                 End If
                 LoadRecord()
@@ -171,7 +171,7 @@ Partial Friend NotInheritable Class EntryForm
     ''' Runs on the form's Load event, so this query is what fills the form when it opens.
     ''' </summary>
     Private Sub LoadRecordsByTypeB() Handles MyBase.Load
-        My.Forms.Hor.Label36.Text = String.Empty
+        My.Forms.Hor.ItemsLabel.Text = String.Empty
         Slot29.Text = " Nombre "
         periodComboBox.Text = " A.Nombre "
         Try
@@ -187,16 +187,16 @@ Partial Friend NotInheritable Class EntryForm
                 dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
                 recordset2.Open(ResourceStrings.GetString(136285602), dbConnection)
                 If recordset2.EOF And recordset2.BOF Then
-                    My.Forms.Hor.Label36.Text = "No Hay Items"
+                    My.Forms.Hor.ItemsLabel.Text = "No Hay Items"
                 End If
                 If Not recordset2.BOF Then
                     ' El primer registro es lo primero que quiero visualizar en el
                     ' Sub se Carga la bsq ya posicionada en el Primer Criterio
-                    My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
+                    My.Forms.Hor.PositionLabel.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
                     recordset2.MoveFirst()
                 Else
                     If recordset2.BOF And recordset2.EOF Then
-                        My.Forms.Hor.Label37.Text = String.Empty : My.Forms.Hor.Label36.Text = "No Hay Items"
+                        My.Forms.Hor.PositionLabel.Text = String.Empty : My.Forms.Hor.ItemsLabel.Text = "No Hay Items"
                     End If
                 End If
                 LoadRecord()
@@ -213,7 +213,7 @@ Partial Friend NotInheritable Class EntryForm
     ''' ResourceStrings.
     ''' </summary>
     Private Sub LoadRecordsByTypeC()
-        My.Forms.Hor.Label36.Text = String.Empty
+        My.Forms.Hor.ItemsLabel.Text = String.Empty
         Slot29.Text = " Nombre "
         periodComboBox.Text = " A.Nombre "
         Try
@@ -229,16 +229,16 @@ Partial Friend NotInheritable Class EntryForm
                 dbConnection.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + My.Application.Info.DirectoryPath + "\Cosmos_EC.mdb;")
                 recordset2.Open(ResourceStrings.GetString(136285444), dbConnection)
                 If recordset2.EOF And recordset2.BOF Then
-                    My.Forms.Hor.Label36.Text = "No Hay Items"
+                    My.Forms.Hor.ItemsLabel.Text = "No Hay Items"
                 End If
                 If Not recordset2.BOF Then
                     ' El primer registro es lo primero que quiero visualizar en el
                     ' Sub se Carga la bsq ya posicionada en el Primer Criterio
-                    My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
+                    My.Forms.Hor.PositionLabel.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
                     recordset2.MoveFirst()
                 Else
                     If recordset2.BOF And recordset2.EOF Then
-                        My.Forms.Hor.Label37.Text = String.Empty : My.Forms.Hor.Label36.Text = "No Items Recordset"
+                        My.Forms.Hor.PositionLabel.Text = String.Empty : My.Forms.Hor.ItemsLabel.Text = "No Items Recordset"
                     End If
                 End If
                 LoadRecord()
@@ -256,7 +256,7 @@ Partial Friend NotInheritable Class EntryForm
     ''' field as LoadRecord reads it, the value sent as a parameter.
     ''' </summary>
     Private Sub LoadRecordsByCategory(ByVal category As String)
-        My.Forms.Hor.Label36.Text = String.Empty
+        My.Forms.Hor.ItemsLabel.Text = String.Empty
         Slot29.Text = " Nombre "
         periodComboBox.Text = " A.Nombre "
         Try
@@ -277,14 +277,14 @@ Partial Friend NotInheritable Class EntryForm
                 cmd.Parameters.Append(cmd.CreateParameter(ResourceStrings.GetString(136299259), ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(category)), category))
                 recordset2.Open(cmd)
                 If recordset2.EOF And recordset2.BOF Then
-                    My.Forms.Hor.Label36.Text = "No Hay Items"
+                    My.Forms.Hor.ItemsLabel.Text = "No Hay Items"
                 End If
                 If Not recordset2.BOF Then
-                    My.Forms.Hor.Label37.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
+                    My.Forms.Hor.PositionLabel.Text = "Registro Nº " + CStr(recordset2.AbsolutePosition) + " de un total de " + CStr(recordset2.RecordCount)
                     recordset2.MoveFirst()
                 Else
                     If recordset2.BOF And recordset2.EOF Then
-                        My.Forms.Hor.Label37.Text = String.Empty : My.Forms.Hor.Label36.Text = "No Items Recordset"
+                        My.Forms.Hor.PositionLabel.Text = String.Empty : My.Forms.Hor.ItemsLabel.Text = "No Items Recordset"
                     End If
                 End If
                 LoadRecord()

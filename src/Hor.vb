@@ -4,12 +4,12 @@ Friend NotInheritable Class Hor
     Inherits Form
 
     Public ReadOnly StatusLabel As New Label With {.AutoSize = True, .Location = New Point(8, 8)}
-    Public ReadOnly Label36 As New Label With {.AutoSize = True, .Location = New Point(8, 32)}
-    Public ReadOnly Label37 As New Label With {.AutoSize = True, .Location = New Point(8, 56)}
+    Public ReadOnly ItemsLabel As New Label With {.AutoSize = True, .Location = New Point(8, 32)}
+    Public ReadOnly PositionLabel As New Label With {.AutoSize = True, .Location = New Point(8, 56)}
 
     Public Sub New()
         ClientSize = New Size(360, 84)
-        Controls.AddRange(New Control() {StatusLabel, Label36, Label37})
+        Controls.AddRange(New Control() {StatusLabel, ItemsLabel, PositionLabel})
         FormBorderStyle = FormBorderStyle.FixedToolWindow
         Dim main As MonitorForm = AppContext.Forms.MainForm
         Owner = main

@@ -23,7 +23,7 @@ Public Class EntryFormTests
     <Fact>
     Public Sub ACategoryLoadShowsTheFirstRecordInItsBoxesAndItsPosition()
         LoadFirstCategory()
-        Assert.Equal("Registro Nº 1 de un total de 3", My.Forms.Hor.Label37.Text)
+        Assert.Equal("Registro Nº 1 de un total de 3", My.Forms.Hor.PositionLabel.Text)
         Assert.Equal("136303547", _form.categoryTextBox.Text)
         Assert.Equal("A-1", _form.Slot05.Text)
         Assert.Equal("9162-1", _form.Slot02.Text)
@@ -34,7 +34,7 @@ Public Class EntryFormTests
     <Fact>
     Public Sub ACategoryWithoutRowsShowsNoItems()
         _form.loadTypeGButton.PerformClick()
-        Assert.Equal("No Items Recordset", My.Forms.Hor.Label36.Text)
+        Assert.Equal("No Items Recordset", My.Forms.Hor.ItemsLabel.Text)
         Assert.Equal("", _form.Slot02.Text)
     End Sub
 
